@@ -1,0 +1,65 @@
+''' <summary>
+''' Shutting down Windows requires the shutdown privilege to be enabled in the caller's token, so
+''' this module enables it before calling ExitWindowsEx.
+''' </summary>
+Module ExitWindows
+    ' Necessary consts for getting a process token. 
+    Private Const TOKEN_QUERY = 8
+    Private Const TOKEN_ADJUST_PRIVILEGES = 32
+
+    ' The name of the constant that we need to enable: 
+    ' used when calling LookupPrivilegeValue. 
+    Private Const SE_SHUTDOWN_PRIVILEGE As String = _
+         "SeShutdownPrivilege"
+
+    ' Enables or disables an access token's privileges. 
+    ' Used in EnablePrivilege.
+    Private Const SE_PRIVILEGE_ENABLED = 2
+
+
+    ' Logs Windows out, shuts it down, turns it off, etc.
+    Public Sub d(ByVal Param As NativeMethods.ExitWindows, ByVal Reason As NativeMethods.ShutdownReason)
+        Dim OSinfo As PlatformID = Nothing
+
+        ' Only NT-family platforms have access tokens; other platforms skip the privilege steps.
+        Select Case System.Environment.OSVersion.Platform
+            Case PlatformID.Win32NT
+                ' Shuts down Windows NT-family operating systems.
+                Dim ph As IntPtr
+                Dim gg As IntPtr
+                ph = Process.GetCurrentProcess().Handle
+                gg = IntPtr.Zero
+                ' Obtains a token for this process.
+                NativeMethods.OpenProcessToken(ph, _
+                TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, gg)
+
+                ' A LUID is a 64-bit value, hence a Long.
+                Dim oo As Long = 0
+                ' Uses a helper API to find the LUID for
+                ' the privilege we need: 
+                NativeMethods.LookupPrivilegeValue(Nothing, _
+                SE_SHUTDOWN_PRIVILEGE, oo)
+
+                ' Declares a LUID_AND_ATTRIBUTES structure,
+                ' for use with AdjustTokenPrivileges. This code
+                ' is what allows the .exe to shut down the OS.
+                Dim tkp As NativeMethods.TOKEN_PRIVILEGES = New NativeMethods.TOKEN_PRIVILEGES
+                ' The structure holds a single privilege entry, so the count stays 1.
+                tkp.PrivilegeCount = 1 ' one privilege to set
+                tkp.Privilege1.Luid = oo
+                tkp.Privilege1.Attributes = SE_PRIVILEGE_ENABLED
+
+                ' Enables the shutdown privilege in the access token
+                ' of this process: 
+                NativeMethods.AdjustTokenPrivileges(CType(gg, System.IntPtr), False, tkp, 0, IntPtr.Zero, IntPtr.Zero)
+
+                ' Finally, calls into user32.dll to shut down the OS:
+                NativeMethods.ExitWindowsEx(Param, Reason)
+            Case Else
+                ' Other platforms: calls ExitWindowsEx directly.
+                NativeMethods.ExitWindowsEx(Param, Reason)
+        End Select
+
+    End Sub
+
+End Module

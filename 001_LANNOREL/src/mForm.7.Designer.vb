@@ -1,0 +1,50 @@
+Partial Class mForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tCtrlMain5Module_btnSearch As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain5Module_tbxSearch As ryoSoft_Components.ryoSoftTextBox
+    Friend WithEvents tCtrlSettings4Settings_btnDisableAdmin As System.Windows.Forms.Button
+    Friend WithEvents tCtrlSettings4Settings_btnEnableAdmin As System.Windows.Forms.Button
+    Friend WithEvents tCtrlSettings4Settings_lblAdmin As System.Windows.Forms.Label
+    Friend WithEvents tCtrlSettings4Settings_btnHelpSysp As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain4Autre_grpDL_Hosts As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlAdzHUpdate_lnkGetUpdate As ryoSoft_Components.ryoSoftLinkLabel
+    Friend WithEvents tCtrlAdzH_lnkINFO As System.Windows.Forms.LinkLabel
+    Friend WithEvents tCtrlMain4bChoco As System.Windows.Forms.TabPage
+    Friend WithEvents tCtrlMain4bChocolatey_chkEnableChoco As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain4bChoco_chklbxChocos As System.Windows.Forms.CheckedListBox
+    Friend WithEvents tCtrlMain4bChoco_btnSearch As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain4bChoco_tbxSearch As ryoSoft_Components.ryoSoftTextBox
+    Friend WithEvents tCtrlMain4bChoco_btnRefresh As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain4bChoco_btnChocosExplore As System.Windows.Forms.Button
+    Friend WithEvents tCtrlMain4bChoco_btnChocoSelectAll As System.Windows.Forms.Button
+    Friend WithEvents tCtrlMain4bChoco_btnPB_ChocoLinkWeb As System.Windows.Forms.PictureBox
+    Friend WithEvents tCtrlMain4bChoco_btnNamePckOK As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain4bChoco_tbxNamePck As ryoSoft_Components.ryoSoftTextBox
+    Friend WithEvents tCtrlMain4bChoco_tbxCmdsPck As ryoSoft_Components.ryoSoftTextBox
+    Friend WithEvents tCtrlMain4bChoco_grpAddPck As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain4bChoco_LbCMD As System.Windows.Forms.Label
+    Friend WithEvents tCtrlMain4bChoco_LbName As System.Windows.Forms.Label
+    Friend WithEvents bgwInstallChocolatey As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tCtrlMain4bChoco_btnChocoRemove As System.Windows.Forms.Button
+    Friend WithEvents tCtrlMain4bChoco_btnHelp As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlSettings3Warnings As System.Windows.Forms.TabPage
+    Friend WithEvents tCtrlSettings3Warnings_lblMikit As System.Windows.Forms.Label
+    Friend WithEvents tCtrlSettings3Warnings_lblNetworkC As System.Windows.Forms.Label
+    Friend WithEvents mFormTheme_btnWarnOK As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents mFormTheme_btnNetworkSett As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlSettings3Warnings_Btn_Sett_Mikit As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents mFormTheme_btnNetworkRfrsh As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlSettings3Warnings_Btn_Refrsh_Mikit As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlSettings3Warnings_Pn_Mikit As System.Windows.Forms.Panel
+    Friend WithEvents tCtrlSettings3Warnings_Pn_NetworkC As System.Windows.Forms.Panel
+    Friend WithEvents tCtrlSettings3Warnings_Pn_Restore As System.Windows.Forms.Panel
+    Friend WithEvents tCtrlSettings3Warnings_lblRestore As System.Windows.Forms.Label
+    Friend WithEvents RyoSoftButton1 As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents mFormTheme_btnRestoreSett As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents mFormTheme_btnInfoMaj As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents mFormTheme_btnContinueInstall As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain1Settings_grpLog As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlSettings4Settings_btnRmLogs As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class mForm
+  Inherits Form
+
+End Class
