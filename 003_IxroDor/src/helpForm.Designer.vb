@@ -44,7 +44,7 @@ Partial Class helpForm
         LbInclure = New Label()
         CkUpdGShot = New CheckBox()
         CkUpdNPP = New CheckBox()
-        BtnClose = New pelvetorSoftArrowButton()
+        BtnClose = New ryoSoft_Components.ryoSoftArrowButton()
         tCtrlSettings1About_lnkChange = New LinkLabel()
         CType(PictureBox1, ComponentModel.ISupportInitialize).BeginInit()
         CType(tCtrlSettings1About_pbxPayPal, ComponentModel.ISupportInitialize).BeginInit()
@@ -381,7 +381,7 @@ Partial Class helpForm
     Friend WithEvents tCtrlSettings1About_lblConception As System.Windows.Forms.Label
     Friend WithEvents tCtrlSettings1About_lnkSiteInternet As System.Windows.Forms.LinkLabel
     Friend WithEvents tCtrlSettings1About_lnkDonate As System.Windows.Forms.LinkLabel
-    Friend WithEvents BtnClose As pelvetorSoftArrowButton
+    Friend WithEvents BtnClose As ryoSoft_Components.ryoSoftArrowButton
     Friend WithEvents GrpAdvancedSett As FlatGroupBox
     Friend WithEvents LbInclure As System.Windows.Forms.Label
     Friend WithEvents CkUpdGShot As System.Windows.Forms.CheckBox

@@ -1,0 +1,84 @@
+Imports System.ComponentModel
+Imports System.Globalization
+Imports System.IO
+Imports System.Net
+Imports Microsoft.Win32
+
+Partial Public Class pForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Applies the language of the system, loads the advanced settings and the versions the lists
+    ''' compare, then starts the update check in the background.
+    ''' </summary>
+    Private Sub pForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If CultureInfo.CurrentUICulture.TwoLetterISOLanguageName = "fr" Then
+            LbLngs.Text = "FR"
+            Language.French()
+        Else
+            LbLngs.Text = "EN"
+            Language.English()
+        End If
+
+        Dim OpenKeySU As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
+        helpForm.CkUpdNPP.Checked = OpenKeySU Is Nothing OrElse OpenKeySU.GetValue("NppOFF") Is Nothing
+        helpForm.CkUpdGShot.Checked = OpenKeySU Is Nothing OrElse OpenKeySU.GetValue("GShotOFF") Is Nothing
+
+        ' The WITweaker entry is offered when the installed WIT.exe is older than the server's.
+        Try
+            loadSettings.WITVersWeb = New WebClient().DownloadString("https://www.selrelia.example/updates/WITweaker/vers.txt").Trim()
+            Dim WITVersLocal As String = ""
+            If File.Exists(systemDrivePath & "\Softs'Ium\WITweaker\WIT.exe") Then WITVersLocal = FileVersionInfo.GetVersionInfo(systemDrivePath & "\Softs'Ium\WITweaker\WIT.exe").ProductVersion
+            loadSettings.WITVersIsUpdate = WITVersLocal >= loadSettings.WITVersWeb
+        Catch ex As WebException
+        End Try
+
+        BCWLoadXML.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the command through cmd.exe and copies its output, line by line, to ConsoleChocoWinget.
+    ''' </summary>
+    Sub CMDAutomate(command As String)
+        procCMD = New Process()
+        procCMD.StartInfo = New ProcessStartInfo("cmd.exe", "/C " & command) With {.UseShellExecute = False, .RedirectStandardOutput = True, .CreateNoWindow = True}
+        procCMD.Start()
+        Do Until procCMD.StandardOutput.EndOfStream
+            Dim line As String = procCMD.StandardOutput.ReadLine()
+            Me.Invoke(Sub() ConsoleChocoWinget.AppendText(line & vbCrLf))
+        Loop
+        procCMD.WaitForExit()
+    End Sub
+
+    ''' <summary>
+    ''' Once the named process has ended, the upgrade is over: the window can close again.
+    ''' </summary>
+    Sub CheckIfRunning(name As String)
+        If Process.GetProcessesByName(name).Length = 0 Then
+            TimerInstallApps.Stop()
+            Wait = False
+            TabControl.Enabled = True
+            LbStatut.Text = "OK"
+        End If
+    End Sub
+
+    Private Sub webClientDownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
+        ProgressBar.Value = e.ProgressPercentage
+        Dim elapsed As Long = DateTime.Now.Ticks - _startTime
+        Dim timeLeft As TimeSpan = TimeSpan.FromTicks(If(e.BytesReceived > 0, elapsed * (e.TotalBytesToReceive - e.BytesReceived) \ e.BytesReceived, 0))
+        tCtrlSettings2Update_lblTime.Text = tCtrlSettings2Update_lblTime.Tag & timeLeft.ToString("hh\:mm\:ss")
+        tCtrlSettings2Update_lblProgression.Text = e.BytesReceived \ 1024 & tCtrlSettings2Update_lblProgression.Tag & e.TotalBytesToReceive \ 1024 & " Ko"
+        tCtrlSettings2Update_lblTime.Visible = True
+        tCtrlSettings2Update_lblProgression.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The agent is the only file downloaded asynchronously: once it is there, it is started.
+    ''' </summary>
+    Private Sub webClientDownloadFileCompleted(sender As Object, e As AsyncCompletedEventArgs)
+        tCtrlSettings2Update_lblTime.Visible = False
+        tCtrlSettings2Update_lblProgression.Visible = False
+        If AgentUpdate = "true" AndAlso e.Error Is Nothing Then Process.Start(_updatePath)
+    End Sub
+
+End Class
