@@ -154,6 +154,11 @@ Public Class FlatAlertBox
 
     Private _K As _Kind
 
+    Public Sub New()
+        ForeColor = Color.FromArgb(40, 40, 40)
+        TextAlign = ContentAlignment.MiddleLeft
+    End Sub
+
     Public Property kind As _Kind
         Get
             Return _K

@@ -38,7 +38,7 @@ Module Language
         pForm.LabelSiumInstallApps = "Installation des mises à jour..."
         pForm.LabelSiumVerif = "Vérification des serveurs de téléchargement... "
         pForm.LabelInfoboxSiumPlus = "Maintenant, pour installer les paquets facultatifs, retournez sur l'onglet Softs'Ium et cliquez sur Installer."
-        pForm.tCtrlSettings2Update_lblUpdate.Text = "Le Pack Softs'Ium est à jour"
+        If noConnexion = False Then pForm.tCtrlSettings2Update_lblUpdate.Text = "Le Pack Softs'Ium est à jour"
         loadSettings.WarningReset = "Attention, toutes les applications du pack Softs'Ium seront réinstallées. Les paquets optionnels seront SUPPRIMES aussi. Attention pour Keepass (si vous avez configuré la BDD dans le dossier de l'app, les données seront perdues !). Les paramètres de certaines apps seront aussi reconfigurées."
         ' The prefix goes in Tag, not Text, so the label's shown text is not changed here.
         pForm.tCtrlSettings2Update_lblTime.Tag = "Temps restant - "
@@ -60,7 +60,7 @@ Module Language
         ' Same order as in French: the noConnexion check runs last and replaces the update status.
         If isUpdate = False Then pForm.tCtrlSettings2Update_lblUpdate.Text = "A new version of Softs'Ium is available!"
         If isUpdate = True Then pForm.tCtrlSettings2Update_lblUpdate.Text = "You are using the latest version of Deployment Ium Kit"
-        If noConnexion = True Then pForm.tCtrlSettings2Update_lblUpdate.Text = "Aucune connexion internet disponible." & vbNewLine & "Nouvelle vérification au prochain démarrage."
+        If noConnexion = True Then pForm.tCtrlSettings2Update_lblUpdate.Text = "No internet connection available." & vbNewLine & "New check at next startup."
         pForm.LabelMajDispo = "updates are available for download"
         pForm.BtnRefresh.Text = "Refresh"
         pForm.BtnSettings.Text = "Settings"
@@ -74,7 +74,7 @@ Module Language
         pForm.BtnDetails.Text = "Details ▼"
         pForm.LabelSiumVerif = "Checking download servers... "
         pForm.LabelInfoboxSiumPlus = "Now, to install the optional packages, go back to the Softs'Ium tab and click Install."
-        pForm.tCtrlSettings2Update_lblUpdate.Text = "The Softs'ium Pack is up to date"
+        If noConnexion = False Then pForm.tCtrlSettings2Update_lblUpdate.Text = "The Softs'ium Pack is up to date"
         pForm.LbAutoClose.Text = "Exit automatically" & vbNewLine & "after update"
         loadSettings.WarningReset = "Attention, all the applications of the Softs'Ium pack will be reinstalled. Optional packages will be REMOVED as well. Attention for Keepass (if you have configured the database in the app folder, the data will be lost!). The settings of some apps will also be reconfigured."
         pForm.tCtrlSettings2Update_lblTime.Tag = "Time left - "

@@ -17,6 +17,8 @@ Partial Public Class pForm
         ' Invoke blocks until LoadXmlUI has run on the UI thread, so its setup is done before any
         ' item is added below.
         Me.Invoke(New MethodInvoker(AddressOf LoadXmlUI))
+        Language.noConnexion = Not IsConnectionAvailable()
+        If Language.noConnexion Then Me.Invoke(New MethodInvoker(AddressOf NoConnexionUI)) : Exit Sub
 
         ' 7-Zip Console is offered only when 7z.exe is absent from the system drive's Program
         ' Files.

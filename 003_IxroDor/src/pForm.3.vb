@@ -8,7 +8,7 @@ Imports System.Net
 Partial Public Class pForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub BCWPacksDL_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BCWPacksDL_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BCWPacksDL.DoWork
         _startTime = DateTime.Now.Ticks
         AddHandler _webClient.DownloadFileCompleted, New AsyncCompletedEventHandler(AddressOf webClientDownloadFileCompleted)
         AddHandler _webClient.DownloadProgressChanged, New DownloadProgressChangedEventHandler(AddressOf webClientDownloadProgressChanged)
@@ -303,7 +303,7 @@ Partial Public Class pForm
             CkSelect.Items.Remove("Geek Uninstaller " & GeekUninstallVers)
         End If
 
-        If CkSelect.Items.Contains("MS .NET Desktop Runtime " & DotnetVers) Then
+        If CkSelect.CheckedItems.Contains("MS .NET Desktop Runtime " & DotnetVers) Then
             LbStatut.Text = "MS .NET Desktop Runtime |" & Chr(160) & DotnetURL
             ProgressBar.Value = "89"
             _webClient.DownloadFile(New Uri(DotnetURL), _updateDotnet)

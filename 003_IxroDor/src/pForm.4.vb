@@ -16,19 +16,19 @@ Partial Public Class pForm
             e.Cancel = True
         End If
     End Sub
-    Private Sub TabControl2_Enter(sender As Object, e As EventArgs)
+    Private Sub TabControl2_Enter(sender As Object, e As EventArgs) Handles Tab2.Enter
         Call ChocoWingetListApps()
     End Sub
 
-    Private Sub RdChoco_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RdChoco_CheckedChanged(sender As Object, e As EventArgs) Handles RdChoco.CheckedChanged
         Call ChocoWingetListApps()
     End Sub
 
-    Private Sub RdWinget_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RdWinget_CheckedChanged(sender As Object, e As EventArgs) Handles RdWinget.CheckedChanged
         Call ChocoWingetListApps()
     End Sub
 
-    Private Sub BtnInstallApps_Click(sender As Object, e As EventArgs)
+    Private Sub BtnInstallApps_Click(sender As Object, e As EventArgs) Handles BtnInstallApps.Click
         ConsoleChocoWinget.Visible = True
 
         ' Shell is called with wait set to True, so the download-progress setting is applied
@@ -76,14 +76,14 @@ Partial Public Class pForm
         End If
     End Sub
 
-    Private Sub CkSelect_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub CkSelect_SelectedValueChanged(sender As Object, e As EventArgs) Handles CkSelect.SelectedValueChanged
         ' The highlight is cleared whenever the status label is hidden.
         If LbStatut.Visible = False Then
             CkSelect.SelectedIndex = -1
         End If
     End Sub
 
-    Private Sub InfoBox_Click(sender As Object, e As EventArgs)
+    Private Sub InfoBox_Click(sender As Object, e As EventArgs) Handles InfoBox.Click
         ' The entry name includes SiumAgentVers and must match it exactly.
         If CkSelect.CheckedItems.Contains("Agent Softs'Ium Update " & SiumAgentVers) Then
             'Flat Info Box OnClick
@@ -92,12 +92,12 @@ Partial Public Class pForm
 
     End Sub
 
-    Sub BtnSettings_Click(sender As Object, e As EventArgs)
+    Sub BtnSettings_Click(sender As Object, e As EventArgs) Handles BtnSettings.Click
         helpForm.ShowDialog()
 
     End Sub
 
-    Private Sub BtnRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub BtnRefresh_Click(sender As Object, e As EventArgs) Handles BtnRefresh.Click
 
         LbStatut.Text = "..."
         If TabControl.SelectedIndex = 0 Then
@@ -105,22 +105,21 @@ Partial Public Class pForm
 
             Threading.Thread.Sleep(1100)
             BtnSelectAll.PerformClick()
-            'TabItem2
-            If TabControl.SelectedIndex = 2 Then
-                MsgBox("refresh 2")
-                ChocoWingetListApps()
-            End If
+        End If
+        'TabItem2
+        If TabControl.SelectedIndex = 2 Then
+            ChocoWingetListApps()
         End If
         LbStatut.Text = "OK"
 
     End Sub
 
-    Private Sub BtnSelectAll_Click(sender As Object, e As EventArgs)
+    Private Sub BtnSelectAll_Click(sender As Object, e As EventArgs) Handles BtnSelectAll.Click
         ' Unticks everything when all items are ticked and ticks everything when none are; a
         ' partial selection is left unchanged.
         If CkSelect.CheckedItems.Count = CkSelect.Items.Count Then
 
-            Dim lng As String = LbLngs.ToString
+            Dim lng As String = LbLngs.Text
 
             Select Case lng
                 Case "FR"
@@ -136,7 +135,7 @@ Partial Public Class pForm
 
         ElseIf CkSelect.CheckedItems.Count = 0 Then
 
-            Dim lng As String = LbLngs.ToString
+            Dim lng As String = LbLngs.Text
 
             Select Case lng
                 Case "FR"
@@ -155,13 +154,13 @@ Partial Public Class pForm
 
     End Sub
 
-    Private Sub TBErrors_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub TBErrors_DoubleClick(sender As Object, e As EventArgs) Handles TBErrors.DoubleClick
 
         TBErrors.Visible = False
 
     End Sub
 
-    Private Sub LbStatut_Click(sender As Object, e As EventArgs)
+    Private Sub LbStatut_Click(sender As Object, e As EventArgs) Handles LbStatut.Click
 
         ' The error box opens only when it holds text; a double-click hides it again.
         If TBErrors.Text = "" Then
@@ -190,7 +189,7 @@ Partial Public Class pForm
     ''' Any selection change ticks these two entries again when they are listed, so they cannot stay
     ''' unticked.
     ''' </summary>
-    Private Sub CkSelect_SelectedIndexChanged_2(sender As Object, e As EventArgs)
+    Private Sub CkSelect_SelectedIndexChanged_2(sender As Object, e As EventArgs) Handles CkSelect.SelectedIndexChanged
         If CkSelect.Items.Contains("7-Zip Console") Then
             Dim IndexToCheck As Integer = CkSelect.Items.IndexOf("7-Zip Console")
             CkSelect.SetItemChecked(IndexToCheck, True)
@@ -207,13 +206,13 @@ Partial Public Class pForm
     ''' Drops everything before the first "(1/" marker. Mid is 1-based, so pos + 0 keeps the marker:
     ''' "ab(1/3) x" gives pos 3 and "(1/3) x".
     ''' </summary>
-    Private Sub RBWinget_TextChanged(sender As Object, e As EventArgs)
+    Private Sub RBWinget_TextChanged(sender As Object, e As EventArgs) Handles ConsoleChocoWinget.TextChanged
         Dim pos As Integer = InStr(ConsoleChocoWinget.Text, "(1/")
         If pos > 0 Then
             ConsoleChocoWinget.Text = Mid(ConsoleChocoWinget.Text, pos + 0)
         End If
 
-        ConsoleChocoWinget.Text.Replace(Chr(8) & "-" & Chr(8), "")
+        ConsoleChocoWinget.Text = ConsoleChocoWinget.Text.Replace(Chr(8) & "-" & Chr(8), "")
 
         Dim i As Integer
         Dim j As Integer
@@ -240,7 +239,7 @@ Partial Public Class pForm
         End If
     End Sub
 
-    Private Sub TimerInstallApps_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerInstallApps_Tick(sender As Object, e As EventArgs) Handles TimerInstallApps.Tick
         If RdChoco.Checked = True Then
             CheckIfRunning("choco")
 
@@ -251,7 +250,7 @@ Partial Public Class pForm
 
     End Sub
 
-    Private Sub BtnDetails_Click(sender As Object, e As EventArgs)
+    Private Sub BtnDetails_Click(sender As Object, e As EventArgs) Handles BtnDetails.Click
         ' Toggles the console; each branch exits so the second test cannot undo the first.
         If Not ConsoleChocoWinget.Visible = True Then
             ConsoleChocoWinget.Visible = True
@@ -263,11 +262,11 @@ Partial Public Class pForm
         End If
     End Sub
 
-    Private Sub BCWLoadXML_DoWork(sender As Object, e As DoWorkEventArgs)
-
+    Private Sub BCWLoadXML_DoWork(sender As Object, e As DoWorkEventArgs) Handles BCWLoadXML.DoWork
+        Me.BeginInvoke(New MethodInvoker(AddressOf LoadXmlSelreLia))
     End Sub
 
-    Private Sub BtnAddOptPckSium_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAddOptPckSium_Click(sender As Object, e As EventArgs) Handles BtnAddOptPckSium.Click
         ' Needs a highlighted item; the items copied are the ticked ones, which can differ from
         ' the highlighted one.
         If CkSelectOptional.SelectedIndex < 0 Then

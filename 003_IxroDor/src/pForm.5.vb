@@ -37,6 +37,22 @@ Partial Public Class pForm
     End Sub
 
     ''' <summary>
+    ''' Shown when the update server can't be reached: the language texts carry the no-connection
+    ''' message.
+    ''' </summary>
+    Sub NoConnexionUI()
+        If LbLngs.Text = "FR" Then Language.French() Else Language.English()
+        OkUpdate()
+    End Sub
+
+    Private Sub BtnInstallSium_Click(sender As Object, e As EventArgs) Handles BtnInstallSium.Click
+        PnMenusBar.Enabled = False
+        BtnInstallSium.Visible = False
+        GrpGestPack.Enabled = False
+        BCWPacksDL.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
     ''' Runs the command through cmd.exe and copies its output, line by line, to ConsoleChocoWinget.
     ''' </summary>
     Sub CMDAutomate(command As String)
