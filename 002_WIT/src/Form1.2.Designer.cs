@@ -1,6 +1,5 @@
 namespace WIT
 {
-    [Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Form1 : System.Windows.Forms.Form
     {
         #region Windows Form Designer generated code

@@ -4,7 +4,6 @@ using System.Windows.Forms;
 
 namespace WIT;
 
-[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
 public partial class Form1 : global::System.Windows.Forms.Form
 {
     internal virtual CheckBox CkDLockscreen

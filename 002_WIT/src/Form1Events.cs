@@ -26,9 +26,9 @@ namespace WIT
         private void ToolTip1_Popup(object sender, PopupEventArgs e)
         {
             Debug.WriteLine(e.AssociatedControl.Name);
-            // Each control with a tooltip must carry a non-null Tag, or ToString throws; the text
-            // shows in the status bar and the tooltip popup itself is cancelled.
-            ToolStripStatusLabel.Text = e.AssociatedControl.Tag.ToString();
+            // A control with no Tag of its own (a tab page) shows the hint the status label keeps
+            // in its Tag; the text shows in the status bar and the tooltip popup itself is cancelled.
+            ToolStripStatusLabel.Text = Conversions.ToString(e.AssociatedControl.Tag ?? ToolStripStatusLabel.Tag);
             e.Cancel = true;
         }
 

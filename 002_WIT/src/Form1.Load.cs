@@ -1,0 +1,46 @@
+namespace WIT
+{
+    public partial class Form1
+    {
+        private void Form1_Load(object sender, EventArgs e)
+        {
+            int darkMode = 1;
+            DwmSetWindowAttribute(Handle, (int)DWMWINDOWATTRIBUTE.DWMWA_USE_IMMERSIVE_DARK_MODE, ref darkMode, sizeof(int));
+            BackgroundWorkerUpdateWIT.RunWorkerAsync();
+            FolderSizeWupdate();
+            try
+            {
+                ModelGraphicCard();
+            }
+            catch (Exception ex)
+            {
+                // No WMI, no card found: the vendor boxes stay disabled.
+                ProjectData.SetProjectError(ex);
+                ProjectData.ClearProjectError();
+            }
+            PnDNS.Visible = File.Exists(Portable_path + "\\bin\\DnsJumper\\DnsJumper.exe");
+            LnkDlDnsJumper.Visible = !PnDNS.Visible;
+        }
+
+        private void Superfetch_Load(object sender, EventArgs e)
+        {
+            string result = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\System\\CurrentControlSet\\Control\\Session Manager\\Memory Management\\PrefetchParameters", "EnableSuperfetch", null));
+            NumSuperfetch.Text = result;
+        }
+
+        private void MShowDelay_Load(object sender, EventArgs e)
+        {
+            string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Control Panel\\Desktop", "MenuShowDelay", null));
+            TbMSDelay.Value = Conversions.ToInteger(key);
+            LbTbMSDelay.Text = key;
+        }
+
+        private void Sugg_Load(object sender, EventArgs e)
+        {
+            string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Microsoft\\Windows\\CurrentVersion\\Search", "BingSearchEnabled", null));
+            CkWebSearchSugg.Checked = Operators.CompareString(key, "1", false) == 0;
+            key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Microsoft\\Windows\\CurrentVersion\\SearchSettings", "IsDynamicSearchBoxEnabled", null));
+            CkHighlight.Checked = Operators.CompareString(key, "1", false) == 0;
+        }
+    }
+}
