@@ -3,7 +3,7 @@
 RUN/www/<host>/<path> (index.html for a path ending in /) for http and, through CONNECT, https with
 certificates from its own CA (RUN/server/ca.pem, made at the first start), answers 404 where no file
 is, and writes each request to RUN/journal. Usage: proxy.py RUN; the port goes to RUN/server/port."""
-import http.server, mimetypes, os, ssl, subprocess, sys, threading, urllib.parse
+import http.server, mimetypes, os, ssl, subprocess, sys, threading, time, urllib.parse
 
 run = os.path.abspath(sys.argv[1])
 www, sd = os.path.join(run, 'www'), os.path.join(run, 'server')
@@ -91,4 +91,7 @@ server = http.server.ThreadingHTTPServer(('127.0.0.1', 0), Handler)
 with open(sd + '/port.tmp', 'w') as p:
     p.write(str(server.server_address[1]))
 os.replace(sd + '/port.tmp', sd + '/port')
-server.serve_forever()
+threading.Thread(target=server.serve_forever, daemon=True).start()
+parent = os.getppid()
+while os.getppid() == parent:  # ends with the host script that started it
+    time.sleep(1)
