@@ -472,10 +472,12 @@ public partial class Form1
         set
         {
             DoWorkEventHandler value2 = BackgroundWorkerUpdateWIT_DoWork;
+            RunWorkerCompletedEventHandler value3 = BackgroundWorkerUpdateWIT_RunWorkerCompleted;
             var backgroundWorker = _BackgroundWorkerUpdateWIT;
             if (backgroundWorker != null)
             {
                 backgroundWorker.DoWork -= value2;
+                backgroundWorker.RunWorkerCompleted -= value3;
             }
 
             _BackgroundWorkerUpdateWIT = value;
@@ -483,6 +485,7 @@ public partial class Form1
             if (backgroundWorker != null)
             {
                 backgroundWorker.DoWork += value2;
+                backgroundWorker.RunWorkerCompleted += value3;
             }
         }
     }

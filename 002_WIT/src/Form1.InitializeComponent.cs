@@ -52,7 +52,7 @@ namespace WIT
             box.Text = text;
             if (box is FlatGroupBox flat)
                 flat.BackColor = flat.BaseColor;
-            int y = box is GroupBox ? 24 : 4, width = 160;
+            int y = box is GroupBox ? 24 : 4, width = Math.Max(160, TextRenderer.MeasureText(text, box.Font).Width + 24);
             foreach (Control c in controls)
             {
                 Size size = c.AutoSize ? c.PreferredSize : c.Size;
@@ -246,7 +246,7 @@ namespace WIT
                     Pic(BtnOpenFW = new PictureBox())),
                 Box(GrpSecurityTools = new FlatGroupBox(), "Outils de sécurité",
                     T(BtnAdwDL = new FlatButton(), "AdwCleaner", 240, 30),
-                    T(BtnMRT = new FlatButton(), "Outil de suppression des logiciels malveillants", 240, 30),
+                    T(BtnMRT = new FlatButton(), "Outil de suppression des logiciels malveillants", 320, 30),
                     T(BtnConfid = new FlatButton(), "Confidentialité", 240, 30),
                     T(BtnVerifSign = new FlatButton(), "Vérification des signatures", 240, 30),
                     Box(PnRemoteDesktop = new Panel(), "",
@@ -318,6 +318,7 @@ namespace WIT
                 Box(GrpUserFolder = new FlatGroupBox(), "Dossiers utilisateurs",
                     Pic(PictureBox14 = new PictureBox(), false),
                     T(UserFolderInfo = new Label(), "Emplacement des dossiers de l'utilisateur"),
+                    T(BtnApplDriveU = new FlatButton(), "Appliquer", 140, 30),
                     Box(GrpListBUsbD = new FlatGroupBox(), "Changer le lecteur de tous les dossiers",
                         T(LbDriveU = new Label(), "Lecteur :"),
                         T(ListBUsbDisks = new ListBox(), "", 220, 60),
@@ -336,8 +337,7 @@ namespace WIT
                         T(CmbDriveUVid = new ComboBox(), "", 220),
                         T(CkChangeDesk = new CheckBox(), "Bureau"),
                         T(CkDriveUDeskDef = new CheckBox(), "Bureau par défaut"),
-                        T(CmbDriveUDesk = new ComboBox(), "", 220)),
-                    T(BtnApplDriveU = new FlatButton(), "Appliquer", 140, 30)),
+                        T(CmbDriveUDesk = new ComboBox(), "", 220))),
                 Box(GroupBox3 = new FlatGroupBox(), "Seuils de fermeture",
                     T(LbMouseCloseThreshold = new Label(), "Souris :"),
                     T(Label7 = new Label(), "Min"),

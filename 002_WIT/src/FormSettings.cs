@@ -5,13 +5,13 @@ namespace WIT
     /// </summary>
     public class FormSettings : Form
     {
-        internal Label LbLangsSett = new Label { Text = "Langue :", Location = new Point(12, 15), AutoSize = true };
-        internal ComboBox CmbLng = new ComboBox { Location = new Point(180, 12), Width = 160, Text = "Français" };
-        internal Label LbProtection = new Label { Text = "Mot de passe de protection :", Location = new Point(12, 50), AutoSize = true };
-        internal TextBox TxtProtection = new TextBox { Location = new Point(180, 47), Width = 160, PasswordChar = '●' };
-        internal Button BtnProtection = new Button { Text = "Enregistrer", Location = new Point(350, 45), AutoSize = true };
-        internal Label tCtrlSettings1About_lblLangageOS = new Label { Location = new Point(12, 120), AutoSize = true };
-        internal Label LbAbout = new Label { Text = "WITweaker " + Application.ProductVersion, Location = new Point(12, 95), AutoSize = true };
+        internal Label LbLangsSett = new Label { Name = "LbLangsSett", Text = "Langue :", Location = new Point(12, 15), AutoSize = true };
+        internal ComboBox CmbLng = new ComboBox { Name = "CmbLng", Location = new Point(180, 12), Width = 160, Text = "Français" };
+        internal Label LbProtection = new Label { Name = "LbProtection", Text = "Mot de passe de protection :", Location = new Point(12, 50), AutoSize = true };
+        internal TextBox TxtProtection = new TextBox { Name = "TxtProtection", Location = new Point(180, 47), Width = 160, PasswordChar = '●' };
+        internal Button BtnProtection = new Button { Name = "BtnProtection", Text = "Enregistrer", Location = new Point(350, 45), AutoSize = true };
+        internal Label tCtrlSettings1About_lblLangageOS = new Label { Name = "tCtrlSettings1About_lblLangageOS", Location = new Point(12, 120), AutoSize = true };
+        internal Label LbAbout = new Label { Name = "LbAbout", Text = "WITweaker " + Application.ProductVersion, Location = new Point(12, 95), AutoSize = true };
 
         public FormSettings()
         {

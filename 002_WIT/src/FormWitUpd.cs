@@ -7,9 +7,9 @@ namespace WIT
     /// </summary>
     public class FormWitUpd : Form
     {
-        internal Label LbVersionTitle = new Label { Text = "Version installée :", Location = new Point(12, 15), AutoSize = true };
-        internal Label LbVersion = new Label { Text = Application.ProductVersion, Location = new Point(200, 15), AutoSize = true };
-        internal LinkLabel LnkDownload = new LinkLabel { Text = "Télécharger la dernière version", Location = new Point(12, 45), AutoSize = true };
+        internal Label LbVersionTitle = new Label { Name = "LbVersionTitle", Text = "Version installée :", Location = new Point(12, 15), AutoSize = true };
+        internal Label LbVersion = new Label { Name = "LbVersion", Text = Application.ProductVersion, Location = new Point(200, 15), AutoSize = true };
+        internal LinkLabel LnkDownload = new LinkLabel { Name = "LnkDownload", Text = "Télécharger la dernière version", Location = new Point(12, 45), AutoSize = true };
 
         public FormWitUpd()
         {

@@ -10,7 +10,7 @@ namespace WIT
     {
         public static void english()
         {
-            Form1 form = (Form1)Application.OpenForms[0];
+            Form1 form = Application.OpenForms.OfType<Form1>().Last();
             XmlDocument doc = new XmlDocument { XmlResolver = null };
             doc.Load(form.XML_English);
             Form[] forms = { form, MyProject.Forms.FormSettings, MyProject.Forms.FormWitUpd };
