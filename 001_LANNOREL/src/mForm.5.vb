@@ -114,11 +114,11 @@ Partial Public Class mForm
             For Each rdb As ryoSoftCheckbox In grb.Controls.OfType(Of ryoSoftCheckbox)()
                 If rdb.Checked Then temp += 1
             Next
+            temp += grb.Controls.OfType(Of ryoSoftRadioBouton)().Count(Function(r) r.Checked) 'Services
         Next grb
 
-        ' This tab counts checked radio buttons, not checkboxes.
         For Each grb As ryoSoftGroupBox In tCtrlMain2Composants.Controls.OfType(Of ryoSoftGroupBox)()
-            For Each rdb As ryoSoftRadioBouton In grb.Controls.OfType(Of ryoSoftRadioBouton)()
+            For Each rdb As ryoSoftCheckbox In grb.Controls.OfType(Of ryoSoftCheckbox)()
                 If rdb.Checked Then temp += 1
             Next
         Next grb
