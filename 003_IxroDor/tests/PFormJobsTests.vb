@@ -56,7 +56,7 @@ Public Class PFormJobsTests
         Assert.Equal("FR", f.LbLngs.Text)
         Assert.Contains("AeroAdmin 4.9.0", f.CkSelect.Items.Cast(Of String))
         Assert.Contains("Notepad++ (x86) 8.6.2", f.CkSelect.Items.Cast(Of String))
-        Assert.Contains("WITweaker 2.1.0.0", f.CkSelect.Items.Cast(Of String))
+        Assert.Contains("WITweaker 9.9.9.9", f.CkSelect.Items.Cast(Of String))
         Assert.DoesNotContain("Autoruns 14.11", f.CkSelect.Items.Cast(Of String))
         Assert.Contains("Regedix 1.0", f.CkSelectOptional.Items.Cast(Of String))
         Assert.Equal(f.CkSelect.Items.Count & " mises à jour sont disponibles pour téléchargement", f.LabelMajNbr.Text)
@@ -86,6 +86,7 @@ Public Class PFormJobsTests
         Assert.Contains("taskkill.exe /im Autoruns.exe /f", Journal())
         Assert.DoesNotContain("Autoruns 14.11", f.CkSelect.Items.Cast(Of String))
         Assert.StartsWith("Time left - ", f.tCtrlSettings2Update_lblTime.Text)
+        File.Delete(Application.StartupPath & "/updSIUM.exe")
     End Sub
 
     <Fact>
