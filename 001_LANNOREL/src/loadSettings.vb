@@ -41,7 +41,7 @@ Module loadSettings
     Private Dim _LANNOREL431181008 As String = Application.StartupPath & "\LANNOREL_4.3.1_181008.exe"
     Private Dim _List_Mapps0 As String = Application.StartupPath & "\List_Mapps0.txt"
     Private Dim _List_Mapps As String = Application.StartupPath & "\List_Mapps.txt"
-    Private Dim portablePath As String = Application.StartupPath & "\Composants"
+    Private Dim portablePath As String = Application.StartupPath & "\composants"
     Private Dim systemDrivePath As String = Environment.GetEnvironmentVariable("SystemDrive")
     Private Dim MyNameUser As String = Environment.GetEnvironmentVariable("USERNAME")
 
@@ -70,7 +70,7 @@ Module loadSettings
             Return False
         ElseIf Not IO.Directory.Exists(portablePath & "\lang") Then
             Return False
-        ElseIf Not IO.Directory.Exists(portablePath & "\modules") Then
+        ElseIf Not IO.Directory.Exists(portablePath & "\Modules") Then
             Return False
         ElseIf Not IO.Directory.Exists(portablePath & "\reg") Then
             Return False
@@ -325,13 +325,13 @@ Module loadSettings
         End If
 
         'Si le dossier Modules(et sf modules) est vide alors le tabPage module est supprimé
-        Dim Directory As String = (Application.StartupPath & "\composants\modules")
+        Dim Directory As String = (Application.StartupPath & "\composants\Modules")
             ' Dir returns an empty string when the modules folder does not exist, and the Modules
             ' tab is then removed.
             If Dir(Directory, vbDirectory) = "" Then
                 mForm.tCtrlMain.TabPages.Remove(mForm.tCtrlMain5Modules)
             Else
-                If Dir(Directory & "*.*", vbNormal) = "" Then
+                If Dir(Directory & "\*.*", vbNormal) = "" Then
                     mForm.tCtrlMain.TabPages.Remove(mForm.tCtrlMain5Modules)
                 End If
             End If
@@ -474,7 +474,7 @@ Module loadSettings
                 If mForm.tCtrlMain8W10Apps_chklbxMAW10.Items.Count > 0 Then
                     mForm.tCtrlMain8_btnSelectAll.Enabled = True
                     mForm.tCtrlMain8W10_lblDescription.ForeColor = Color.FromArgb(192, 255, 192)
-                    Select Case mForm.LbLngs.ToString()
+                    Select Case mForm.LbLngs.Text
                         Case "FR"
                             mForm.tCtrlMain8W10_lblDescription.Text = "Sélectionnez les Modern Apps à supprimer"
                         Case Else
@@ -597,7 +597,7 @@ Module loadSettings
 
             mForm.tCtrlMain5Modules_lblModules.ForeColor = Color.FromArgb(192, 255, 192)
 
-            Select Case mForm.LbLngs.ToString()
+            Select Case mForm.LbLngs.Text
                 Case "FR"
                     mForm.tCtrlMain5Modules_lblModules.Text = "Liste des modules prêts à être installés"
                 Case Else
@@ -699,7 +699,7 @@ Module loadSettings
         cle.Close()
 
 
-        Select Case mForm.LbLngs.ToString()
+        Select Case mForm.LbLngs.Text
             Case "FR"
 
             Case Else

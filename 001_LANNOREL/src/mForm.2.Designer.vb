@@ -24,36 +24,36 @@ Partial Class mForm
         Me.tCtrlMain1General_chkCustomReg.Text = "Custom REG"
         Me.tCtrlMain1General_chkCustomReg.UseVisualStyleBackColor = True
         '
-        'tCtrlMain1General_chkTweaksDorrovex
+        'tCtrlMain1General_chkTweaksIum
         '
-        Me.tCtrlMain1General_chkTweaksDorrovex.AccentColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(186, Byte), Integer), CType(CType(116, Byte), Integer))
-        Me.tCtrlMain1General_chkTweaksDorrovex.AutoSize = True
-        Me.tCtrlMain1General_chkTweaksDorrovex.BorderColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer))
-        Me.tCtrlMain1General_chkTweaksDorrovex.Font = New System.Drawing.Font("Segoe UI", 10.0!)
-        Me.tCtrlMain1General_chkTweaksDorrovex.ForeColor = System.Drawing.Color.Gainsboro
-        Me.tCtrlMain1General_chkTweaksDorrovex.Location = New System.Drawing.Point(18, 38)
-        Me.tCtrlMain1General_chkTweaksDorrovex.Name = "tCtrlMain1General_chkTweaksDorrovex"
-        Me.tCtrlMain1General_chkTweaksDorrovex.Size = New System.Drawing.Size(97, 23)
-        Me.tCtrlMain1General_chkTweaksDorrovex.TabIndex = 13
-        Me.tCtrlMain1General_chkTweaksDorrovex.Text = "Tweaks LANNOREL"
-        Me.tCtrlMain1General_chkTweaksDorrovex.UseVisualStyleBackColor = True
+        Me.tCtrlMain1General_chkTweaksIum.AccentColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(186, Byte), Integer), CType(CType(116, Byte), Integer))
+        Me.tCtrlMain1General_chkTweaksIum.AutoSize = True
+        Me.tCtrlMain1General_chkTweaksIum.BorderColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer))
+        Me.tCtrlMain1General_chkTweaksIum.Font = New System.Drawing.Font("Segoe UI", 10.0!)
+        Me.tCtrlMain1General_chkTweaksIum.ForeColor = System.Drawing.Color.Gainsboro
+        Me.tCtrlMain1General_chkTweaksIum.Location = New System.Drawing.Point(18, 38)
+        Me.tCtrlMain1General_chkTweaksIum.Name = "tCtrlMain1General_chkTweaksIum"
+        Me.tCtrlMain1General_chkTweaksIum.Size = New System.Drawing.Size(97, 23)
+        Me.tCtrlMain1General_chkTweaksIum.TabIndex = 13
+        Me.tCtrlMain1General_chkTweaksIum.Text = "Tweaks LANNOREL"
+        Me.tCtrlMain1General_chkTweaksIum.UseVisualStyleBackColor = True
         '
-        'tCtrlMain1General_grpSoftsDorrovex
+        'tCtrlMain1General_grpSoftsIum
         '
-        Me.tCtrlMain1General_grpSoftsDorrovex.BorderColor = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(47, Byte), Integer), CType(CType(52, Byte), Integer))
-        Me.tCtrlMain1General_grpSoftsDorrovex.Controls.Add(Me.tCtrlMain1General_chkNPP)
-        Me.tCtrlMain1General_grpSoftsDorrovex.Controls.Add(Me.tCtrlMain1General_chkICC)
-        Me.tCtrlMain1General_grpSoftsDorrovex.Controls.Add(Me.tCtrlMain1General_chkOpenPlusPlus)
-        Me.tCtrlMain1General_grpSoftsDorrovex.Controls.Add(Me.tCtrlMain1General_chkSoftsDorrovex)
-        Me.tCtrlMain1General_grpSoftsDorrovex.Controls.Add(Me.tCtrlMain1General_pbxWarning)
-        Me.tCtrlMain1General_grpSoftsDorrovex.Font = New System.Drawing.Font("Segoe UI", 11.0!)
-        Me.tCtrlMain1General_grpSoftsDorrovex.ForeColor = System.Drawing.Color.FromArgb(CType(CType(125, Byte), Integer), CType(CType(209, Byte), Integer), CType(CType(176, Byte), Integer))
-        Me.tCtrlMain1General_grpSoftsDorrovex.Location = New System.Drawing.Point(10, 71)
-        Me.tCtrlMain1General_grpSoftsDorrovex.Name = "tCtrlMain1General_grpSoftsDorrovex"
-        Me.tCtrlMain1General_grpSoftsDorrovex.Size = New System.Drawing.Size(307, 158)
-        Me.tCtrlMain1General_grpSoftsDorrovex.TabIndex = 34
-        Me.tCtrlMain1General_grpSoftsDorrovex.TabStop = False
-        Me.tCtrlMain1General_grpSoftsDorrovex.Text = "Softs'Dorrovex"
+        Me.tCtrlMain1General_grpSoftsIum.BorderColor = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(47, Byte), Integer), CType(CType(52, Byte), Integer))
+        Me.tCtrlMain1General_grpSoftsIum.Controls.Add(Me.tCtrlMain1General_chkNPP)
+        Me.tCtrlMain1General_grpSoftsIum.Controls.Add(Me.tCtrlMain1General_chkICC)
+        Me.tCtrlMain1General_grpSoftsIum.Controls.Add(Me.tCtrlMain1General_chkOpenPlusPlus)
+        Me.tCtrlMain1General_grpSoftsIum.Controls.Add(Me.tCtrlMain1General_chkSoftsIum)
+        Me.tCtrlMain1General_grpSoftsIum.Controls.Add(Me.tCtrlMain1General_pbxWarning)
+        Me.tCtrlMain1General_grpSoftsIum.Font = New System.Drawing.Font("Segoe UI", 11.0!)
+        Me.tCtrlMain1General_grpSoftsIum.ForeColor = System.Drawing.Color.FromArgb(CType(CType(125, Byte), Integer), CType(CType(209, Byte), Integer), CType(CType(176, Byte), Integer))
+        Me.tCtrlMain1General_grpSoftsIum.Location = New System.Drawing.Point(10, 71)
+        Me.tCtrlMain1General_grpSoftsIum.Name = "tCtrlMain1General_grpSoftsIum"
+        Me.tCtrlMain1General_grpSoftsIum.Size = New System.Drawing.Size(307, 158)
+        Me.tCtrlMain1General_grpSoftsIum.TabIndex = 34
+        Me.tCtrlMain1General_grpSoftsIum.TabStop = False
+        Me.tCtrlMain1General_grpSoftsIum.Text = "Softs'Dorrovex"
         '
         'tCtrlMain1General_chkNPP
         '
@@ -99,19 +99,19 @@ Partial Class mForm
         Me.tCtrlMain1General_chkOpenPlusPlus.Text = "Activer l'extension du Shell Open++"
         Me.tCtrlMain1General_chkOpenPlusPlus.UseVisualStyleBackColor = True
         '
-        'tCtrlMain1General_chkSoftsDorrovex
+        'tCtrlMain1General_chkSoftsIum
         '
-        Me.tCtrlMain1General_chkSoftsDorrovex.AccentColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(186, Byte), Integer), CType(CType(116, Byte), Integer))
-        Me.tCtrlMain1General_chkSoftsDorrovex.AutoSize = True
-        Me.tCtrlMain1General_chkSoftsDorrovex.BorderColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer))
-        Me.tCtrlMain1General_chkSoftsDorrovex.Font = New System.Drawing.Font("Segoe UI", 10.0!)
-        Me.tCtrlMain1General_chkSoftsDorrovex.ForeColor = System.Drawing.Color.Gainsboro
-        Me.tCtrlMain1General_chkSoftsDorrovex.Location = New System.Drawing.Point(18, 38)
-        Me.tCtrlMain1General_chkSoftsDorrovex.Name = "tCtrlMain1General_chkSoftsDorrovex"
-        Me.tCtrlMain1General_chkSoftsDorrovex.Size = New System.Drawing.Size(230, 23)
-        Me.tCtrlMain1General_chkSoftsDorrovex.TabIndex = 13
-        Me.tCtrlMain1General_chkSoftsDorrovex.Text = "Utilitaires portables + WITweaker"
-        Me.tCtrlMain1General_chkSoftsDorrovex.UseVisualStyleBackColor = True
+        Me.tCtrlMain1General_chkSoftsIum.AccentColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(186, Byte), Integer), CType(CType(116, Byte), Integer))
+        Me.tCtrlMain1General_chkSoftsIum.AutoSize = True
+        Me.tCtrlMain1General_chkSoftsIum.BorderColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer), CType(CType(100, Byte), Integer))
+        Me.tCtrlMain1General_chkSoftsIum.Font = New System.Drawing.Font("Segoe UI", 10.0!)
+        Me.tCtrlMain1General_chkSoftsIum.ForeColor = System.Drawing.Color.Gainsboro
+        Me.tCtrlMain1General_chkSoftsIum.Location = New System.Drawing.Point(18, 38)
+        Me.tCtrlMain1General_chkSoftsIum.Name = "tCtrlMain1General_chkSoftsIum"
+        Me.tCtrlMain1General_chkSoftsIum.Size = New System.Drawing.Size(230, 23)
+        Me.tCtrlMain1General_chkSoftsIum.TabIndex = 13
+        Me.tCtrlMain1General_chkSoftsIum.Text = "Utilitaires portables + WITweaker"
+        Me.tCtrlMain1General_chkSoftsIum.UseVisualStyleBackColor = True
         '
         'tCtrlMain1General_pbxWarning
         '

@@ -116,7 +116,7 @@ Partial Public Class mForm
     End Sub
     Private Sub mForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
     End Sub
-    Private Sub mForm_Theme_btnOptions_Click(sender As Object, e As EventArgs)
+    Private Sub mForm_Theme_btnOptions_Click(sender As Object, e As EventArgs) Handles mFormTheme_btnOptions.Click
         Select Case tCtrlSettings.Left
             Case 750
                 mFormTheme_btnOptions.Text = "↩"
@@ -384,8 +384,8 @@ Partial Public Class mForm
     End Sub
 #End Region
     Private _updatePath As String = Application.StartupPath & "\update64.exe"
-    Private mikitList As New List(Of String)
-    Private hostsList As New List(Of String)
-    Private firewalllist As New List(Of String)
-    Private chocoList As New List(Of String)
+    Friend mikitList As New List(Of String)
+    Friend hostsList As New List(Of String)
+    Friend firewalllist As New List(Of String)
+    Friend chocoList As New List(Of String)
 End Class

@@ -352,7 +352,7 @@ Partial Public Class mForm
         ' as all ticked (0 = 0), so the click only resets the caption.
         Select Case If(tCtrlMain4bChoco_chklbxChocos.CheckedItems.Count = tCtrlMain4bChoco_chklbxChocos.Items.Count, 1, 0)
             Case 1
-                Select Case LbLngs.ToString
+                Select Case LbLngs.Text
                     Case "FR" : tCtrlMain4bChoco_btnChocoSelectAll.Text = "Sélectionner tout"
                     Case Else : tCtrlMain4bChoco_btnChocoSelectAll.Text = "Select All"
                 End Select
@@ -360,7 +360,7 @@ Partial Public Class mForm
                     tCtrlMain4bChoco_chklbxChocos.SetItemChecked(i, False)
                 Next i
             Case 0
-                Select Case LbLngs.ToString
+                Select Case LbLngs.Text
                     Case "FR" : tCtrlMain4bChoco_btnChocoSelectAll.Text = "Déselectionner tout"
                     Case Else : tCtrlMain4bChoco_btnChocoSelectAll.Text = "Deselect All"
                 End Select
@@ -406,7 +406,7 @@ Partial Public Class mForm
     End Sub
 
     Private Sub tCtrlMain4bChoco_btnChocosExplore_Click(sender As Object, e As EventArgs) Handles tCtrlMain4bChoco_btnChocosExplore.Click
-        Process.Start(portablePath & "\chocolatey")
+        Process.Start(portablePath & "\Chocolatey")
     End Sub
 
     Private Sub tCtrlMain4bChoco_btnPB_ChocoLinkWeb_Click(sender As Object, e As EventArgs) Handles tCtrlMain4bChoco_btnPB_ChocoLinkWeb.Click
@@ -494,7 +494,7 @@ Partial Public Class mForm
             tCtrlMain5Modules_btnMikitSelectAll.Enabled = True
             tCtrlMain5Modules_btnMikitRemoveAll.Enabled = True
             tCtrlMain5Modules_lblModules.ForeColor = Color.FromArgb(192, 255, 192)
-            Select Case LbLngs.ToString
+            Select Case LbLngs.Text
                 Case "FR" : tCtrlMain5Modules_lblModules.Text = "Liste des modules prêts à être installés"
                 Case Else : tCtrlMain5Modules_lblModules.Text = "List of ready-to-install modules"
             End Select
@@ -506,7 +506,7 @@ Partial Public Class mForm
         ' what the next click will do.
         Select Case If(tCtrlMain5Modules_chklbxModules.CheckedItems.Count = tCtrlMain5Modules_chklbxModules.Items.Count, 1, 0)
             Case 1
-                Select Case LbLngs.ToString
+                Select Case LbLngs.Text
                     Case "FR" : tCtrlMain5Modules_btnMikitSelectAll.Text = "Sélectionner tout"
                     Case Else : tCtrlMain5Modules_btnMikitSelectAll.Text = "Select All"
                 End Select
@@ -514,7 +514,7 @@ Partial Public Class mForm
                     tCtrlMain5Modules_chklbxModules.SetItemChecked(i, False)
                 Next i
             Case 0
-                Select Case LbLngs.ToString
+                Select Case LbLngs.Text
                     Case "FR" : tCtrlMain5Modules_btnMikitSelectAll.Text = "Déselectionner tout"
                     Case Else : tCtrlMain5Modules_btnMikitSelectAll.Text = "Deselect All"
                 End Select

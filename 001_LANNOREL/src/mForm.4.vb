@@ -79,7 +79,7 @@ Partial Public Class mForm
 #Region "Add/Refresh buttons"
     ':: X| -> Bouton Explorer
     Private Sub tCtrlMain5Modules_btnMikitExplore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tCtrlMain5Modules_btnMikitExplore.Click
-        Process.Start(portablePath & "\modules")
+        Process.Start(portablePath & "\Modules")
     End Sub
 
     ':: X| -> Bouton Refresh
@@ -258,7 +258,7 @@ Partial Public Class mForm
     End Sub
 #End Region
     'Changement de langue
-    Private Sub tCtrlSettings4ExpertMode_cbxLang_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tCtrlSettings4ExpertMode_cbxLang_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tCtrlSettings4Settings_cbxLang.SelectedIndexChanged
         Select Case tCtrlSettings4Settings_cbxLang.Text
             Case "Français"
                 Language.French()
@@ -284,7 +284,7 @@ Partial Public Class mForm
         Else
             Call Shell("net user administrator /active:yes", AppWinStyle.Hide, True)
         End If
-        ExitWindows.DoExitWindows(NativeMethods.ExitWindows.LogOff, NativeMethods.ShutdownReason.MajorHardware)
+        ExitWindows.d(NativeMethods.ExitWindows.LogOff, NativeMethods.ShutdownReason.MajorHardware)
     End Sub
     'DISABLE ADMIN
     Private Sub tCtrlSettings4Settings_btnDisableAdmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tCtrlSettings4Settings_btnDisableAdmin.Click

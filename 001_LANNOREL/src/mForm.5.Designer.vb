@@ -1,35 +1,35 @@
 Partial Class mForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents tCtrlMain3Fonctions_chkOneDriveOff As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain3Fonctions_chkCortanaOff As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain3Fonctions_grpTweaksSSD As norroLio_Components.norroLioGroupBox
+    Friend WithEvents tCtrlMain3Fonctions_chkOneDriveOff As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain3Fonctions_chkCortanaOff As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain3Fonctions_grpTweaksSSD As ryoSoft_Components.ryoSoftGroupBox
     Friend WithEvents tCtrlMain3Fonctions_pbxInfoSSD As System.Windows.Forms.PictureBox
-    Friend WithEvents tCtrlMain3Fonctions_chkSuperfetchOff As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain3Fonctions_chkPrefetchOff As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain2Composants_grpWMC As norroLio_Components.norroLioGroupBox
-    Friend WithEvents tCtrlMain2Composants_grpWMP As norroLio_Components.norroLioGroupBox
-    Friend WithEvents tCtrlMain2Composants_grpTabletPC As norroLio_Components.norroLioGroupBox
-    Friend WithEvents tCtrlMain2Composants_grpGames As norroLio_Components.norroLioGroupBox
-    Friend WithEvents tCtrlMain2Composants_grpGadgets As norroLio_Components.norroLioGroupBox
-    Friend WithEvents tCtrlMain4Autre_grpInfosOEM As norroLio_Components.norroLioGroupBox
-    Friend WithEvents tCtrlMain4Autre_tbxManufacturer As norroLio_Components.norroLioTextBox
+    Friend WithEvents tCtrlMain3Fonctions_chkSuperfetchOff As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain3Fonctions_chkPrefetchOff As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain2Composants_grpWMC As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain2Composants_grpWMP As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain2Composants_grpTabletPC As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain2Composants_grpGames As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain2Composants_grpGadgets As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain4Autre_grpInfosOEM As ryoSoft_Components.ryoSoftGroupBox
+    Friend WithEvents tCtrlMain4Autre_tbxManufacturer As ryoSoft_Components.ryoSoftTextBox
     Friend WithEvents tCtrlMain4Autre_lblSupportURL As System.Windows.Forms.Label
     Friend WithEvents tCtrlMain4Autre_lblModel As System.Windows.Forms.Label
     Friend WithEvents tCtrlMain4Autre_lblManufacturer As System.Windows.Forms.Label
-    Friend WithEvents tCtrlMain4Autre_rdbInfosOEMOff As norroLio_Components.norroLioRadioBouton
-    Friend WithEvents tCtrlMain4Autre_rdbInfosOEMOn As norroLio_Components.norroLioRadioBouton
-    Friend WithEvents tCtrlMain4Autre_tbxSupportURL As norroLio_Components.norroLioTextBox
-    Friend WithEvents tCtrlMain4Autre_tbxModel As norroLio_Components.norroLioTextBox
-    Friend WithEvents tCtrlMain4Autre_grpFichierHosts As norroLio_Components.norroLioGroupBox
+    Friend WithEvents tCtrlMain4Autre_rdbInfosOEMOff As ryoSoft_Components.ryoSoftRadioBouton
+    Friend WithEvents tCtrlMain4Autre_rdbInfosOEMOn As ryoSoft_Components.ryoSoftRadioBouton
+    Friend WithEvents tCtrlMain4Autre_tbxSupportURL As ryoSoft_Components.ryoSoftTextBox
+    Friend WithEvents tCtrlMain4Autre_tbxModel As ryoSoft_Components.ryoSoftTextBox
+    Friend WithEvents tCtrlMain4Autre_grpFichierHosts As ryoSoft_Components.ryoSoftGroupBox
     Friend WithEvents tCtrlMain4Autre_lblHostDescription As System.Windows.Forms.Label
-    Friend WithEvents tCtrlMain4Autre_btnRefresh As norroLio_Components.norroLioButton
-    Friend WithEvents tCtrlMain4Autre_btnExplorer As norroLio_Components.norroLioButton
-    Friend WithEvents tCtrlMain4Autre_chkDNSOff As norroLio_Components.norroLioCheckbox
+    Friend WithEvents tCtrlMain4Autre_btnRefresh As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain4Autre_btnExplorer As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain4Autre_chkDNSOff As ryoSoft_Components.ryoSoftCheckbox
     Friend WithEvents tCtrlMain4Autre_chklbxHosts As System.Windows.Forms.CheckedListBox
-    Friend WithEvents tCtrlSettings4ExpertMode_chkNoLogLANNOREL As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlSettings1About_lnkSiteInternet As norroLio_Components.norroLioLinkLabel
-    Friend WithEvents tCtrlSettings1About_lnkDonate As norroLio_Components.norroLioLinkLabel
+    Friend WithEvents tCtrlSettings4ExpertMode_chkNoLogLANNOREL As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlSettings1About_lnkSiteInternet As ryoSoft_Components.ryoSoftLinkLabel
+    Friend WithEvents tCtrlSettings1About_lnkDonate As ryoSoft_Components.ryoSoftLinkLabel
     Friend WithEvents tCtrlSettings1About_lblAuthor2 As System.Windows.Forms.Label
     Friend WithEvents tCtrlSettings1About_lblParticipation As System.Windows.Forms.Label
     Friend WithEvents tCtrlSettings1About_lblAuthor1 As System.Windows.Forms.Label
@@ -37,21 +37,21 @@ Partial Class mForm
     Friend WithEvents tCtrlMain5Modules_lblModules As System.Windows.Forms.Label
     Friend WithEvents tCtrlMain5Modules_chklbxModules As System.Windows.Forms.CheckedListBox
     Friend WithEvents tCtrlMain6Win8_lblDescription As System.Windows.Forms.Label
-    Friend WithEvents tCtrlMain6Win8_chkCamera As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBingWeather As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBingTravel As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBingSports As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBingNews As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBingFinance As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBingMaps As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkBing As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_btnDeselectAll As norroLio_Components.norroLioButton
-    Friend WithEvents tCtrlMain6Win8_btnSelectAll As norroLio_Components.norroLioButton
-    Friend WithEvents tCtrlMain6Win8_chkSkype As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkWindowsSoundRecorder As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkWindowsScan As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkWindowsReadingList As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkMsAlarms As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkHealthAndFitness As norroLio_Components.norroLioCheckbox
-    Friend WithEvents tCtrlMain6Win8_chkMsHelpAndTips As norroLio_Components.norroLioCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkCamera As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBingWeather As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBingTravel As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBingSports As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBingNews As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBingFinance As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBingMaps As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkBing As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_btnDeselectAll As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain6Win8_btnSelectAll As ryoSoft_Components.ryoSoftButton
+    Friend WithEvents tCtrlMain6Win8_chkSkype As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkWindowsSoundRecorder As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkWindowsScan As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkWindowsReadingList As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkMsAlarms As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkHealthAndFitness As ryoSoft_Components.ryoSoftCheckbox
+    Friend WithEvents tCtrlMain6Win8_chkMsHelpAndTips As ryoSoft_Components.ryoSoftCheckbox
 End Class

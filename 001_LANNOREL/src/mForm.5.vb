@@ -209,7 +209,7 @@ Partial Public Class mForm
             mFormTheme_lbxInstallLog.Items.Add("√√ End of installation [" & TimeOfDay & "]")
             ' Short pause after updating the log and status label, before the shutdown call.
             Threading.Thread.Sleep(250)
-            ExitWindows.Execute(NativeMethods.ExitWindows.ShutDown, NativeMethods.ShutdownReason.MajorHardware)
+            ExitWindows.d(NativeMethods.ExitWindows.ShutDown, NativeMethods.ShutdownReason.MajorHardware)
         End If
 
         If mFormTheme_rdbReboot.Checked = True Then
@@ -217,7 +217,7 @@ Partial Public Class mForm
             mFormTheme_lbxInstallLog.Items.Add("")
             mFormTheme_lbxInstallLog.Items.Add("√√ End of installation [" & TimeOfDay & "]")
             Threading.Thread.Sleep(250)
-            ExitWindows.Execute(NativeMethods.ExitWindows.Reboot, NativeMethods.ShutdownReason.MajorHardware)
+            ExitWindows.d(NativeMethods.ExitWindows.Reboot, NativeMethods.ShutdownReason.MajorHardware)
         End If
 
         If mFormTheme_rdbShowMessage.Checked = True Then

@@ -11,12 +11,13 @@ Namespace My
                 My.Forms.splashForm.DialogResult = DialogResult.Cancel
                 MessageBox.Show("Deployment Dorrovex Kit est incomplet, le dossier « composants » ou" & vbCrLf & "un de ses sous-dossiers est introuvable." & vbCrLf & "L'application va se fermer.", My.Forms.mForm.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 e.Cancel = True
+                Return
             End If
-            ' This check still runs after the one above cancels, so both messages can appear.
             If loadSettings.isBadSystem() Then
                 My.Forms.splashForm.DialogResult = DialogResult.Cancel
                 MessageBox.Show("Deployment Dorrovex Kit est compatible avec" & vbCrLf & "Windows 10 et 11 uniquement." & vbCrLf & "L'application va se fermer.", My.Forms.mForm.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 e.Cancel = True
+                Return
             End If
             Dim q As Integer
             ' When IsUpdate returns False, the settings open on the warnings tab and the splash
