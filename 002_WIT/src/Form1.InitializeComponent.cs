@@ -96,7 +96,7 @@ namespace WIT
             TimerKeyboard = new Timer(components) { Interval = 1000 };
             ImageListTab = new ImageList(components);
             BackgroundWorkerUpdateWIT = new BackgroundWorker();
-            BackgroundWorkerBlinkingTimer = new BackgroundWorker { WorkerSupportsCancellation = true };
+            BackgroundWorkerBlinkingTimer = new BackgroundWorker();
             BKW_RestoreRibbon = new BackgroundWorker();
             BKW_EnableWU = new BackgroundWorker();
             BkwDriveListU = new BackgroundWorker();
