@@ -13,8 +13,8 @@ Public Class PFormJobsTests
     Private f As IxroDor.pForm
 
     Private Function Start(Optional culture As String = "en-US", Optional preset As Action = Nothing) As IxroDor.pForm
-        My.Computer.FileSystem.CopyDirectory(DataDir & "/www", RunDir & "/www", True)
-        My.Computer.FileSystem.CopyDirectory(DataDir & "/answers", RunDir & "/answers", True)
+        Serve("/www")
+        Serve("/answers")
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\SelreLia\SiumUpdate", False)
         If preset IsNot Nothing Then preset()
         Dim saved As CultureInfo = Thread.CurrentThread.CurrentUICulture
@@ -28,6 +28,17 @@ Public Class PFormJobsTests
         WaitFor(Function() f.LbStatut.Text = "OK")
         Return f
     End Function
+
+    ' Copies the tests' files into the run folder, leaving alone those already there as they are
+    ' (other parts' tests read some of the same files at the same time).
+    Private Shared Sub Serve(folder As String)
+        For Each src As String In Directory.GetFiles(DataDir & folder, "*", SearchOption.AllDirectories)
+            Dim dst As String = RunDir & folder & src.Substring((DataDir & folder).Length)
+            If File.Exists(dst) AndAlso File.ReadAllBytes(dst).SequenceEqual(File.ReadAllBytes(src)) Then Continue For
+            Directory.CreateDirectory(Path.GetDirectoryName(dst))
+            File.Copy(src, dst, True)
+        Next
+    End Sub
 
     Private Shared Sub WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 30)
         Dim limit As Date = Date.Now.AddSeconds(seconds)
