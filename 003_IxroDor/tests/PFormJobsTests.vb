@@ -89,7 +89,7 @@ Public Class PFormJobsTests
             If f.CkSelect.Items.Contains(item) Then f.CkSelect.SetItemChecked(f.CkSelect.Items.IndexOf(item), True)
         Next
         f.BtnInstallSium.PerformClick()
-        WaitFor(Function() Not f.BCWPacksDL.IsBusy AndAlso Journal().Contains("updSIUM.exe"), 60)
+        WaitFor(Function() Not f.BCWPacksDL.IsBusy AndAlso Journal().Contains(vbLf & "updSIUM.exe"), 60)
         Assert.True(File.Exists(RunDir & "/C/Softs'Ium/Autoruns/Autoruns64.exe"))
         Assert.True(File.Exists(RunDir & "/C/Program Files (x86)/Notepad++/notepad++.exe"))
         Assert.False(File.Exists(RunDir & "/C/Program Files (x86)/Notepad++/readme.txt"))
