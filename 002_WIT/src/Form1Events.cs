@@ -231,15 +231,13 @@ namespace WIT
             process.StartInfo.CreateNoWindow = true;
             if (RdBtnDNSCF.Checked)
             {
-                // "/C" is joined to the path with no space; this relies on cmd reading the
-                // executable path straight after the switch.
                 if (CkDNSipV6.Checked)
-                    process.StartInfo.Arguments = "/C" + Portable_path +
-                                                  "\\bin\\DnsJumper\\DnsJumper.exe /F 1.1.1.1,1.0.0.1,2606:4700:4700::1111,2606:4700:4700::1001";
+                    process.StartInfo.Arguments = "/C \"\"" + Portable_path +
+                                                  "\\bin\\DnsJumper\\DnsJumper.exe\" /F 1.1.1.1,1.0.0.1,2606:4700:4700::1111,2606:4700:4700::1001\"";
                 else
                 {
-                    process.StartInfo.Arguments = "/C" + Portable_path +
-                                                  "\\bin\\DnsJumper\\DnsJumper.exe /F 1.1.1.1,1.0.0.1";
+                    process.StartInfo.Arguments = "/C \"\"" + Portable_path +
+                                                  "\\bin\\DnsJumper\\DnsJumper.exe\" /F 1.1.1.1,1.0.0.1\"";
                 }
 
                 process.Start();
@@ -248,12 +246,12 @@ namespace WIT
             else if (RdBtnDNSFDN.Checked)
             {
                 if (CkDNSipV6.Checked)
-                    process.StartInfo.Arguments = "/C" + Portable_path +
-                                                  "\\bin\\DnsJumper\\DnsJumper.exe /F 80.67.169.12,80.67.169.40,2001:910:800::12, 2001:910:800::40";
+                    process.StartInfo.Arguments = "/C \"\"" + Portable_path +
+                                                  "\\bin\\DnsJumper\\DnsJumper.exe\" /F 80.67.169.12,80.67.169.40,2001:910:800::12,2001:910:800::40\"";
                 else
                 {
-                    process.StartInfo.Arguments = "/C" + Portable_path +
-                                                  "\\bin\\DnsJumper\\DnsJumper.exe /F 80.67.169.12,80.67.169.40";
+                    process.StartInfo.Arguments = "/C \"\"" + Portable_path +
+                                                  "\\bin\\DnsJumper\\DnsJumper.exe\" /F 80.67.169.12,80.67.169.40\"";
                 }
 
                 process.Start();
@@ -262,12 +260,12 @@ namespace WIT
             else if (RdBtnDNSCFFamily.Checked)
             {
                 if (CkDNSipV6.Checked)
-                    process.StartInfo.Arguments = "/C" + Portable_path +
-                                                  "\\bin\\DnsJumper\\DnsJumper.exe /F 1.1.1.3,1.0.0.3,2606:4700:4700::1113,2606:4700:4700::1003";
+                    process.StartInfo.Arguments = "/C \"\"" + Portable_path +
+                                                  "\\bin\\DnsJumper\\DnsJumper.exe\" /F 1.1.1.3,1.0.0.3,2606:4700:4700::1113,2606:4700:4700::1003\"";
                 else
                 {
-                    process.StartInfo.Arguments = "/C" + Portable_path +
-                                                  "\\bin\\DnsJumper\\DnsJumper.exe /F 1.1.1.3,1.0.0.3";
+                    process.StartInfo.Arguments = "/C \"\"" + Portable_path +
+                                                  "\\bin\\DnsJumper\\DnsJumper.exe\" /F 1.1.1.3,1.0.0.3\"";
                 }
 
                 process.Start();
@@ -799,10 +797,10 @@ namespace WIT
                 // The /k switch keeps cmd open, so execution waits until the user closes that
                 // window.
                 if (Operators.ConditionalCompareObjectEqual(OSWin, "Win11", false))
-                    Interaction.Shell("cmd.exe /k pnputil /export-driver * \"" + text, AppWinStyle.NormalFocus, true, -1);
+                    Interaction.Shell("cmd.exe /k pnputil /export-driver * \"" + text.TrimEnd('\\') + "\"", AppWinStyle.NormalFocus, true, -1);
                 else
                 {
-                    Interaction.Shell("cmd.exe /k dism /online /export-driver /destination:\"" + text,
+                    Interaction.Shell("cmd.exe /k dism /online /export-driver /destination:\"" + text.TrimEnd('\\') + "\"",
                         AppWinStyle.NormalFocus, true, -1);
                 }
 
