@@ -25,11 +25,13 @@ namespace WIT
 
         /// <summary>
         /// An update found by the check started at load turns MBBtnUpdate green; the button then
-        /// blinks.
+        /// blinks. Timer1 is started here too, on the thread whose messages make it tick.
         /// </summary>
         private void BackgroundWorkerUpdateWIT_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
-            if (MBBtnUpdate.ForeColor == Color.LightGreen) BackgroundWorkerBlinkingTimer.RunWorkerAsync();
+            if (MBBtnUpdate.ForeColor != Color.LightGreen) return;
+            Timer1.Start();
+            BackgroundWorkerBlinkingTimer.RunWorkerAsync();
         }
 
         private void BtnAlApply_Click(object sender, EventArgs e)
