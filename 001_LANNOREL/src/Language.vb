@@ -409,12 +409,11 @@ Module Language
             If doc.Name = "chkDNSOff" Then : mForm.tCtrlMain4Autre_chkDNSOff.Text = doc.ReadInnerXml : End If
             If doc.Name = "chkDNSOff.Tag" Then : mForm.tCtrlMain4Autre_chkDNSOff.Tag = doc.ReadInnerXml : End If
             ' Hosts
-            If doc.Name = "btnAdd" Then : mForm.tCtrlMain4Autre_HF_btn_New.Text = doc.ReadInnerXml : End If
-            If doc.Name = "btnRefresh" Then : mForm.tCtrlMain4Autre_btnRefresh.Text = doc.ReadInnerXml : End If
+            If doc.Name = "btnAdd" Then : mForm.tCtrlMain4Autre_HF_btn_New.Text = doc.ReadInnerXml : mFormAddHosts.Main4Autre_HF_Add.Text = mForm.tCtrlMain4Autre_HF_btn_New.Text : End If
+            If doc.Name = "btnRefresh" Then : mForm.tCtrlMain4Autre_btnRefresh.Text = doc.ReadInnerXml : mForm.tCtrlMain4Autre_btnRefreshFW.Text = mForm.tCtrlMain4Autre_btnRefresh.Text : End If
 
-            If doc.Name = "btnAdd" Then : mFormAddHosts.Main4Autre_HF_Add.Text = doc.ReadInnerXml : End If
             If doc.Name = "chkCopyHostsPC" Then : mFormAddHosts.Main4Autre_HF_AddMyPC.Text = doc.ReadInnerXml : End If
-            If doc.Name = "btnRename" Then : mFormAddHosts.Main4Autre_HF_Rename.Text = doc.ReadInnerXml : End If
+            If doc.Name = "btnRename" Then : mFormAddHosts.Main4Autre_HF_Rename.Text = doc.ReadInnerXml : mFormAddHosts.Main4Autre_FW_Rename.Text = mFormAddHosts.Main4Autre_HF_Rename.Text : End If
             If doc.Name = "btncmEditFH" Then : mForm.HF_Context_menu_edit.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmRenameFH" Then : mForm.HF_Context_menu_rename.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmDelFH" Then : mForm.HF_Context_menu_delete.Text = doc.ReadInnerXml : End If
@@ -423,9 +422,7 @@ Module Language
             If doc.Name = "grpFirewall.Tag" Then : mForm.tCtrlMain4Autre_grpFirewall.Tag = doc.ReadInnerXml : End If
             If doc.Name = "lblFirewallDescription" Then : mForm.tCtrlMain4Autre_lblFirewallDescription.Text = doc.ReadInnerXml : End If
             If doc.Name = "btnExportFW" Then : mForm.tCtrlMain4Autre_btnExportFW.Text = doc.ReadInnerXml : End If
-            If doc.Name = "btnRefresh" Then : mForm.tCtrlMain4Autre_btnRefreshFW.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmRenameFW" Then : mForm.FW_Context_menu_rename.Text = doc.ReadInnerXml : End If
-            If doc.Name = "btnRename" Then : mFormAddHosts.Main4Autre_FW_Rename.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmEditFW" Then : mForm.FW_Context_menu_edit.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmDelFW" Then : mForm.FW_Context_menu_delete.Text = doc.ReadInnerXml : End If
 

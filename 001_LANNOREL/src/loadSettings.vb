@@ -331,7 +331,7 @@ Module loadSettings
             If Dir(Directory, vbDirectory) = "" Then
                 mForm.tCtrlMain.TabPages.Remove(mForm.tCtrlMain5Modules)
             Else
-                If Dir(Directory & "\*.*", vbNormal) = "" Then
+                If Dir(Directory & "\*.*", vbDirectory) = "" Then
                     mForm.tCtrlMain.TabPages.Remove(mForm.tCtrlMain5Modules)
                 End If
             End If

@@ -319,13 +319,13 @@ Partial Public Class mForm
     Private Sub mFormTheme_btnHelp_Click(sender As Object, e As EventArgs) Handles mFormTheme_btnHelp.Click
         Process.Start("http://www.deploy-guide.example/portail/guide/")
     End Sub
-    Private Sub tCtrlMain1General_chkSoftsIum_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub tCtrlMain1General_chkSoftsIum_CheckedChanged(sender As Object, e As EventArgs) Handles tCtrlMain1General_chkSoftsIum.CheckedChanged
         If tCtrlMain1General_chkSoftsIum.Checked = False Then
             tCtrlMain1General_chkOpenPlusPlus.Checked = False
             tCtrlMain1General_chkICC.Checked = False
         End If
     End Sub
-    Private Sub tCtrlMain1General_chkOpenPlusPlus_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub tCtrlMain1General_chkOpenPlusPlus_CheckedChanged(sender As Object, e As EventArgs) Handles tCtrlMain1General_chkOpenPlusPlus.CheckedChanged
         If tCtrlMain1General_chkOpenPlusPlus.Checked = True Then
             tCtrlMain1General_chkSoftsIum.Checked = True
         End If

@@ -10,6 +10,8 @@ Partial Public Class mForm
     ''' restored first, and any error is reported after the list has been reloaded from disk.
     ''' </summary>
     Private Sub webClientDownloadFileCompletedHost(sender As Object, e As AsyncCompletedEventArgs)
+        RemoveHandler _webClient.DownloadProgressChanged, AddressOf webClientDownloadProgressChanged
+        RemoveHandler _webClient.DownloadFileCompleted, AddressOf webClientDownloadFileCompletedHost
         tCtrlAdzHUpdate_lnkGetUpdate.Enabled = True
         tCtrlAdzHUpdate_lnkGetUpdate.Text = "AdZHosts"
         ' Reuses the refresh handler so the hosts list matches the folder after the download.
@@ -27,7 +29,7 @@ Partial Public Class mForm
     ''' mode. Show is modeless, so this form stays usable while it is open.
     ''' </summary>
     Private Sub tCtrlMain4Autre_HF_btn_New_Click(sender As Object, e As EventArgs) Handles tCtrlMain4Autre_HF_btn_New.Click
-        Dim ofAddHosts As New mFormAddHosts
+        Dim ofAddHosts As mFormAddHosts = mFormAddHosts
         With ofAddHosts
             .Main4Autre_HF_AddMyPC.Visible = True
             .Main4Autre_HF_TxtLblNew.Visible = True
@@ -53,7 +55,7 @@ Partial Public Class mForm
         tCtrlMain4Autre_chklbxHosts.Items.Clear()
         ' The search recurses but only the bare name is shown, so files with the same name in
         ' different subfolders appear as identical entries.
-        For Each file As String In My.Computer.FileSystem.GetFiles(portablePath & "\hosts\", FileIO.SearchOption.SearchAllSubDirectories, "*.host")
+        For Each file As String In My.Computer.FileSystem.GetFiles(portablePath & "\hosts\", FileIO.SearchOption.SearchAllSubDirectories, "*.host", "*.txt")
             hostsList.Add(file)
             tCtrlMain4Autre_chklbxHosts.Items.Add(Path.GetFileNameWithoutExtension(file))
         Next
@@ -103,15 +105,16 @@ Partial Public Class mForm
     Private Sub HF_Context_menu_edit_Click(sender As Object, e As EventArgs) Handles HF_Context_menu_edit.Click
         ' cmd /c hands the .host path to its file association. Wait is True, so this handler
         ' returns only after cmd exits.
-        Shell("cmd.exe /c """ & Application.StartupPath & "\composants\hosts\" & tCtrlMain4Autre_chklbxHosts.SelectedItem.ToString & ".host", AppWinStyle.MaximizedFocus, True)
+        Shell("cmd.exe /c """ & Application.StartupPath & "\composants\hosts\" & tCtrlMain4Autre_chklbxHosts.SelectedItem.ToString & ".host""", AppWinStyle.MaximizedFocus, True)
     End Sub
 
     ''' <summary>
     ''' Same shared form in hosts-rename mode. AddMyPC keeps its designer visibility here.
     ''' </summary>
     Private Sub HF_Context_menu_rename_Click(sender As Object, e As EventArgs) Handles HF_Context_menu_rename.Click
-        Dim ofAddHosts As New mFormAddHosts
+        Dim ofAddHosts As mFormAddHosts = mFormAddHosts
         With ofAddHosts
+            .Main4Autre_HF_TxtLblRename.Text = tCtrlMain4Autre_chklbxHosts.SelectedItem.ToString
             .Main4Autre_HF_TxtLblNew.Visible = False
             .Main4Autre_HF_Add.Visible = False
             .Main4Autre_HF_TxtLblRename.Visible = True
@@ -153,7 +156,6 @@ Partial Public Class mForm
     End Sub
 
     Private Sub FW_Context_menu_edit_Click(sender As Object, e As EventArgs) Handles FW_Context_menu_edit.Click
-        MsgBox(DefaultNotepad)
         ' DefaultNotepad is joined to the quoted path with no separator, so it must end with a
         ' space for the command line to split. Wait is True, so this handler returns only after
         ' that process exits.
@@ -165,7 +167,7 @@ Partial Public Class mForm
     ''' Main4Autre_FW_TxtLblRename.
     ''' </summary>
     Private Sub FW_Context_menu_rename_Click(sender As Object, e As EventArgs) Handles FW_Context_menu_rename.Click
-        Dim ofAddHosts As New mFormAddHosts
+        Dim ofAddHosts As mFormAddHosts = mFormAddHosts
         ' SelectedItem is read without a check. The context menu is only shown while something is
         ' selected, which keeps it non-null here.
         Dim FWselect As String = tCtrlMain4Autre_chklbxFirewall.SelectedItem.ToString

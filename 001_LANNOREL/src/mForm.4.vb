@@ -228,6 +228,8 @@ Partial Public Class mForm
 
     'Quand le téléchargement est terminé
     Private Sub webClientDownloadFileCompleted(sender As Object, e As ComponentModel.AsyncCompletedEventArgs)
+        RemoveHandler _webClient.DownloadProgressChanged, AddressOf webClientDownloadProgressChanged
+        RemoveHandler _webClient.DownloadFileCompleted, AddressOf webClientDownloadFileCompleted
         mFormTheme_btnOptions.Visible = True
         tCtrlSettings.HideTabItems = False
         tCtrlSettings2Update_lnkGetUpdate.Enabled = True

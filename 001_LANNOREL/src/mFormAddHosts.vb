@@ -121,12 +121,12 @@ Public Class mFormAddHosts
         ' Closed before notepad opens the file so every written line is on disk.
         Write.Close()
         ' Blocks until notepad exits, so the refresh afterwards lists the edited profile.
-        Shell("notepad.exe """ & portablePath & "\hosts\" & Main4Autre_HF_TxtLblNew.Text & ".host", AppWinStyle.MaximizedFocus, True)
+        Shell("notepad.exe """ & portablePath & "\hosts\" & Main4Autre_HF_TxtLblNew.Text & ".host""", AppWinStyle.MaximizedFocus, True)
 
+        mForm.Visible = True
         mForm.tCtrlMain4Autre_btnRefresh.PerformClick()
         mForm.FW_context_menu.Enabled = True
         mForm.HF_context_menu.Enabled = True
-        mForm.Visible = True
         Close()
     End Sub
 
