@@ -197,6 +197,24 @@ End Class
 
 Public Class ryoSoftLinkLabel
     Inherits LinkLabel
+    Private _borderStyle As BorderStyle
+
+    ' The link draws its own border: Mono's LinkLabel paints no link text inside a border when
+    ' visual styles are on.
+    Public Shadows Property BorderStyle As BorderStyle
+        Get
+            Return _borderStyle
+        End Get
+        Set(value As BorderStyle)
+            _borderStyle = value
+            Invalidate()
+        End Set
+    End Property
+
+    Protected Overrides Sub OnPaint(e As PaintEventArgs)
+        MyBase.OnPaint(e)
+        If _borderStyle <> BorderStyle.None Then ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.WindowFrame, ButtonBorderStyle.Solid)
+    End Sub
 End Class
 
 Public Class ryoSoftProgressBar
