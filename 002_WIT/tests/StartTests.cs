@@ -1,6 +1,9 @@
 using System.Globalization;
 using System.Threading;
 
+// The forms of one test run on one thread at a time, as in the program.
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
 namespace WIT.Tests
 {
     public class StartTests
