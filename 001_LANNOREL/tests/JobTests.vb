@@ -15,7 +15,7 @@ Public Class JobTests
 
     Public Sub New()
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        File.WriteAllText(StartTests.Run & "/journal", "")
+        journalStart = New FileInfo(StartTests.Run & "/journal").Length
         f = StartTests.Start("en-US")
         f.Show()
         Application.DoEvents()
@@ -27,8 +27,9 @@ Public Class JobTests
         target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
-    Private Shared Function Journal() As String
-        Return File.ReadAllText(StartTests.Run & "/journal")
+    ' The journal lines written since this test began.
+    Private Function Journal() As String
+        Return Text.Encoding.UTF8.GetString(File.ReadAllBytes(StartTests.Run & "/journal").Skip(CInt(journalStart)).ToArray())
     End Function
 
     ' Pumps the UI until cond holds (asynchronous downloads, workers, Shell without wait).
@@ -213,6 +214,7 @@ Public Class JobTests
         Serve("updates.example/updates/LANNOREL/vers.txt", "99.0.0.0")
         Serve("www.deployment.example/updates/LANNOREL/update64.exe", "MZ")
         Dim g As mForm = StartTests.Start("en-US")
+        File.Delete(StartTests.Run & "/www/updates.example/updates/LANNOREL/vers.txt")
         Assert.Equal("Update available, click Update", g.tCtrlSettings2Update_lblUpdate.Text)
         Raise(g.tCtrlSettings2Update_lnkGetUpdate, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
         WaitFor(Function() g.tCtrlSettings2Update_lnkGetUpdate.Enabled)

@@ -19,6 +19,7 @@ Public Class StartTests
     Friend Shared Function Start(culture As String) As mForm
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(culture)
         Directory.CreateDirectory(Run & "/answers")
+        If File.Exists(Run & "/www/www.google.fr/index.html") Then File.Delete(Run & "/www/www.google.fr/index.html")
         File.WriteAllLines(Run & "/answers/Get-AppxPackage.txt", {"", "Name", "----", "Microsoft.BingWeather", "MicrosoftWindows.Client.WebExperience", "Microsoft.ZuneMusic"})
         Process.Start("ln", "-sfnT """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "composants") & """ """ & Composants & """").WaitForExit()
         For Each folder As String In {"hosts", "firewall", "Modules", "sfx", "Chocolatey"}
