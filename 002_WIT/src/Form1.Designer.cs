@@ -444,7 +444,12 @@ public partial class Form1 : global::System.Windows.Forms.Form
     {
         get => _BtnApl_EmAppW8;
         [MethodImpl(MethodImplOptions.Synchronized)]
-        set => _BtnApl_EmAppW8 = value;
+        set
+        {
+            if (_BtnApl_EmAppW8 != null) _BtnApl_EmAppW8.Click -= BtnApl_EmAppW8_Click;
+            _BtnApl_EmAppW8 = value;
+            if (_BtnApl_EmAppW8 != null) _BtnApl_EmAppW8.Click += BtnApl_EmAppW8_Click;
+        }
     }
 
     internal virtual TextBox TxtFolderAppW8

@@ -24,14 +24,14 @@ namespace WIT
         }
 
         /// <summary>
-        /// An update found by the check started at load turns MBBtnUpdate green; the button then
-        /// blinks. Timer1 is started here too, on the thread whose messages make it tick.
+        /// An update found by the check started at load turns MBBtnUpdate green; Timer1 then makes
+        /// it blink. It is started here, on the thread whose messages make it tick:
+        /// BackgroundWorkerBlinkingTimer would start it from a pool thread that has none, and its
+        /// loop never ends.
         /// </summary>
         private void BackgroundWorkerUpdateWIT_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
-            if (MBBtnUpdate.ForeColor != Color.LightGreen) return;
-            Timer1.Start();
-            BackgroundWorkerBlinkingTimer.RunWorkerAsync();
+            if (MBBtnUpdate.ForeColor == Color.LightGreen) Timer1.Start();
         }
 
         private void BtnAlApply_Click(object sender, EventArgs e)
