@@ -223,6 +223,24 @@ namespace WIT.Tests
         }
 
         [Fact]
+        public void DnsJumper_IsDownloadedAndExtracted()
+        {
+            var prog = run + "/prog";
+            Directory.CreateDirectory(prog + "/bin");
+            typeof(Form1).GetField("Portable_path", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).SetValue(form, prog);
+            Directory.CreateDirectory(run + "/www/www.google.com");
+            File.WriteAllText(run + "/www/www.google.com/index.html", "");
+            Directory.CreateDirectory(run + "/www/www.selrelia.example/DL/TOOLS");
+            File.WriteAllText(prog + "/DnsJumper.exe", "");
+            System.Diagnostics.Process.Start("7z", "a " + run + "/www/www.selrelia.example/DL/TOOLS/DnsJumper.7z " + prog + "/DnsJumper.exe").WaitForExit();
+
+            Raise(form.LnkDlDnsJumper, "OnLinkClicked", new LinkLabelLinkClickedEventArgs(null));
+
+            Assert.True(File.Exists(prog + "/bin/DnsJumper/DnsJumper.exe"));
+            Assert.False(File.Exists(prog + "/bin/DnsJumper.7z"));
+        }
+
+        [Fact]
         public void PowerMenu_StaysOnOnlyWithItsCommandKey()
         {
             const string command = "SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Explorer\\CommandStore\\shell\\shutdown\\command";

@@ -8,8 +8,8 @@ namespace WIT.My
     /// </summary>
     internal static class MyProject
     {
-        private static readonly Computer _Computer = new Computer();
-        public static Computer Computer => _Computer;
+        private static readonly MyComputer _Computer = new MyComputer();
+        public static MyComputer Computer => _Computer;
 
         internal static class Forms
         {
