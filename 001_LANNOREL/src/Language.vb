@@ -181,6 +181,7 @@ Module Language
         mForm.tCtrlMain4Autre_grpFirewall.Text = "Configuration Pare-feu"
         mForm.tCtrlMain4Autre_grpFirewall.Tag = "Configuration Pare-feu : Exportez la configuration actuelle de votre Pare-feu afin de la déployer" & vbCrLf & "sur d'autres PC. Vous pouvez aussi importer un fichier de configuration déjà existant." & vbCrLf & "Cette fonctionnalité utilise Firewall App Blocker. Cet utilitaire utilise le Pare-feu de Windows."
         mForm.tCtrlMain4Autre_lblFirewallDescription.Text = "Autoriser/bloquer les applications facilement dans le Pare-feu" & vbCrLf & "de Windows. Fichier de config Firewall App Blocker nécessaire." & vbCrLf
+        mForm.tCtrlMain4Autre_btnImportFW.Text = "Importer"
 
         ' tCtrlMain5Modules
         mForm.tCtrlMain5Modules.Text = "Modules"
@@ -211,6 +212,7 @@ Module Language
         ' tCtrlMain8W10Apps
         mForm.tCtrlMain8W10.Tag = "Choisissez les applications Windows à supprimer." & vbCrLf
         mForm.tCtrlMain8_btnSelectAll.Text = "Sélectionner tout"
+        mForm.LbInfoApps.Text = "Les Modern Apps cochées" & vbCrLf & "seront supprimées pendant" & vbCrLf & "l'installation." & vbCrLf & vbCrLf & "WebExperience (Widgets)" & vbCrLf & "est retirée de la liste :" & vbCrLf & "le bouton ci-dessous" & vbCrLf & "la rajoute."
         mForm.tCtrlMain8W10Apps_AddWebExp.Tag = "Ajouter à la liste 'Microsoft Client Web Experience' :" & vbCrLf & "Attention, en le cochant, la gestion des Widgets sera supprimée !"
 
         ' tCtrlSettings1About
@@ -422,6 +424,7 @@ Module Language
             If doc.Name = "grpFirewall.Tag" Then : mForm.tCtrlMain4Autre_grpFirewall.Tag = doc.ReadInnerXml : End If
             If doc.Name = "lblFirewallDescription" Then : mForm.tCtrlMain4Autre_lblFirewallDescription.Text = doc.ReadInnerXml : End If
             If doc.Name = "btnExportFW" Then : mForm.tCtrlMain4Autre_btnExportFW.Text = doc.ReadInnerXml : End If
+            If doc.Name = "btnImportFW" Then : mForm.tCtrlMain4Autre_btnImportFW.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmRenameFW" Then : mForm.FW_Context_menu_rename.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmEditFW" Then : mForm.FW_Context_menu_edit.Text = doc.ReadInnerXml : End If
             If doc.Name = "btncmDelFW" Then : mForm.FW_Context_menu_delete.Text = doc.ReadInnerXml : End If
@@ -456,6 +459,7 @@ Module Language
             If doc.Name = "btnW10SelectAll" Then : mForm.tCtrlMain8_btnSelectAll.Text = doc.ReadInnerXml : End If
             If doc.Name = "tCtrlMain8W10.Tag" Then : mForm.tCtrlMain8W10.Tag = doc.ReadInnerXml : End If
             If doc.Name = "tCtrlMain8W10Apps_AddWebExp.Tag" Then : mForm.tCtrlMain8W10Apps_AddWebExp.Tag = doc.ReadInnerXml : End If
+            If doc.Name = "LbInfoApps" Then : mForm.LbInfoApps.Text = doc.ReadInnerXml : End If
 
             ' tCtrlSettings1About
             If doc.Name = "tCtrlSettings1About" Then : mForm.tCtrlSettings0About.Text = doc.ReadInnerXml : End If

@@ -142,6 +142,8 @@ Partial Public Class mForm
             temp += 1
         Next i
 
+        If tCtrlMain4bChocolatey_chkEnableChoco.Checked Then temp += 1
+
         For i As Integer = 0 To tCtrlMain4bChoco_chklbxChocos.CheckedItems.Count - 1
             temp += 1
         Next i

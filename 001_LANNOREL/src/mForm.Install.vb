@@ -48,11 +48,21 @@ Partial Public Class mForm
             Next
         Next
 
-        ' Hosts lists are merged into the system hosts file; a line already there is kept once.
+        ' Hosts lists are merged into the system hosts file: its own lines stay as they are, and the
+        ' list lines it does not hold yet are appended.
         Dim hostsPath As String = systemDrivePath & "\Windows\System32\drivers\etc\hosts"
         For Each i As Integer In tCtrlMain4Autre_chklbxHosts.CheckedIndices
-            InstallStep(tCtrlMain4Autre_grpFichierHosts.Text & " : " & tCtrlMain4Autre_chklbxHosts.Items(i).ToString, Sub() IO.File.WriteAllLines(hostsPath, IO.File.ReadAllLines(hostsPath).Union(IO.File.ReadAllLines(hostsList(i)))))
+            InstallStep(tCtrlMain4Autre_grpFichierHosts.Text & " : " & tCtrlMain4Autre_chklbxHosts.Items(i).ToString, Sub() IO.File.AppendAllLines(hostsPath, IO.File.ReadAllLines(hostsList(i)).Except(IO.File.ReadAllLines(hostsPath))))
         Next
+        ' Chocolatey is installed (bgwInstallChocolatey) before the lists run its choco.exe.
+        Dim chocoExe As String = Environment.GetEnvironmentVariable("ALLUSERSPROFILE") & "\chocolatey\choco.exe"
+        If tCtrlMain4bChocolatey_chkEnableChoco.Checked Then InstallStep(tCtrlMain4bChocolatey_chkEnableChoco.Text, Sub()
+                                                                                                                   bgwInstallChocolatey.RunWorkerAsync()
+                                                                                                                   Do While bgwInstallChocolatey.IsBusy
+                                                                                                                       Threading.Thread.Sleep(100)
+                                                                                                                   Loop
+                                                                                                                   If Not IO.File.Exists(chocoExe) Then Throw New IO.FileNotFoundException(chocoExe)
+                                                                                                               End Sub)
         For Each i As Integer In tCtrlMain4bChoco_chklbxChocos.CheckedIndices
             InstallStep(tCtrlMain4bChoco.Text & " : " & tCtrlMain4bChoco_chklbxChocos.Items(i).ToString, Sub() Shell("cmd.exe /c """ & chocoList(i) & """", AppWinStyle.Hide, True))
         Next
@@ -67,6 +77,24 @@ Partial Public Class mForm
         For Each app As Object In tCtrlMain8W10Apps_chklbxMAW10.CheckedItems
             InstallStep(app.ToString.Trim, Sub() RunScript("Get-AppxPackage " & app.ToString.Trim & " | Remove-AppxPackage"))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs Chocolatey's installer; its output goes to the log in logs\chocolatey.
+    ''' </summary>
+    Private Sub bgwInstallChocolatey_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwInstallChocolatey.DoWork
+        IO.Directory.CreateDirectory(logsPath & "\chocolatey")
+        logFileChoco = New IO.StreamWriter(logsPath & "\chocolatey\chocolatey." & My.Computer.Name & "_" & DateT & ".log", True)
+        Dim installer As New Process
+        installer.StartInfo.UseShellExecute = False
+        installer.StartInfo.CreateNoWindow = True
+        installer.StartInfo.RedirectStandardOutput = True
+        installer.StartInfo.FileName = "PowerShell.exe"
+        installer.StartInfo.Arguments = "-NoProfile -ExecutionPolicy Bypass -Command ""[Net.ServicePointManager]::SecurityProtocol = 3072; iex ((New-Object Net.WebClient).DownloadString('https://community.chocolatey.org/install.ps1'))"""
+        installer.Start()
+        logFileChoco.Write(installer.StandardOutput.ReadToEnd())
+        installer.WaitForExit()
+        logFileChoco.Close()
     End Sub
 
     Private Sub InstallStep(text As String, action As Action)
@@ -107,7 +135,9 @@ Partial Public Class mForm
             Case "tCtrlMain2Composants_chkWMCOn", "tCtrlMain2Composants_chkWMCOff" : Feature(c, "MediaCenter")
             Case "tCtrlMain2Composants_chkWMPOn", "tCtrlMain2Composants_chkWMPOff" : Feature(c, "WindowsMediaPlayer")
             Case "tCtrlMain3Fonctions_chkSTM11" : My.Computer.Registry.SetValue(HKLM & "Policies\Microsoft\Windows\CloudContent", "DisableWindowsConsumerFeatures", 1)
-            Case "tCtrlMain3Fonctions_chkDesktopThemes" : Shell("cmd.exe /c start """" """ & portablePath & "\bin\LANNOREL.deskthemepack""", AppWinStyle.Hide, True)
+            Case "tCtrlMain3Fonctions_chkDesktopThemes"
+                If Not IO.File.Exists(portablePath & "\bin\LANNOREL.deskthemepack") Then Throw New IO.FileNotFoundException(portablePath & "\bin\LANNOREL.deskthemepack")
+                Shell("cmd.exe /c start """" """ & portablePath & "\bin\LANNOREL.deskthemepack""", AppWinStyle.Hide, True)
             Case "tCtrlMain3Fonctions_chkTelemOffice" : My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Policies\Microsoft\Office\Common\ClientTelemetry", "DisableTelemetry", 1)
             Case "tCtrlMain3Fonctions_chkTelemNvidia" : DisableServices("NvTelemetryContainer")
             Case "tCtrlMain3Fonctions_chkBrowserChoiceOff" : My.Computer.Registry.SetValue(HKLM & "Microsoft\BrowserChoice", "Enable", 0)

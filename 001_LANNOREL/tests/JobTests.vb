@@ -247,7 +247,7 @@ Public Class JobTests
         Raise(f.tCtrlSettings1About_lnkDonate, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
         Raise(f.mFormTheme_btnShutdown)
         Raise(f.mFormTheme_btnReboot)
-        For Each called As String In {"MSConfig", "appwiz.cpl", "hbr.exe", "dd.exe", "reg load HKU\DefaultProfile", "regedit.exe", "reg unload HKU\DefaultProfile", "sysdm.cpl,,4", "http://www.deployment.example/portal/donate.html", "ExitWindowsEx 1 65536", "ExitWindowsEx 2 65536"}
+        For Each called As String In {"MSConfig", "appwiz.cpl", "hbr.exe", "dd.exe", "composants/bin/load.cmd", "regedit.exe", "composants/bin/unload.cmd", "sysdm.cpl,,4", "http://www.deployment.example/portal/donate.html", "ExitWindowsEx 1 65536", "ExitWindowsEx 2 65536"}
             WaitFor(Function() Journal().Contains(called))
         Next
     End Sub

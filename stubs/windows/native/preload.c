@@ -1,5 +1,6 @@
 /* Stands for Windows itself where Mono asks Linux (LD_PRELOAD, active in mono processes only):
- * - uname() reports Windows 10's release 10.0.19045, so Environment.OSVersion reads 10.0;
+ * - uname() reports Windows 10's release 10.0.19045, so Environment.OSVersion reads 10.0, or the release
+ *   that WINHOST_WINVER gives for the run (e.g. 6.3.9600 for Windows 8.1);
  * - a program started by Process.Start or Shell is found the way CreateProcess/ShellExecute find it:
  *   an unquoted path with spaces that Mono cut at the first space (C:\Program Files\7-Zip\7z.exe x ...)
  *   is joined again token by token until an existing file is met; a .cmd/.bat file runs through the
@@ -38,7 +39,7 @@ int uname(struct utsname *u)
 	REAL(uname);
 	int r = real(u);
 	if (r == 0 && in_mono())
-		strcpy(u->release, "10.0.19045");
+		snprintf(u->release, sizeof u->release, "%s", getenv("WINHOST_WINVER") ? getenv("WINHOST_WINVER") : "10.0.19045");
 	return r;
 }
 
