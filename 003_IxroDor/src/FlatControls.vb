@@ -80,6 +80,22 @@ End Class
 
 Public Class LeftTabControl
     Inherits TabControl
+
+    Public Sub New()
+        DrawMode = TabDrawMode.OwnerDrawFixed
+    End Sub
+
+    ' The tabs sit on the left, their caption read across, after the tab's image if it has one.
+    Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+        Dim page As TabPage = TabPages(e.Index)
+        Dim x As Integer = e.Bounds.X + 6
+        If ImageList IsNot Nothing AndAlso page.ImageIndex >= 0 AndAlso page.ImageIndex < ImageList.Images.Count Then
+            ImageList.Draw(e.Graphics, x, e.Bounds.Y + (e.Bounds.Height - ImageList.ImageSize.Height) \ 2, page.ImageIndex)
+            x += ImageList.ImageSize.Width + 6
+        End If
+        TextRenderer.DrawText(e.Graphics, page.Text, Font, New Rectangle(x, e.Bounds.Y, e.Bounds.Right - x, e.Bounds.Height), ForeColor, TextFormatFlags.VerticalCenter)
+        MyBase.OnDrawItem(e)
+    End Sub
 End Class
 
 Public Class FlatToggle

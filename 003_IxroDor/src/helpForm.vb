@@ -150,7 +150,7 @@ Public Class helpForm
                     ' The 1-regedit shell verb is pointed back at regedit.exe before the Regedix
                     ' folder goes away.
                     My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit", "icon", "regedit.exe")
-                    My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit\command", Nothing, "regedit.exe")
+                    My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit\command", "", "regedit.exe")
                     If (Directory.Exists(systemDrivePath + "\Softs'Ium\Regedix\")) Then
                         Directory.Delete(systemDrivePath + "\Softs'Ium\Regedix\", True)
                     End If

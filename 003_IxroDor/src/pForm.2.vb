@@ -235,6 +235,8 @@ Partial Public Class pForm
 
                 Case "SiumAgent"
                     SiumAgentVers = doc.ReadInnerXml
+                    ' LabelSiumReboot names this version, so the language texts are set again.
+                    If LbLngs.Text = "FR" Then Language.French() Else Language.English()
                     On Error Resume Next
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")

@@ -262,7 +262,7 @@ Partial Public Class pForm
             CreateShortCut(systemDrivePath & "\Softs'Ium\Regedix\Regedix.exe", systemDrivePath & "\ProgramData\Microsoft\Windows\Start Menu\Programs\Softs'Ium", "Regedix")
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\SelreLia\SiumUpdate", "Regedix", RegedixVers)
             My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit", "icon", systemDrivePath & "\Softs'Ium\Regedix\Regedix.exe")
-            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit\command", Nothing, systemDrivePath & "\Softs'Ium\Regedix\Regedix.exe")
+            My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit\command", "", systemDrivePath & "\Softs'Ium\Regedix\Regedix.exe")
             CkSelect.Items.Remove("Regedix " & RegedixVers)
         End If
 

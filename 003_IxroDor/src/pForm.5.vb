@@ -49,6 +49,36 @@ Partial Public Class pForm
         PnMenusBar.Enabled = False
         BtnInstallSium.Visible = False
         GrpGestPack.Enabled = False
+        BCWPacksVerifURL.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' Before the download, VerifUrlDL asks the server for each ticked entry's file, on the UI
+    ''' thread: an entry whose file is missing is reported in TBErrors and leaves the list.
+    ''' </summary>
+    Private Sub BCWPacksVerifURL_DoWork(sender As Object, e As DoWorkEventArgs) Handles BCWPacksVerifURL.DoWork
+        Dim files As New Dictionary(Of String, String) From {
+            {"7-Zip Console", "https://www.selrelia.net/updates/SoftIum/5.0/upd7z.exe"},
+            {"Reset All Settings", "https://www.selrelia.net/updates/SoftIum/5.0/updRASett_" & LbLngs.Text.ToLower & ".7z"},
+            {"Links Start Menu", "https://www.selrelia.net/updates/SoftIum/5.0/updLnk_" & LbLngs.Text.ToLower & ".7z"},
+            {"Tweaks LANNOREL " & TweaksLANNORELVers, "https://www.selrelia.net/updates/SoftIum/5.0/twk_IxroDor.reg"},
+            {"WITweaker " & loadSettings.WITVersWeb, "https://www.selrelia.net/updates/WITweaker/update_wit.exe"},
+            {"AeroAdmin " & AeroAdminVers, AeroAdminURL}, {"Autoruns " & AutorunsVers, AutorunsURL},
+            {"CCleaner " & CCleanerVers, CCleanerURL}, {"CCleanerWinApp " & CCleanerWinAppVers, CCleanerWinAppURL},
+            {"Everything " & EverythingVers, EverythingURL}, {"Firewall App Blocker " & FABVers, FABURL},
+            {"Greenshot " & GreenshotVers, GreenshotURL}, {"HwInfo " & HwInfoVers, HwInfoURL},
+            {"Process Explorer " & ProcexpVers, ProcexpURL}, {"TCPView " & TcpvVers, TcpvURL},
+            {"Notepad++ (x86) " & NotepadVers, NotepadURL}, {"Regedix " & RegedixVers, RegedixURL},
+            {"Robust Backup " & RobustBackupVers, RobustBackupURL}, {"Keepass " & KeepassVers, KeepassURL},
+            {"Geek Uninstaller " & GeekUninstallVers, GeekUninstallURL}, {"MS .NET Desktop Runtime " & DotnetVers, DotnetURL},
+            {"MSEdgeRedirect " & MSEdgeRedirectVers, MSEdgeRedirectURL},
+            {"Agent Softs'Ium Update " & SiumAgentVers, "https://www.selrelia.net/updates/SoftIum/5.0/updSIUM.exe"}}
+        For Each entry In files
+            If CkSelect.CheckedItems.Contains(entry.Key) Then Me.Invoke(Sub() VerifUrlDL(entry.Value, entry.Key))
+        Next
+    End Sub
+
+    Private Sub BCWPacksVerifURL_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BCWPacksVerifURL.RunWorkerCompleted
         BCWPacksDL.RunWorkerAsync()
     End Sub
 
@@ -74,6 +104,7 @@ Partial Public Class pForm
             TimerInstallApps.Stop()
             Wait = False
             TabControl.Enabled = True
+            BtnInstallApps.Visible = True
             LbStatut.Text = "OK"
         End If
     End Sub

@@ -220,6 +220,7 @@ Partial Public Class pForm
             Dim mswr2 As HttpWebResponse = mswr.GetResponse()
             Dim s As StreamReader = New StreamReader(mswr2.GetResponseStream())
             Dim response As String = s.ReadToEnd()
+            mswr2.Close()
             LbStatut.Text = LabelSiumVerif & NameApp
             ' A server can answer 200 with an error page, so the body is read in full and searched
             ' for this text. A real 404 status arrives as a WebException instead.
@@ -228,21 +229,22 @@ Partial Public Class pForm
                 LbStatut.Visible = True
                 ' Any language label other than "FR" falls back to English.
                 If LbLngs.Text = "FR" Then
-                    TBErrors.Text = TBErrors.Text & vbCr & vbCrLf & NameApp & " : [ERREUR 404] Serveur non trouvé, supprimé de la liste. Réessayez plus tard : " & UrlDL & vbCr & vbCrLf
+                    TBErrors.Text = TBErrors.Text & vbCrLf & NameApp & " : [ERREUR 404] Serveur non trouvé, supprimé de la liste. Réessayez plus tard : " & UrlDL & vbCrLf
                 Else
-                    TBErrors.Text = TBErrors.Text & vbCr & vbCrLf & NameApp & " : [ERROR 404] Not found, removed from list. Try again later : " & UrlDL & vbCr & vbCrLf
+                    TBErrors.Text = TBErrors.Text & vbCrLf & NameApp & " : [ERROR 404] Not found, removed from list. Try again later : " & UrlDL & vbCrLf
                 End If
                 ' Removal matches the item by its text, so NameApp must equal the list entry
                 ' exactly. If no item matches, nothing changes.
                 CkSelect.Items.Remove(NameApp)
             End If
         Catch ex As WebException
+            If ex.Response IsNot Nothing Then ex.Response.Close()
             TBErrors.Visible = True
             LbStatut.Visible = True
             If LbLngs.Text = "FR" Then
-                TBErrors.Text = TBErrors.Text & vbCr & vbCrLf & NameApp & " : [ERREUR] Serveur non trouvé, supprimé de la liste. Réessayez plus tard : " & UrlDL & vbCr & vbCrLf
+                TBErrors.Text = TBErrors.Text & vbCrLf & NameApp & " : [ERREUR] Serveur non trouvé, supprimé de la liste. Réessayez plus tard : " & UrlDL & vbCrLf
             Else
-                TBErrors.Text = TBErrors.Text & vbCr & vbCrLf & NameApp & " : [ERROR] Not found, removed from list. Try again later : " & UrlDL & vbCr & vbCrLf
+                TBErrors.Text = TBErrors.Text & vbCrLf & NameApp & " : [ERROR] Not found, removed from list. Try again later : " & UrlDL & vbCrLf
             End If
             CkSelect.Items.Remove(NameApp)
         End Try

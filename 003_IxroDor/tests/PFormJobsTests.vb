@@ -101,6 +101,32 @@ Public Class PFormJobsTests
     End Sub
 
     <Fact>
+    Public Sub InstallSelected_MissingFileIsReportedAndTheOthersInstall()
+        Start()
+        File.Delete(RunDir & "/www/www.updates-server.example/files/AeroAdmin.exe")
+        f.CkSelect.SetItemChecked(f.CkSelect.Items.IndexOf("AeroAdmin 4.9.0"), True)
+        f.CkSelect.SetItemChecked(f.CkSelect.Items.IndexOf("Autoruns 14.11"), True)
+        f.BtnInstallSium.PerformClick()
+        WaitFor(Function() f.PnMenusBar.Enabled, 60)
+        Assert.Contains("AeroAdmin 4.9.0 : [ERROR] Not found", f.TBErrors.Text)
+        Assert.DoesNotContain("AeroAdmin 4.9.0", f.CkSelect.Items.Cast(Of String))
+        Assert.Equal("14.11", Registry.GetValue(SiumKey, "Autoruns", Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub InstallRegedix_WritesItsCommandAndShortcut()
+        Dim menu As String = RunDir & "/C/ProgramData/Microsoft/Windows/Start Menu/Programs/Softs'Ium"
+        Directory.CreateDirectory(menu)
+        Start(preset:=Sub() Registry.SetValue(SiumKey, "Regedix", "0.9"))
+        f.CkSelect.SetItemChecked(f.CkSelect.Items.IndexOf("Regedix 1.0"), True)
+        f.BtnInstallSium.PerformClick()
+        WaitFor(Function() f.PnMenusBar.Enabled, 60)
+        Dim exe As String = Environment.GetEnvironmentVariable("SystemDrive") & "\Softs'Ium\Regedix\Regedix.exe"
+        Assert.Equal(exe, Registry.GetValue("HKEY_CLASSES_ROOT\CLSID\{20D04FE0-3AEA-1069-A2D8-08002B30309D}\shell\1-regedit\command", "", Nothing))
+        Assert.Contains("TargetPath=" & exe, File.ReadAllText(menu & "/Regedix.lnk"))
+    End Sub
+
+    <Fact>
     Public Sub AddOptional_MovesThePackageToTheUpdates()
         Start()
         f.TabControl.SelectedTab = f.Tab1
