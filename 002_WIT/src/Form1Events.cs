@@ -808,7 +808,7 @@ namespace WIT
                 if (Interaction.MsgBox(
                         "Sauvegarde terminée : " + text + "\rOuvrir le dossier contenant les pilotes sauvegardés ?",
                         MsgBoxStyle.YesNo) == MsgBoxResult.Yes)
-                    Process.Start("explorer.exe", text);
+                    Process.Start("explorer.exe", "\"" + text.TrimEnd('\\') + "\"");
 
                 EndWaitSuccess();
             }

@@ -148,14 +148,17 @@ namespace WIT.Tests
         {
             form.RdBtnDNSFDN.Checked = true;
             form.CkDNSipV6.Checked = true;
+            form.LbDNS.Text = "DNS : 0.0.0.0";
 
             Raise(form.BtnOkDNS);
 
             var journal = Journal("2001:910:800::40");
             Assert.Contains("DnsJumper.exe /D /F", journal);
             Assert.Contains("DnsJumper.exe /F 80.67.169.12,80.67.169.40,2001:910:800::12,2001:910:800::40", journal);
-            if (System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable())
-                Assert.Contains("DNS : ", form.LbDNS.Text);
+            // The DNS of the connected interfaces take the place of those shown before; none where none is up.
+            var dns = NetworkInterface.GetAllNetworkInterfaces().Where(n => n.OperationalStatus == OperationalStatus.Up)
+                .SelectMany(n => n.GetIPProperties().DnsAddresses).Select(d => "DNS : " + d);
+            Assert.Equal(dns, form.LbDNS.Lines.Where(l => l.StartsWith("DNS : ")));
         }
 
         [Fact]
@@ -274,10 +277,8 @@ namespace WIT.Tests
         [Fact]
         public void Hosts_ShownDeduplicatedSavedImportedAndExported()
         {
-            // Mono leaves Environment.SystemDirectory empty: the hosts file is put where it stands.
             var hosts = run + "/C/Windows/System32/drivers/etc/hosts";
             File.WriteAllText(hosts, "127.0.0.1 a\n127.0.0.1 b\n127.0.0.1 a\n");
-            typeof(Form1).GetField("Host_File", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).SetValue(form, hosts);
 
             Raise(form.TabHosts, "OnEnter");
             Assert.Contains("127.0.0.1 b", form.tCtrlMain6Hosts_RichHosts.Text);

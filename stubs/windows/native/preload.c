@@ -10,7 +10,9 @@
 #include <dlfcn.h>
 #include <dirent.h>
 #include <errno.h>
+#include <fcntl.h>
 #include <limits.h>
+#include <stdarg.h>
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
@@ -117,10 +119,37 @@ int access(const char *p, int mode)
 	return r;
 }
 
+/* Mono's Environment.SystemDirectory is empty, so "<SystemDirectory>\drivers\etc\hosts" reaches the
+ * file calls as "/drivers/etc/hosts": open, stat and lstat find it in %SystemRoot%\System32, as Windows does. */
+static const char *sys32(const char *p, char *b)
+{
+	const char *root = getenv("SystemRoot");
+	if (!root || strncmp(p, "/drivers/", 9) || !in_mono())
+		return p;
+	snprintf(b, PATH_MAX, "%s/System32%s", root, p);
+	return b;
+}
+
+int open(const char *p, int flags, ...)
+{
+	REAL(open);
+	char b[PATH_MAX]; va_list a;
+	va_start(a, flags); mode_t mode = va_arg(a, mode_t); va_end(a);
+	return real(sys32(p, b), flags, mode);
+}
+
+int lstat(const char *p, struct stat *st)
+{
+	REAL(lstat);
+	char b[PATH_MAX];
+	return real(sys32(p, b), st);
+}
+
 int stat(const char *p, struct stat *st)
 {
 	REAL(stat);
-	int r = real(p, st);
+	char b[PATH_MAX];
+	int r = real(sys32(p, b), st);
 	if (in_mono() && *armed && !strcmp(p, armed)) {
 		*armed = 0;
 		memset(st, 0, sizeof *st);
