@@ -45,14 +45,15 @@ namespace WIT
         }
 
         /// <summary>
-        /// Puts the controls one under the other in the box and sizes the box to them.
+        /// Puts the controls one under the other in the box, below its caption if it has one, and
+        /// sizes the box to them.
         /// </summary>
         private static Control Box(Control box, string text, params Control[] controls)
         {
             box.Text = text;
             if (box is FlatGroupBox flat)
                 flat.BackColor = flat.BaseColor;
-            int y = box is GroupBox ? 24 : 4, width = Math.Max(160, TextRenderer.MeasureText(text, box.Font).Width + 24);
+            int y = box is GroupBox && text != "" ? 24 : 4, width = Math.Max(160, TextRenderer.MeasureText(text, box.Font).Width + 24);
             foreach (Control c in controls)
             {
                 Size size = c.AutoSize ? c.PreferredSize : c.Size;
@@ -134,7 +135,10 @@ namespace WIT
                 Pic(PictureBox5 = new PictureBox(), false),
                 T(GrpStatusBarWaitTxt = new Label(), "Veuillez patienter...")));
             FlatGroupBox1.Controls.Add(T(BtnOk = new FlatButton { Location = new Point(900, 12) }, "> Enregistrer les paramètres", 260, 36));
-            GrpStatusBar.Height = GrpStatusBarWait.Height = 50;
+
+            // Controls that no code reads or handles stay off the form.
+            CkChangeDesk = new CheckBox(); CkDriveUDeskDef = new CheckBox(); CmbDriveUDesk = new ComboBox();
+            CheckBox2 = new CheckBox(); CheckBox4 = new CheckBox(); Button1 = new Button(); Button2 = new Button();
 
             Page(TabErgo = new TabPage(), "Ergonomie",
                 Box(GrpExplorer = new FlatGroupBox(), "Explorateur",
@@ -334,10 +338,7 @@ namespace WIT
                         T(CkDriveUDlDef = new CheckBox(), "Téléchargements"),
                         T(CmbDriveUDl = new ComboBox(), "", 220),
                         T(CkDriveUVidDef = new CheckBox(), "Vidéos"),
-                        T(CmbDriveUVid = new ComboBox(), "", 220),
-                        T(CkChangeDesk = new CheckBox(), "Bureau"),
-                        T(CkDriveUDeskDef = new CheckBox(), "Bureau par défaut"),
-                        T(CmbDriveUDesk = new ComboBox(), "", 220))),
+                        T(CmbDriveUVid = new ComboBox(), "", 220))),
                 Box(GroupBox3 = new FlatGroupBox(), "Seuils de fermeture",
                     T(LbMouseCloseThreshold = new Label(), "Souris :"),
                     T(Label7 = new Label(), "Min"),
@@ -348,10 +349,7 @@ namespace WIT
                     T(Label11 = new Label(), "Min"),
                     T(tbar4 = new TrackBar(), "", 200),
                     T(Label12 = new Label(), "Max"),
-                    T(Label13 = new Label(), ""),
-                    T(CheckBox2 = new CheckBox(), "CheckBox2"),
-                    T(CheckBox4 = new CheckBox(), "CheckBox4"),
-                    T(Button1 = new Button(), "Button1")));
+                    T(Label13 = new Label(), "")));
 
             Page(TabFunctions = new TabPage(), "Fonctions",
                 Box(GrpSettClean = new FlatGroupBox(), "Nettoyage",
@@ -359,7 +357,6 @@ namespace WIT
                     T(BtnCleanWU = new FlatButton(), "Nettoyer Windows Update", 260, 30),
                     T(LbWUSizeFull = new Label(), "Taille du dossier Windows Update (octets) :"),
                     T(LbSizeWU = new Label(), ""),
-                    T(Button2 = new Button(), "Button2"),
                     T(BtnSPrint = new FlatButton(), "Nettoyer Spouleur d'impression", 260, 30),
                     Pic(BtnClean = new PictureBox())),
                 Box(GrpTools = new FlatGroupBox(), "Outils",
@@ -408,7 +405,7 @@ namespace WIT
                     T(LbHostTitle = new Label(), "Fichier hosts de Windows"),
                     T(LblHostDes = new Label(), "Une ligne par site : adresse IP suivie du nom du site."),
                     T(LbInfoHostDisDns = new Label(), "Un fichier hosts volumineux peut ralentir le service Client DNS."),
-                    T(tCtrlMain6Hosts_RichHosts = new RichTextBox(), "", 700, 380),
+                    T(tCtrlMain6Hosts_RichHosts = new RichTextBox(), "", 700, 320),
                     T(BtnRmvDoublHost = new FlatButton(), "Supprimer les doublons", 220, 30),
                     T(BtnSaveHost = new FlatButton(), "Enregistrer", 220, 30),
                     T(BtnImportHost = new FlatButton(), "Importer", 220, 30),

@@ -18,8 +18,10 @@ namespace WIT
                 ProjectData.SetProjectError(ex);
                 ProjectData.ClearProjectError();
             }
-            PnDNS.Visible = File.Exists(Portable_path + "\\bin\\DnsJumper\\DnsJumper.exe");
-            LnkDlDnsJumper.Visible = !PnDNS.Visible;
+            // The panel's Visible reads false until the form shows: the file decides both.
+            bool dnsJumper = File.Exists(Portable_path + "\\bin\\DnsJumper\\DnsJumper.exe");
+            PnDNS.Visible = dnsJumper;
+            LnkDlDnsJumper.Visible = !dnsJumper;
         }
 
         private void Superfetch_Load(object sender, EventArgs e)
