@@ -55,14 +55,7 @@ Partial Public Class mForm
             InstallStep(tCtrlMain4Autre_grpFichierHosts.Text & " : " & tCtrlMain4Autre_chklbxHosts.Items(i).ToString, Sub() IO.File.AppendAllLines(hostsPath, IO.File.ReadAllLines(hostsList(i)).Except(IO.File.ReadAllLines(hostsPath))))
         Next
         ' Chocolatey is installed (bgwInstallChocolatey) before the lists run its choco.exe.
-        Dim chocoExe As String = Environment.GetEnvironmentVariable("ALLUSERSPROFILE") & "\chocolatey\choco.exe"
-        If tCtrlMain4bChocolatey_chkEnableChoco.Checked Then InstallStep(tCtrlMain4bChocolatey_chkEnableChoco.Text, Sub()
-                                                                                                                   bgwInstallChocolatey.RunWorkerAsync()
-                                                                                                                   Do While bgwInstallChocolatey.IsBusy
-                                                                                                                       Threading.Thread.Sleep(100)
-                                                                                                                   Loop
-                                                                                                                   If Not IO.File.Exists(chocoExe) Then Throw New IO.FileNotFoundException(chocoExe)
-                                                                                                               End Sub)
+        If tCtrlMain4bChocolatey_chkEnableChoco.Checked Then InstallStep(tCtrlMain4bChocolatey_chkEnableChoco.Text, AddressOf InstallChocolatey)
         For Each i As Integer In tCtrlMain4bChoco_chklbxChocos.CheckedIndices
             InstallStep(tCtrlMain4bChoco.Text & " : " & tCtrlMain4bChoco_chklbxChocos.Items(i).ToString, Sub() Shell("cmd.exe /c """ & chocoList(i) & """", AppWinStyle.Hide, True))
         Next
@@ -77,6 +70,15 @@ Partial Public Class mForm
         For Each app As Object In tCtrlMain8W10Apps_chklbxMAW10.CheckedItems
             InstallStep(app.ToString.Trim, Sub() RunScript("Get-AppxPackage " & app.ToString.Trim & " | Remove-AppxPackage"))
         Next
+    End Sub
+
+    ' Waits for bgwInstallChocolatey, which fails the step when it leaves no choco.exe.
+    Private Sub InstallChocolatey()
+        bgwInstallChocolatey.RunWorkerAsync()
+        Do While bgwInstallChocolatey.IsBusy
+            Threading.Thread.Sleep(100)
+        Loop
+        RequireFile(Environment.GetEnvironmentVariable("ALLUSERSPROFILE") & "\chocolatey\choco.exe")
     End Sub
 
     ''' <summary>
@@ -136,7 +138,7 @@ Partial Public Class mForm
             Case "tCtrlMain2Composants_chkWMPOn", "tCtrlMain2Composants_chkWMPOff" : Feature(c, "WindowsMediaPlayer")
             Case "tCtrlMain3Fonctions_chkSTM11" : My.Computer.Registry.SetValue(HKLM & "Policies\Microsoft\Windows\CloudContent", "DisableWindowsConsumerFeatures", 1)
             Case "tCtrlMain3Fonctions_chkDesktopThemes"
-                If Not IO.File.Exists(portablePath & "\bin\LANNOREL.deskthemepack") Then Throw New IO.FileNotFoundException(portablePath & "\bin\LANNOREL.deskthemepack")
+                RequireFile(portablePath & "\bin\LANNOREL.deskthemepack")
                 Shell("cmd.exe /c start """" """ & portablePath & "\bin\LANNOREL.deskthemepack""", AppWinStyle.Hide, True)
             Case "tCtrlMain3Fonctions_chkTelemOffice" : My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Policies\Microsoft\Office\Common\ClientTelemetry", "DisableTelemetry", 1)
             Case "tCtrlMain3Fonctions_chkTelemNvidia" : DisableServices("NvTelemetryContainer")
@@ -167,8 +169,13 @@ Partial Public Class mForm
     End Sub
 
     Private Sub RegFile(name As String)
-        If Not IO.File.Exists(portablePath & "\reg\" & name & ".reg") Then Throw New IO.FileNotFoundException(portablePath & "\reg\" & name & ".reg")
+        RequireFile(portablePath & "\reg\" & name & ".reg")
         Shell("regedit.exe /s """ & portablePath & "\reg\" & name & ".reg""", AppWinStyle.Hide, True)
+    End Sub
+
+    ' A step whose file is missing fails, as Windows would when it is started.
+    Private Shared Sub RequireFile(path As String)
+        If Not IO.File.Exists(path) Then Throw New IO.FileNotFoundException(path)
     End Sub
 
     Private Sub DisableServices(names As String)
