@@ -52,7 +52,11 @@ Partial Public Class mForm
         ' list lines it does not hold yet are appended.
         Dim hostsPath As String = systemDrivePath & "\Windows\System32\drivers\etc\hosts"
         For Each i As Integer In tCtrlMain4Autre_chklbxHosts.CheckedIndices
-            InstallStep(tCtrlMain4Autre_grpFichierHosts.Text & " : " & tCtrlMain4Autre_chklbxHosts.Items(i).ToString, Sub() IO.File.AppendAllLines(hostsPath, IO.File.ReadAllLines(hostsList(i)).Except(IO.File.ReadAllLines(hostsPath))))
+            InstallStep(tCtrlMain4Autre_grpFichierHosts.Text & " : " & tCtrlMain4Autre_chklbxHosts.Items(i).ToString, Sub()
+                                 Dim hosts As String = IO.File.ReadAllText(hostsPath)
+                                 If hosts <> "" AndAlso Not hosts.EndsWith(vbLf) Then IO.File.AppendAllText(hostsPath, vbCrLf)
+                                 IO.File.AppendAllLines(hostsPath, IO.File.ReadAllLines(hostsList(i)).Except(IO.File.ReadAllLines(hostsPath)))
+                             End Sub)
         Next
         ' Chocolatey is installed (bgwInstallChocolatey) before the lists run its choco.exe.
         If tCtrlMain4bChocolatey_chkEnableChoco.Checked Then InstallStep(tCtrlMain4bChocolatey_chkEnableChoco.Text, AddressOf InstallChocolatey)

@@ -79,12 +79,12 @@ Public Class InstallTests
 
     <Fact>
     Public Sub HostsListsAreAppendedToTheHostsFileAsItIs()
-        File.WriteAllLines(etc & "/hosts", {"#", "127.0.0.1 localhost", "#"})
+        File.WriteAllText(etc & "/hosts", "#" & vbCrLf & "127.0.0.1 localhost")
         File.WriteAllLines(run & "/ads.host", {"0.0.0.0 ads.example", "#", "0.0.0.0 ads.example"})
         M("hostsList").Add(run & "/ads.host")
         Tick("tCtrlMain4Autre_chklbxHosts", "ads")
         Install()
-        Assert.Equal({"#", "127.0.0.1 localhost", "#", "0.0.0.0 ads.example"}, File.ReadAllLines(etc & "/hosts"))
+        Assert.Equal({"#", "127.0.0.1 localhost", "0.0.0.0 ads.example"}, File.ReadAllLines(etc & "/hosts"))
     End Sub
 
     <Fact>

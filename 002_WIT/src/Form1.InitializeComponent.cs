@@ -139,6 +139,8 @@ namespace WIT
             // Controls that no code reads or handles stay off the form.
             CkChangeDesk = new CheckBox(); CkDriveUDeskDef = new CheckBox(); CmbDriveUDesk = new ComboBox();
             CheckBox2 = new CheckBox(); CheckBox4 = new CheckBox(); Button1 = new Button(); Button2 = new Button();
+            GroupBox3 = new FlatGroupBox(); LbMouseCloseThreshold = new Label(); tbar3 = new TrackBar(); LbTouchCloseThreshold = new Label(); tbar4 = new TrackBar();
+            Label7 = new Label(); Label8 = new Label(); Label9 = new Label(); Label11 = new Label(); Label12 = new Label(); Label13 = new Label();
 
             Page(TabErgo = new TabPage(), "Ergonomie",
                 Box(GrpExplorer = new FlatGroupBox(), "Explorateur",
@@ -338,18 +340,7 @@ namespace WIT
                         T(CkDriveUDlDef = new CheckBox(), "Téléchargements"),
                         T(CmbDriveUDl = new ComboBox(), "", 220),
                         T(CkDriveUVidDef = new CheckBox(), "Vidéos"),
-                        T(CmbDriveUVid = new ComboBox(), "", 220))),
-                Box(GroupBox3 = new FlatGroupBox(), "Seuils de fermeture",
-                    T(LbMouseCloseThreshold = new Label(), "Souris :"),
-                    T(Label7 = new Label(), "Min"),
-                    T(tbar3 = new TrackBar(), "", 200),
-                    T(Label8 = new Label(), "Max"),
-                    T(Label9 = new Label(), ""),
-                    T(LbTouchCloseThreshold = new Label(), "Tactile :"),
-                    T(Label11 = new Label(), "Min"),
-                    T(tbar4 = new TrackBar(), "", 200),
-                    T(Label12 = new Label(), "Max"),
-                    T(Label13 = new Label(), "")));
+                        T(CmbDriveUVid = new ComboBox(), "", 220))));
 
             Page(TabFunctions = new TabPage(), "Fonctions",
                 Box(GrpSettClean = new FlatGroupBox(), "Nettoyage",
