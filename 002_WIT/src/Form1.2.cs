@@ -157,6 +157,9 @@ namespace WIT
 			// BeginOutputReadLine on, so no line is lost.
 			process.OutputDataReceived += GetBCD;
 			process.BeginOutputReadLine();
+			// Released once bcdedit has ended and its last line has been read.
+			process.EnableRaisingEvents = true;
+			process.Exited += (s, e) => { process.WaitForExit(); process.Dispose(); };
 			return result;
 		}
 		public object DefaultDNS()
@@ -294,6 +297,7 @@ namespace WIT
 			// then throw.
 			RegistryKey key = Registry.LocalMachine.OpenSubKey("SYSTEM\\CurrentControlSet\\Control\\Lsa");
 			string LSAValue = Conversions.ToString(key.GetValue("LmCompatibilityLevel"));
+			key.Close();
 			// Operators.CompareString treats null and an empty string as equal, so an absent value
 			// and an empty value both leave the label and numeric box unchanged.
 			if (Operators.CompareString(LSAValue, null, false) != 0)

@@ -157,11 +157,11 @@ namespace WIT
 
         /// <summary>
         /// Values are passed to the desktop window manager as attribute ids, so each member must
-        /// keep its numeric value; the explicit assignments pin the gaps at 5, 20 and 33.
+        /// keep its numeric value; the explicit assignments pin the values at 1, 5, 20 and 33.
         /// </summary>
         public enum DWMWINDOWATTRIBUTE : int
         {
-            DWMWA_NCRENDERING_ENABLED = 0,
+            DWMWA_NCRENDERING_ENABLED = 1,
             DWMWA_NCRENDERING_POLICY,
             DWMWA_TRANSITIONS_FORCEDISABLED,
             DWMWA_ALLOW_NCPAINT,

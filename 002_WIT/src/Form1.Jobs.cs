@@ -25,9 +25,7 @@ namespace WIT
 
         /// <summary>
         /// An update found by the check started at load turns MBBtnUpdate green; Timer1 then makes
-        /// it blink. It is started here, on the thread whose messages make it tick:
-        /// BackgroundWorkerBlinkingTimer would start it from a pool thread that has none, and its
-        /// loop never ends.
+        /// it blink. It is started here, on the thread whose messages make it tick.
         /// </summary>
         private void BackgroundWorkerUpdateWIT_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {

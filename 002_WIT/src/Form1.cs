@@ -19,7 +19,7 @@ namespace WIT
         /// Marshal.GetLastWin32Error can report why a call failed.
         /// </summary>
         [global::System.Runtime.InteropServices.DllImport("user32", EntryPoint = "BlockInput", CharSet = global::System.Runtime.InteropServices.CharSet.Ansi, SetLastError = true, ExactSpelling = true)]
-        private static extern long BlockInput(long fBlock);
+        private static extern int BlockInput(int fBlock);
 
         /// <summary>
         /// Typed as object, so each use needs a cast or late binding, and a wrong type only shows

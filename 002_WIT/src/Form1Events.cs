@@ -101,19 +101,20 @@ namespace WIT
                 var httpWebRequest = (HttpWebRequest)WebRequest.Create("https://www.selrelia.example/updates/WITweaker/vers.txt");
                 httpWebResponse = (HttpWebResponse)httpWebRequest.GetResponse();
                 streamReader = new StreamReader(httpWebResponse.GetResponseStream());
-                // Compares the downloaded text with ProductVersion as plain strings, ordinal, not
-                // as versions: "10.0" sorts below "9.0", and any trailing newline in the file
-                // counts toward the comparison.
-                if (Operators.CompareString(streamReader.ReadToEnd(), ProductVersion, false) > 0)
+                // Compares the downloaded text with ProductVersion as versions, the line end of
+                // the file left out.
+                if (new Version(streamReader.ReadToEnd().Trim()) > new Version(ProductVersion))
                 {
-                    // This runs on the worker thread yet changes MBBtnUpdate below; the pause only
-                    // delays the highlight and does nothing to marshal the calls onto the UI
-                    // thread.
+                    // This runs on the worker thread: the pause only delays the highlight, and
+                    // MBBtnUpdate is changed on the UI thread.
                     Thread.Sleep(1750);
-                    MBBtnUpdate.ForeColor = Color.LightGreen;
-                    MBBtnUpdate.Text += " disponible";
-                    MBBtnUpdate.Location = new Point(362, 4);
-                    MBBtnUpdate.Size = new Size(176, 36);
+                    Invoke(new MethodInvoker(() =>
+                    {
+                        MBBtnUpdate.ForeColor = Color.LightGreen;
+                        MBBtnUpdate.Text += " disponible";
+                        MBBtnUpdate.Location = new Point(362, 4);
+                        MBBtnUpdate.Size = new Size(176, 36);
+                    }));
                 }
                 else
                 {
@@ -136,13 +137,13 @@ namespace WIT
         private void BackgroundWorkerBlinkingTimer_DoWork(object sender, DoWorkEventArgs e)
         {
             var num = 0;
-            // num is never changed, so this loop never ends, even when cancellation is requested;
-            // it only calls Timer1.Start about once a second.
+            // Starts Timer1 on the UI thread, whose messages make it tick, about once a second
+            // until cancellation is requested.
             while (num == 0)
             {
-                Timer1.Start();
+                Invoke(new MethodInvoker(Timer1.Start));
                 if (BackgroundWorkerBlinkingTimer.CancellationPending)
-                    Timer1.Start();
+                    num = 1;
                 else
                 {
                     Thread.Sleep(1000);
@@ -154,10 +155,10 @@ namespace WIT
         {
             // The checkbox may stay checked only while this command key exists under HKLM;
             // otherwise it is forced back off.
-            if (MyProject.Computer.Registry.LocalMachine.OpenSubKey(
-                        @"SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\shell\shutdown\command") !=
-                    null) return;
-                CkPowerM.Checked = false;
+            using (var registryKey = MyProject.Computer.Registry.LocalMachine.OpenSubKey(
+                        @"SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\shell\shutdown\command"))
+                if (registryKey != null) return;
+            CkPowerM.Checked = false;
         }
 
         private void LbDef3_Click(object sender, EventArgs e)
@@ -189,8 +190,8 @@ namespace WIT
                 LnkDlDnsJumper.Visible = false;
                 // Needs 7z on the PATH; the shell call waits for cmd, but the archive is deleted
                 // only once the extracted executable is actually present.
-                Interaction.Shell("cmd.exe /C 7z x " + Portable_path + "\\bin\\DnsJumper.7z -o" + Portable_path +
-                                  "\\bin\\DnsJumper\\", AppWinStyle.MinimizedFocus, true, -1);
+                Interaction.Shell("cmd.exe /C 7z x \"" + Portable_path + "\\bin\\DnsJumper.7z\" -o\"" + Portable_path +
+                                  "\\bin\\DnsJumper\"", AppWinStyle.MinimizedFocus, true, -1);
                 Thread.Sleep(955);
                 if (File.Exists(Portable_path + "\\bin\\DnsJumper\\DnsJumper.exe"))
                     File.Delete(Portable_path + "\\bin\\DnsJumper.7z");
@@ -532,10 +533,22 @@ namespace WIT
                 // on the net user command line.
                 var userName = TxtAddUs.Text.Replace("\"", "\\\"");
                 var password = TxtAddUsPsw.Text.Replace("\"", "\\\"");
-                Interaction.Shell("net user \"" + userName + "\" \"" + password + "\" /add",
-                    AppWinStyle.Hide, true, -1);
+                // The exit code of net tells whether the account was created.
+                using (var net = Process.Start(new ProcessStartInfo("net", "user \"" + userName + "\" \"" + password + "\" /add")
+                           { UseShellExecute = false, CreateNoWindow = true }))
+                {
+                    net.WaitForExit();
+                    if (net.ExitCode != 0)
+                    {
+                        Interaction.MsgBox("Erreur : le compte " + TxtAddUs.Text + " n'est pas créé !", MsgBoxStyle.Exclamation);
+                        return;
+                    }
+                }
+                // The Administrators group is named in the language of Windows: its name comes
+                // from its well-known SID.
                 if (CkAdmin.Checked)
-                    Interaction.Shell("net localgroup Administrateurs \"" + userName + "\" /add",
+                    Interaction.Shell("net localgroup " + new SecurityIdentifier(WellKnownSidType.BuiltinAdministratorsSid, null)
+                            .Translate(typeof(NTAccount)).Value.Split('\\')[1] + " \"" + userName + "\" /add",
                         AppWinStyle.Hide, true, -1);
                 Interaction.MsgBox("Utilisateur " + TxtAddUs.Text + " créé !", MsgBoxStyle.Information);
                 TxtAddUs.Text = "";

@@ -140,7 +140,8 @@ namespace WIT.Tests
             Raise(form.BtnAddUs);
 
             Assert.Contains("net user bob pw /add", Journal("net localgroup"));
-            Assert.Contains("net localgroup Administrateurs bob /add", Journal("net localgroup"));
+            // The group of an English Windows, which the stand-in host is.
+            Assert.Contains("net localgroup Administrators bob /add", Journal("net localgroup"));
         }
 
         [Fact]
@@ -225,17 +226,19 @@ namespace WIT.Tests
             Assert.True(form.RD_ClassicB.Checked);
         }
 
-        [Fact]
-        public void DnsJumper_IsDownloadedAndExtracted()
+        [Theory]
+        [InlineData("prog")]
+        [InlineData("my prog")]
+        public void DnsJumper_IsDownloadedAndExtracted(string folder)
         {
-            var prog = run + "/prog";
+            var prog = run + "/" + folder;
             Directory.CreateDirectory(prog + "/bin");
             typeof(Form1).GetField("Portable_path", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).SetValue(form, prog);
             Directory.CreateDirectory(run + "/www/www.google.com");
             File.WriteAllText(run + "/www/www.google.com/index.html", "");
             Directory.CreateDirectory(run + "/www/www.selrelia.example/DL/TOOLS");
             File.WriteAllText(prog + "/DnsJumper.exe", "");
-            System.Diagnostics.Process.Start("7z", "a " + run + "/www/www.selrelia.example/DL/TOOLS/DnsJumper.7z " + prog + "/DnsJumper.exe").WaitForExit();
+            System.Diagnostics.Process.Start("7z", "a " + run + "/www/www.selrelia.example/DL/TOOLS/DnsJumper.7z \"" + prog + "/DnsJumper.exe\"").WaitForExit();
 
             Raise(form.LnkDlDnsJumper, "OnLinkClicked", new LinkLabelLinkClickedEventArgs(null));
 
@@ -321,13 +324,30 @@ namespace WIT.Tests
 
             using (var started = new Form1())
             {
+                var fromWorker = false;
+                started.MBBtnUpdate.TextChanged += (s, e) => fromWorker |= started.MBBtnUpdate.InvokeRequired;
                 started.XML_English = form.XML_English;
                 started.Show();
                 Pump(() => started.Timer1.Enabled);
 
                 Assert.EndsWith(" disponible", started.MBBtnUpdate.Text);
                 Assert.True(started.Timer1.Enabled);
+                Assert.False(fromWorker);
             }
+        }
+
+        [Fact]
+        public void BlinkingWorker_MakesTheTimerTickAndEndsWhenCancelled()
+        {
+            form.BackgroundWorkerBlinkingTimer.WorkerSupportsCancellation = true;
+            form.BackgroundWorkerBlinkingTimer.RunWorkerAsync();
+            // Timer1_Tick sets the interval to 1500 ms.
+            Pump(() => form.Timer1.Interval == 1500);
+            form.BackgroundWorkerBlinkingTimer.CancelAsync();
+            Pump(() => !form.BackgroundWorkerBlinkingTimer.IsBusy);
+
+            Assert.Equal(1500, form.Timer1.Interval);
+            Assert.False(form.BackgroundWorkerBlinkingTimer.IsBusy);
         }
 
         [Fact]
