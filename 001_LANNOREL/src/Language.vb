@@ -16,7 +16,7 @@ Module Language
     ''' <summary>
     ''' Shared by every call to Other. Each call replaces it with a new reader on the given path.
     ''' </summary>
-    Dim doc As Xml.XmlReader
+    Dim doc As Xml.XmlTextReader
 
 
     ' Variables diverses.
@@ -264,8 +264,11 @@ Module Language
         doc = New Xml.XmlTextReader(xmlPath) With {.XmlResolver = Nothing}
         ' Each pass tests the current node against every tag below. ReadInnerXml moves the reader
         ' past the matched element's end tag, so tests further down in the same pass see the node
-        ' that follows it, and the next doc.Read moves on from there.
-        While doc.Read
+        ' that follows it, and the next pass tests the node it ends on without a doc.Read (at holds
+        ' where the pass began).
+        Dim at As String = ""
+        While (at <> "" AndAlso at <> doc.LineNumber & ":" & doc.LinePosition) OrElse doc.Read
+            at = doc.LineNumber & ":" & doc.LinePosition
 
             'Traces Dans le Main
             If doc.Name = "strInitialize" Then : strInitialize = doc.ReadInnerXml : End If

@@ -48,7 +48,7 @@ Module loadSettings
     Dim newVersion As String = "Une nouvelle version de Deployment Ium Kit est disponible !"
     Dim noVersion As String = "Vous utilisez la dernière version de Deployment Ium Kit."
 
-    Private Dim doc As XmlReader
+    Private Dim doc As XmlTextReader
     Private Dim request As WebRequest
     Private Dim response As WebResponse
     Private Dim sr As IO.StreamReader
@@ -492,18 +492,19 @@ Module loadSettings
         End Select
 
         'Active STM11
-        Select Case OSW11
-            ' This is a string comparison, not a numeric one. "10.0.22631.0" passes because '3' >
-            ' '2' at the first character that differs.
-            Case Is >= "10.0.22621.0"
+        Select Case New Version(OSW11)
+            Case Is >= New Version(10, 0, 22621, 0)
                 mForm.tCtrlMain3Fonctions_chkSTM11.Enabled = True
         End Select
 
         'utilise le fichier de config xml pour choisir le langage pour la forcer au Lannorel
         doc = New XmlTextReader(portablePath & "\settings.xml")
-        While doc.Read()
+        Dim at As String = ""
+        While (at <> "" AndAlso at <> doc.LineNumber & ":" & doc.LinePosition) OrElse doc.Read()
+            at = doc.LineNumber & ":" & doc.LinePosition
             ' ReadInnerXml consumes the whole element and leaves the reader on the next node. The
-            ' second If below therefore tests that following node, not the one matched here.
+            ' second If below therefore tests that following node, not the one matched here, and
+            ' the next pass tests the node it ends on without a Read.
             If (doc.Name = "language" _
                 AndAlso doc.ReadInnerXml = "french") Then
                 mForm.tCtrlSettings4Settings_cbxLang.Text = "Français"

@@ -158,7 +158,7 @@ Partial Public Class mForm
     Private Sub tCtrlMain5Modules_btnMikitDownload_MouseLeave(sender As Object, e As EventArgs) Handles tCtrlMain5Modules_btnMikitDownload.MouseLeave
         tCtrlMain5Modules_btnMikitDownload.ForeColor = Color.White
     End Sub
-    Private Sub tCtrlMain5Modules_btnMikitAdd_MouseEnter(sender As Object, e As EventArgs) Handles tCtrlMain5Modules_btnMikitAdd.MouseEnter, tCtrlMain8W10Apps_chklbxMAW10.Click
+    Private Sub tCtrlMain5Modules_btnMikitAdd_MouseEnter(sender As Object, e As EventArgs) Handles tCtrlMain5Modules_btnMikitAdd.MouseEnter
         tCtrlMain5Modules_btnMikitAdd.ForeColor = Color.FromArgb(102, 186, 116)
     End Sub
     Private Sub tCtrlMain5Modules_btnMikitAdd_MouseLeave(sender As Object, e As EventArgs) Handles tCtrlMain5Modules_btnMikitAdd.MouseLeave
@@ -279,7 +279,7 @@ Partial Public Class mForm
         End If
     End Sub
     Private Sub mFormTheme_tbarSysprepEnableAdmin_Click(sender As Object, e As EventArgs) Handles mFormTheme_tbarSysprepEnableAdmin.Click
-        If LbLngs.Text = "FR" Then
+        If tCtrlSettings1About_lblLangageOS.Text.StartsWith("fr") Then
             Shell("net user administrateur /active:yes", AppWinStyle.Hide, True)
         Else
             Shell("net user administrator /active:yes", AppWinStyle.Hide, True)
@@ -293,7 +293,8 @@ Partial Public Class mForm
         psi.UseShellExecute = True
         psi.FileName = portablePath & "\bin\load.cmd"
         psi.Verb = "runas" 'ouvrir en administrateur
-        Process.Start(psi).WaitForExit()
+        childProcess = Process.Start(psi)
+        childProcess.WaitForExit()
         If childProcess IsNot Nothing Then
             childProcess.Dispose()
         End If
@@ -307,7 +308,8 @@ Partial Public Class mForm
         psi.UseShellExecute = True
         psi.FileName = portablePath & "\bin\unload.cmd"
         psi.Verb = "runas" 'ouvrir en administrateur
-        Process.Start(psi).WaitForExit()
+        childProcess = Process.Start(psi)
+        childProcess.WaitForExit()
         If childProcess IsNot Nothing Then
             childProcess.Dispose()
         End If

@@ -14,8 +14,9 @@ Partial Public Class mForm
         RemoveHandler _webClient.DownloadFileCompleted, AddressOf webClientDownloadFileCompletedHost
         tCtrlAdzHUpdate_lnkGetUpdate.Enabled = True
         tCtrlAdzHUpdate_lnkGetUpdate.Text = "AdZHosts"
-        ' Reuses the refresh handler so the hosts list matches the folder after the download.
-        tCtrlMain4Autre_btnRefresh.PerformClick()
+        ' Reuses the refresh handler so the hosts list matches the folder after the download, on
+        ' whichever tab is shown (PerformClick does nothing on a hidden button).
+        tCtrlMain4Autre_btnRefresh_Click(Nothing, EventArgs.Empty)
         mFormTheme_btnNext.Visible = True
         If e.Error IsNot Nothing Then
             ryoSoftMessageBox.ShowMessage(mFormTheme, "Une erreur est survenue pendant le téléchargement !" & vbNewLine & "Veuillez réessayer ultérieurement.", "Avertissement", ryoSoftMessageBox.Buttons.Warning)
@@ -81,11 +82,10 @@ Partial Public Class mForm
         ' itself would throw.
         Dim hostsListCopy As New List(Of String)(hostsList)
         For Each item As String In hostsListCopy
-            ' Matching is a case-sensitive substring test on the full path. Removing the selected
+            ' The selected entry's path is the one at its index in hostsList. Removing the selected
             ' entry clears the selection, so after one file is deleted the IsNot Nothing test
-            ' stops further matches. Each click therefore deletes at most one file: the first path
-            ' in list order that contains the name.
-            If tCtrlMain4Autre_chklbxHosts.SelectedItem IsNot Nothing AndAlso item.Contains(tCtrlMain4Autre_chklbxHosts.SelectedItem.ToString) Then
+            ' stops further matches. Each click therefore deletes at most one file: that path.
+            If tCtrlMain4Autre_chklbxHosts.SelectedItem IsNot Nothing AndAlso item = hostsList(tCtrlMain4Autre_chklbxHosts.SelectedIndex) Then
                 Dim host As String = Directory.GetParent(item).ToString
                 ' File.Delete is silent for a missing file but throws when its folder is gone, so
                 ' the folder is checked first. Without the folder, neither the file list nor the
@@ -103,9 +103,9 @@ Partial Public Class mForm
     End Sub
 
     Private Sub HF_Context_menu_edit_Click(sender As Object, e As EventArgs) Handles HF_Context_menu_edit.Click
-        ' cmd /c hands the .host path to its file association. Wait is True, so this handler
+        ' cmd /c hands the entry's file to its file association. Wait is True, so this handler
         ' returns only after cmd exits.
-        Shell("cmd.exe /c """ & Application.StartupPath & "\composants\hosts\" & tCtrlMain4Autre_chklbxHosts.SelectedItem.ToString & ".host""", AppWinStyle.MaximizedFocus, True)
+        Shell("cmd.exe /c """ & hostsList(tCtrlMain4Autre_chklbxHosts.SelectedIndex) & """", AppWinStyle.MaximizedFocus, True)
     End Sub
 
     ''' <summary>
@@ -141,7 +141,7 @@ Partial Public Class mForm
     Private Sub FW_Context_menu_delete_Click(sender As Object, e As EventArgs) Handles FW_Context_menu_delete.Click
         Dim firewallListCopy As New List(Of String)(firewalllist)
         For Each item As String In firewallListCopy
-            If tCtrlMain4Autre_chklbxFirewall.SelectedItem IsNot Nothing AndAlso item.Contains(tCtrlMain4Autre_chklbxFirewall.SelectedItem.ToString) Then
+            If tCtrlMain4Autre_chklbxFirewall.SelectedItem IsNot Nothing AndAlso item = firewalllist(tCtrlMain4Autre_chklbxFirewall.SelectedIndex) Then
                 Dim firewall As String = Directory.GetParent(item).ToString
                 If Directory.Exists(firewall) Then
                     File.Delete(item)
@@ -159,7 +159,7 @@ Partial Public Class mForm
         ' DefaultNotepad is joined to the quoted path with no separator, so it must end with a
         ' space for the command line to split. Wait is True, so this handler returns only after
         ' that process exits.
-        Shell(DefaultNotepad & """" & Application.StartupPath & "\composants\firewall\" & tCtrlMain4Autre_chklbxFirewall.SelectedItem.ToString & ".ini""", AppWinStyle.MaximizedFocus, True)
+        Shell(DefaultNotepad & """" & firewalllist(tCtrlMain4Autre_chklbxFirewall.SelectedIndex) & """", AppWinStyle.MaximizedFocus, True)
     End Sub
 
     ''' <summary>
@@ -192,7 +192,7 @@ Partial Public Class mForm
     Private Sub tCtrlMain4Autre_btnDeleteFW_Click(sender As Object, e As EventArgs) Handles tCtrlMain4Autre_btnDeleteFW.Click
         Dim firewallListCopy As New List(Of String)(firewalllist)
         For Each item As String In firewallListCopy
-            If tCtrlMain4Autre_chklbxFirewall.SelectedItem IsNot Nothing AndAlso item.Contains(tCtrlMain4Autre_chklbxFirewall.SelectedItem.ToString) Then
+            If tCtrlMain4Autre_chklbxFirewall.SelectedItem IsNot Nothing AndAlso item = firewalllist(tCtrlMain4Autre_chklbxFirewall.SelectedIndex) Then
                 Dim firewall As String = Directory.GetParent(item).ToString
                 If Directory.Exists(firewall) Then
                     File.Delete(item)
@@ -390,7 +390,7 @@ Partial Public Class mForm
         For Each item As String In chocoListCopy
             ' Same one-file-per-click rule as the hosts delete, since the selection clears after
             ' the first match.
-            If tCtrlMain4bChoco_chklbxChocos.SelectedItem IsNot Nothing AndAlso item.Contains(tCtrlMain4bChoco_chklbxChocos.SelectedItem.ToString) Then
+            If tCtrlMain4bChoco_chklbxChocos.SelectedItem IsNot Nothing AndAlso item = chocoList(tCtrlMain4bChoco_chklbxChocos.SelectedIndex) Then
                 Dim choco As String = Directory.GetParent(item).ToString
                 If Directory.Exists(choco) Then
                     File.Delete(item)
@@ -465,7 +465,7 @@ Partial Public Class mForm
                 Directory.Delete(Application.StartupPath & "\composants\Modules\" & Path.GetFileNameWithoutExtension(smikit), True)
             End If
             Dim installingitemMikit As String = String.Format("{0} (\composants\Modules)...", Path.GetFileNameWithoutExtension(smikit))
-            mFormTheme_ToolStripStatusLabel.Text = vbNewLine & installingitemMikit
+            Invoke(Sub() mFormTheme_ToolStripStatusLabel.Text = vbNewLine & installingitemMikit)
             'Call de 7-zip pour installer le item
             Shell(Application.StartupPath & "\composants\bin\7z.exe x -y " & """" & smikit & """" & " -o" & """" & Application.StartupPath & "\composants\Modules\" & Path.GetFileNameWithoutExtension(smikit) & """", AppWinStyle.Hide, True)
         Next

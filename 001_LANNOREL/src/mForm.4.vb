@@ -20,7 +20,7 @@ Partial Public Class mForm
 
         For Each mikit As String In lst
             If tCtrlMain5Modules_chklbxModules.SelectedItem IsNot Nothing Then
-                If mikit.Contains(tCtrlMain5Modules_chklbxModules.SelectedItem.ToString) Then
+                If mikit = mikitList(tCtrlMain5Modules_chklbxModules.SelectedIndex) Then
                     folder = Directory.GetParent(mikit).ToString
                     If Directory.Exists(folder) Then
                         Directory.Delete(folder, True)
@@ -191,7 +191,7 @@ Partial Public Class mForm
     Private Function ConvertLen(ByRef fileLen As Long) As String
         Dim fileSize As String = Nothing
         If fileLen < 1024 Then fileSize = fileLen & " octets"
-        If fileLen > 1024 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024))) & " Ko"
+        If fileLen >= 1024 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024))) & " Ko"
         If fileLen > 1048576 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024 ^ 2), 1)) & " Mo"
         If fileLen > 1073741824 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024 ^ 3), 1)) & " Go"
         Return fileSize
@@ -256,7 +256,7 @@ Partial Public Class mForm
         _startTime = DateTime.Now.Ticks
         AddHandler _webClient.DownloadProgressChanged, AddressOf webClientDownloadProgressChanged
         AddHandler _webClient.DownloadFileCompleted, AddressOf webClientDownloadFileCompleted
-        _webClient.DownloadFileAsync(New Uri("http://www.deployment.example/updates/LANNOREL/update64.exe"), _updatePath)
+        _webClient.DownloadFileAsync(New Uri("https://www.deployment.example/updates/LANNOREL/update64.exe"), _updatePath)
     End Sub
 #End Region
     'Changement de langue
@@ -281,7 +281,7 @@ Partial Public Class mForm
     'ENABLE ADMIN
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tCtrlSettings4Settings_btnEnableAdmin.Click
         'Seul bouton qui ne peut être rétabli.
-        If LbLngs.Text = "FR" Then
+        If tCtrlSettings1About_lblLangageOS.Text.StartsWith("fr") Then
             Call Shell("net user administrateur /active:yes", AppWinStyle.Hide, True)
         Else
             Call Shell("net user administrator /active:yes", AppWinStyle.Hide, True)
@@ -290,7 +290,7 @@ Partial Public Class mForm
     End Sub
     'DISABLE ADMIN
     Private Sub tCtrlSettings4Settings_btnDisableAdmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tCtrlSettings4Settings_btnDisableAdmin.Click
-        If LbLngs.Text = "FR" Then
+        If tCtrlSettings1About_lblLangageOS.Text.StartsWith("fr") Then
             Call Shell("net user administrateur /active:no", AppWinStyle.Hide, True)
         Else
             Call Shell("net user administrator /active:no", AppWinStyle.Hide, True)

@@ -168,6 +168,14 @@ Partial Public Class mForm
 
     Private Sub bgwInstall_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwInstall.RunWorkerCompleted
 
+        ' An error that left DoWork stopped the install before UAC was turned off: it is shown, and
+        ' nothing below (the end message, UAC, shutdown or reboot) runs.
+        If e.Error IsNot Nothing Then
+            If logFile IsNot Nothing Then logFile.Close()
+            mFormTheme_lbxInstallLog.Items.Add("× " & e.Error.Message)
+            mFormTheme_ToolStripStatusLabel.Text = "× " & e.Error.Message
+            Exit Sub
+        End If
         ' Closed first so the copy below gets the whole log.
         logFile.Close()
 

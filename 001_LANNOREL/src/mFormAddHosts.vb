@@ -26,7 +26,7 @@ Public Class mFormAddHosts
 #Region "Form Behavior"
 
     'This Sub is doing some action for specific key of the keyboard.
-    Private Sub Main4Autre_HF_TxtLblNew_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Main4Autre_HF_TxtLblNew.KeyPress
+    Private Sub Main4Autre_HF_TxtLblNew_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Main4Autre_HF_TxtLblNew.KeyPress, Main4Autre_HF_TxtLblRename.KeyPress
         Select Case e.KeyChar
             Case Convert.ToChar(Keys.Enter) ' When the key is equal to the 'Enter' key.
                 Return ' Doesn't do an action.
@@ -72,8 +72,8 @@ Public Class mFormAddHosts
 
 #End Region
     ''' <summary>
-    ''' The context menus stay disabled while this dialog is open; every exit path below enables
-    ''' them again.
+    ''' The context menus stay disabled while this dialog is open; every exit path below, and
+    ''' closing the window, enables them again.
     ''' </summary>
     Private Sub mFormAddHosts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         mForm.FW_context_menu.Enabled = False
@@ -90,6 +90,11 @@ Public Class mFormAddHosts
             Main4Autre_HF_AddMyPC.Text = "Copy the contents of the Hosts file from this PC"
             Main4Autre_FW_Rename.Text = "Rename"
         End If
+    End Sub
+
+    Private Sub mFormAddHosts_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        mForm.FW_context_menu.Enabled = True
+        mForm.HF_context_menu.Enabled = True
     End Sub
 
     Private Sub Main4Autre_HF_Add_Click(sender As Object, e As EventArgs) Handles Main4Autre_HF_Add.Click

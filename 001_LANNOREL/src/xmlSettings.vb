@@ -2,7 +2,7 @@ Imports System.io
 
 Module xmlSettings
 
-    Private doc As System.Xml.XmlReader
+    Private doc As System.Xml.XmlTextReader
 
     Public Sub LoadXML(xmlPath As String)
 
@@ -11,15 +11,18 @@ Module xmlSettings
         doc = New System.Xml.XmlTextReader(xmlPath) With {.DtdProcessing = System.Xml.DtdProcessing.Ignore}
 
         ' Malformed XML makes Read throw an XmlException, which leaves this method before Dispose
-        ' is reached.
-        While (doc.Read())
+        ' is reached. A ReadInnerXml below leaves the reader on the next node, which the next pass
+        ' tests without a Read (at holds where the pass began).
+        Dim at As String = ""
+        While (at <> "" AndAlso at <> doc.LineNumber & ":" & doc.LinePosition) OrElse doc.Read()
+            at = doc.LineNumber & ":" & doc.LinePosition
             ' Matching is on the element name alone, so a tag with one of these names is acted on
             ' wherever it sits in the tree. Matching is case-sensitive.
             Select Case doc.Name
                 Case "Utils"
                     ' Only the exact text "true" ticks a box, so "True" or padded text is ignored.
                     ' A preset can tick options but never untick them. ReadInnerXml also moves the
-                    ' reader past the element's end tag.
+                    ' reader past the element's end tag, onto the node the next pass tests.
                     If mForm.tCtrlMain1General_chkSoftsIum.Enabled Then If doc.ReadInnerXml = "true" Then mForm.tCtrlMain1General_chkSoftsIum.Checked = True
                 Case "OpenPlus"
                     If mForm.tCtrlMain1General_chkOpenPlusPlus.Enabled Then If doc.ReadInnerXml = "true" Then mForm.tCtrlMain1General_chkOpenPlusPlus.Checked = True
@@ -92,17 +95,16 @@ Module xmlSettings
                     '______________________________________________________________________________________
                 Case "Manufacturer"
                     If mForm.tCtrlMain4Autre_tbxManufacturer.Enabled Then
-                        ' ReadInnerXml returns raw inner markup, so an entity such as &amp;
-                        ' reaches the text box unconverted. An empty element clears the box.
-                        mForm.tCtrlMain4Autre_tbxManufacturer.Text = doc.ReadInnerXml
+                        ' Entities such as &amp; are converted. An empty element clears the box.
+                        mForm.tCtrlMain4Autre_tbxManufacturer.Text = doc.ReadElementContentAsString
                     End If
                 Case "Model"
                     If mForm.tCtrlMain4Autre_tbxModel.Enabled Then
-                        mForm.tCtrlMain4Autre_tbxModel.Text = doc.ReadInnerXml
+                        mForm.tCtrlMain4Autre_tbxModel.Text = doc.ReadElementContentAsString
                     End If
                 Case "SupportURL"
                     If mForm.tCtrlMain4Autre_tbxSupportURL.Enabled Then
-                        mForm.tCtrlMain4Autre_tbxSupportURL.Text = doc.ReadInnerXml
+                        mForm.tCtrlMain4Autre_tbxSupportURL.Text = doc.ReadElementContentAsString
                     End If
                     '______________________________________________________________________________________
                 Case "No_Log"

@@ -34,6 +34,8 @@ Public Class InstallTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop While M("bgwInstall").IsBusy AndAlso Now < deadline
+        Application.DoEvents()
+        If Not Directory.Exists(run & "/logs") Then Return Nothing
         Return File.ReadAllLines(Directory.GetFiles(run & "/logs", "LANNOREL.*.log").Single)
     End Function
 
@@ -75,6 +77,15 @@ Public Class InstallTests
         For Each trace As String In {"Checkpoint-Computer", "ThisPC.reg", "RemoteRegistry", "Dnscache", "Dev.cmd", "Remove-AppxPackage"}
             Assert.Contains(trace, journal)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub AnInstallThatStopsIsShownAndNeitherEndsNorShutsDown()
+        f.GetType.GetField("logsPath", Flags).SetValue(f, run & "/journal/logs") ' no folder can be made there
+        M("mFormTheme_rdbShutdown").Checked = True
+        Install()
+        Assert.StartsWith("× ", M("mFormTheme_lbxInstallLog").Items(M("mFormTheme_lbxInstallLog").Items.Count - 1))
+        Assert.DoesNotContain("ExitWindowsEx", Text.Encoding.UTF8.GetString(File.ReadAllBytes(run & "/journal").Skip(CInt(journalStart)).ToArray()))
     End Sub
 
     <Fact>

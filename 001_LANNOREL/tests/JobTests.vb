@@ -92,6 +92,11 @@ Public Class JobTests
         Assert.False(f.tCtrlMain1General_chkTweaksIum.Checked)
         Raise(f.mFormTheme_tbarSelectionsSelectAll)
         Assert.True(f.tCtrlMain3Fonctions_chkDiagnosticOff.Checked)
+        ' A preset saved without whitespace between its elements.
+        Raise(f.mFormTheme_tbarSelectionsClearAll)
+        File.WriteAllText(StartTests.Run & "/preset.xml", "<selection><Utils>true</Utils><TWK_IUM>true</TWK_IUM></selection>")
+        xmlSettings.LoadXML(StartTests.Run & "/preset.xml")
+        Assert.True(f.tCtrlMain1General_chkTweaksIum.Checked)
     End Sub
 
     <Fact>
@@ -107,9 +112,22 @@ Public Class JobTests
         Raise(f.HF_Context_menu_edit)
         Assert.Matches("cmd.exe /c .*Mine.host", Journal())
         Raise(f.HF_Context_menu_rename)
+        Global.LANNOREL.My.MyProject.Forms.mFormAddHosts.Close() ' the window's close button
+        Assert.True(f.HF_context_menu.Enabled)
+        Raise(f.HF_Context_menu_rename)
         add = Global.LANNOREL.My.MyProject.Forms.mFormAddHosts
+        Dim key As New KeyPressEventArgs("\"c)
+        Raise(add.Main4Autre_HF_TxtLblRename, "OnKeyPress", key)
+        Assert.True(key.Handled)
         add.Main4Autre_HF_TxtLblRename.Text = "Ours"
         Raise(add.Main4Autre_HF_Rename)
+        Assert.Equal({"Ours"}, Items(f.tCtrlMain4Autre_chklbxHosts))
+        ' An entry whose name is part of an earlier path: its own file goes, not that one.
+        File.WriteAllText(StartTests.Composants & "/hosts/Our.host", "")
+        f.hostsList.Add(StartTests.Composants & "/hosts/Our.host") : f.tCtrlMain4Autre_chklbxHosts.Items.Add("Our")
+        f.tCtrlMain4Autre_chklbxHosts.SelectedItem = "Our"
+        Raise(f.HF_Context_menu_delete)
+        Assert.False(File.Exists(StartTests.Composants & "/hosts/Our.host"))
         Assert.Equal({"Ours"}, Items(f.tCtrlMain4Autre_chklbxHosts))
         f.tCtrlMain4Autre_chklbxHosts.SelectedItem = "Ours"
         Raise(f.HF_Context_menu_delete)
@@ -146,6 +164,11 @@ Public Class JobTests
         add.Main4Autre_FW_TxtLblRename.Text = "office"
         Raise(add.Main4Autre_FW_Rename)
         Assert.Equal({"office"}, Items(f.tCtrlMain4Autre_chklbxFirewall))
+        File.WriteAllText(StartTests.Composants & "/firewall/ice.ini", "")
+        f.firewalllist.Add(StartTests.Composants & "/firewall/ice.ini") : f.tCtrlMain4Autre_chklbxFirewall.Items.Add("ice")
+        f.tCtrlMain4Autre_chklbxFirewall.SelectedItem = "ice"
+        Raise(f.FW_Context_menu_delete)
+        Assert.Equal({"office.ini"}, Directory.GetFiles(StartTests.Composants & "/firewall", "*.ini").Select(Function(n) Path.GetFileName(n)))
         f.tCtrlMain4Autre_chklbxFirewall.SelectedItem = "office"
         Raise(f.tCtrlMain4Autre_btnDeleteFW)
         Assert.Empty(Directory.GetFiles(StartTests.Composants & "/firewall", "*.ini"))
@@ -165,6 +188,12 @@ Public Class JobTests
         Assert.Equal({"@echo off", "%ALLUSERSPROFILE%\chocolatey\choco.exe upgrade git 7zip -y -f"}, File.ReadAllLines(StartTests.Composants & "/Chocolatey/Dev.cmd"))
         Raise(f.tCtrlMain4bChoco_btnChocoSelectAll)
         Assert.Equal(1, f.tCtrlMain4bChoco_chklbxChocos.CheckedItems.Count)
+        File.WriteAllText(StartTests.Composants & "/Chocolatey/ev.cmd", "")
+        f.chocoList.Add(StartTests.Composants & "/Chocolatey/ev.cmd") : f.tCtrlMain4bChoco_chklbxChocos.Items.Add("ev")
+        f.tCtrlMain4bChoco_chklbxChocos.SelectedItem = "ev"
+        Raise(f.tCtrlMain4bChoco_btnChocoRemove)
+        Assert.Equal({"Dev"}, Items(f.tCtrlMain4bChoco_chklbxChocos))
+        Assert.True(File.Exists(StartTests.Composants & "/Chocolatey/Dev.cmd"))
         f.tCtrlMain4bChoco_tbxSearch.Text = "de"
         Raise(f.tCtrlMain4bChoco_btnSearch)
         Raise(f.tCtrlMain4bChoco_btnChocoRemove)
@@ -181,6 +210,12 @@ Public Class JobTests
         f.bgwMikit.RunWorkerAsync()
         WaitFor(Function() Items(f.tCtrlMain5Modules_chklbxModules).SequenceEqual({"Tool"}))
         Assert.True(File.Exists(StartTests.Composants & "/Modules/Tool/Tool.cmd"))
+        Directory.CreateDirectory(StartTests.Composants & "/Modules/oo")
+        f.mikitList.Add(StartTests.Composants & "/Modules/oo/oo.cmd") : f.tCtrlMain5Modules_chklbxModules.Items.Add("oo")
+        f.tCtrlMain5Modules_chklbxModules.SelectedItem = "oo"
+        Raise(f.tCtrlMain5Modules_btnMikitRemove)
+        Assert.True(Directory.Exists(StartTests.Composants & "/Modules/Tool"))
+        Assert.False(Directory.Exists(StartTests.Composants & "/Modules/oo"))
         Raise(f.tCtrlMain5Modules_btnMikitRemoveAll)
         Assert.False(Directory.Exists(StartTests.Composants & "/Modules/Tool"))
     End Sub
@@ -224,6 +259,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub AdminAccountEnableLogsOffAndDisable()
+        f.tCtrlSettings4Settings_cbxLang.SelectedIndex = 0 ' French interface, English system
         Raise(f.tCtrlSettings4Settings_btnEnableAdmin)
         Raise(f.tCtrlSettings4Settings_btnDisableAdmin)
         Assert.Contains("net user administrator /active:yes" & vbLf & "ExitWindowsEx 0 65536" & vbLf & "net user administrator /active:no", Journal())
