@@ -41,6 +41,7 @@ Public Class helpForm
         DWMWA_FREEZE_REPRESENTATION
         DWMWA_PASSIVE_UPDATE_MODE
         DWMWA_USE_HOSTBACKDROPBRUSH
+        DWMWA_USE_IMMERSIVE_DARK_MODE_BEFORE_20H1 = 19
         DWMWA_USE_IMMERSIVE_DARK_MODE = 20
         DWMWA_WINDOW_CORNER_PREFERENCE = 33
         DWMWA_BORDER_COLOR = 34
@@ -63,7 +64,7 @@ Public Class helpForm
         ' A value of 1 asks for a dark title bar. Size 4 is the byte size of an Integer.
         DwmSetWindowAttribute(Handle, DWMWINDOWATTRIBUTE.DWMWA_USE_IMMERSIVE_DARK_MODE, darkMode, 4)
         darkMode = 1
-        DwmSetWindowAttribute(Handle, DWMWINDOWATTRIBUTE.DWMWA_CAPTION_BUTTON_BOUNDS, darkMode, 4)
+        DwmSetWindowAttribute(Handle, DWMWINDOWATTRIBUTE.DWMWA_USE_IMMERSIVE_DARK_MODE_BEFORE_20H1, darkMode, 4)
 
         Me.tCtrlSettings1About_lblVersionLANNOREL.Text = My.Computer.Info.OSFullName
         'Version Update
@@ -137,10 +138,9 @@ Public Class helpForm
             If MsgBox(loadSettings.WarningReset, vbYesNo, "ATTENTION") = vbYes Then
                 ' Disabled so the reset can run only once while this window is open.
                 CkResetVer.Enabled = False
-                ' DeleteSubKey throws if the key is missing or still has subkeys. Removing it also
-                ' drops the NppOFF and GShotOFF flags, so both optional apps count as included
-                ' again.
-                My.Computer.Registry.LocalMachine.DeleteSubKey("Software\SelreLia\SiumUpdate")
+                ' A missing key is no error, and subkeys go with it. Removing it also drops the
+                ' NppOFF and GShotOFF flags, so both optional apps count as included again.
+                My.Computer.Registry.LocalMachine.DeleteSubKeyTree("Software\SelreLia\SiumUpdate", False)
 
                 If (Directory.Exists(systemDrivePath + "\Softs'Ium\Regedix\")) Then
                     ' The process is stopped and given 2400 ms before deletion, because files of a

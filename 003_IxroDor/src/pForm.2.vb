@@ -40,7 +40,7 @@ Partial Public Class pForm
             Select Case doc.Name
                 Case "TweaksLANNOREL"
                     Dim RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\LANNOREL\uninstall")
-                    Dim TweaksIum As String = RegKey.GetValue("TweaksIum")
+                    Dim TweaksIum As String = RegKey?.GetValue("TweaksIum")
                     ' The String is converted for comparison with 1, so "1" matches. A missing
                     ' value counts as 0 and skips Tweaks LANNOREL.
                     If TweaksIum = 1 Then
@@ -52,18 +52,16 @@ Partial Public Class pForm
                         Dim OpenKeySU As Microsoft.Win32.RegistryKey
                         OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                         Dim TweaksLANNOREL As String = OpenKeySU.GetValue("TweaksLANNOREL")
-                        ' This is a text comparison, character by character: "1.10" < "1.9" is
-                        ' True because '1' sorts before '9'. Both sides need the same digit
-                        ' layout. A missing value reads as Nothing, which compares as "", so the
-                        ' app is listed.
-                        If TweaksLANNOREL < TweaksLANNORELVers Then
+                        ' IsOlder compares number by number, so 1.9 is older than 1.10. A missing
+                        ' value reads as Nothing, which counts as older, so the app is listed.
+                        If IsOlder(TweaksLANNOREL, TweaksLANNORELVers) Then
                             CkSelect.Items.Add("Tweaks LANNOREL " & TweaksLANNORELVers)
                         Else
                         End If
                         OpenKeySU.Close()
                     Else
                     End If
-                    RegKey.Close()
+                    RegKey?.Close()
 
                 Case "AeroAdmin"
                     AeroAdminVers = doc.ReadInnerXml
@@ -74,7 +72,7 @@ Partial Public Class pForm
                     ' stays Nothing, the comparison below is True, and the app is listed as an
                     ' update.
                     Dim AeroAdmin As String = OpenKeySU.GetValue("AeroAdmin")
-                    If AeroAdmin < AeroAdminVers Then
+                    If IsOlder(AeroAdmin, AeroAdminVers) Then
                         CkSelect.Items.Add("AeroAdmin " & AeroAdminVers)
                     Else
                     End If
@@ -89,7 +87,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim Autoruns As String = OpenKeySU.GetValue("Autoruns")
-                    If Autoruns < AutorunsVers Then
+                    If IsOlder(Autoruns, AutorunsVers) Then
                         CkSelect.Items.Add("Autoruns " & AutorunsVers)
                     Else
                     End If
@@ -104,7 +102,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim CCleaner As String = OpenKeySU.GetValue("CCleaner")
-                    If CCleaner < CCleanerVers Then
+                    If IsOlder(CCleaner, CCleanerVers) Then
                         CkSelect.Items.Add("CCleaner " & CCleanerVers)
                     Else
                     End If
@@ -119,7 +117,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim CCleanerWinApp As String = OpenKeySU.GetValue("CCleanerWinApp")
-                    If CCleanerWinApp < CCleanerWinAppVers Then
+                    If IsOlder(CCleanerWinApp, CCleanerWinAppVers) Then
                         CkSelect.Items.Add("CCleanerWinApp " & CCleanerWinAppVers)
                     Else
                     End If
@@ -134,7 +132,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim Everything As String = OpenKeySU.GetValue("Everything")
-                    If Everything < EverythingVers Then
+                    If IsOlder(Everything, EverythingVers) Then
                         CkSelect.Items.Add("Everything " & EverythingVers)
                     Else
                     End If
@@ -149,7 +147,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim FAB As String = OpenKeySU.GetValue("FAB")
-                    If FAB < FABVers Then
+                    If IsOlder(FAB, FABVers) Then
                         CkSelect.Items.Add("Firewall App Blocker " & FABVers)
                     Else
                     End If
@@ -164,7 +162,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim Greenshot As String = OpenKeySU.GetValue("Greenshot")
-                    If Greenshot < GreenshotVers Then
+                    If IsOlder(Greenshot, GreenshotVers) Then
                         CkSelect.Items.Add("Greenshot " & GreenshotVers)
                     Else
                     End If
@@ -179,7 +177,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim HwInfo As String = OpenKeySU.GetValue("HwInfo")
-                    If HwInfo < HwInfoVers Then
+                    If IsOlder(HwInfo, HwInfoVers) Then
                         CkSelect.Items.Add("HwInfo " & HwInfoVers)
                     Else
                     End If
@@ -194,7 +192,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim Procexp As String = OpenKeySU.GetValue("Procexp")
-                    If Procexp < ProcexpVers Then
+                    If IsOlder(Procexp, ProcexpVers) Then
                         CkSelect.Items.Add("Process Explorer " & ProcexpVers)
                     Else
                     End If
@@ -209,7 +207,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim Tcpv As String = OpenKeySU.GetValue("Tcpv")
-                    If Tcpv < TcpvVers Then
+                    If IsOlder(Tcpv, TcpvVers) Then
                         CkSelect.Items.Add("TCPView " & TcpvVers)
                     Else
                     End If
@@ -224,7 +222,7 @@ Partial Public Class pForm
                     Dim OpenKeySU As Microsoft.Win32.RegistryKey
                     OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
                     Dim Notepad As String = OpenKeySU.GetValue("Notepad")
-                    If Notepad < NotepadVers Then
+                    If IsOlder(Notepad, NotepadVers) Then
                         CkSelect.Items.Add("Notepad++ (x86) " & NotepadVers)
                     Else
                     End If
@@ -264,12 +262,12 @@ Partial Public Class pForm
                     If Regedix = Nothing Then
                         CkSelectOptional.Items.Add("Regedix " & RegedixVers)
                     Else
-                        If Regedix < RegedixVers Then
+                        If IsOlder(Regedix, RegedixVers) Then
                             CkSelect.Items.Add("Regedix " & RegedixVers)
                         Else
                         End If
-                        OS.Close()
                     End If
+                    OS.Close()
 
                 Case "RegedixURL"
                     RegedixURL = doc.ReadInnerXml
@@ -291,12 +289,12 @@ Partial Public Class pForm
                     If RobustBackup = Nothing Then
                         CkSelectOptional.Items.Add("Robust Backup " & RobustBackupVers)
                     Else
-                        If RobustBackup < RobustBackupVers Then
+                        If IsOlder(RobustBackup, RobustBackupVers) Then
                             CkSelect.Items.Add("Robust Backup " & RobustBackupVers)
                         Else
                         End If
-                        OS.Close()
                     End If
+                    OS.Close()
 
                 Case "RobustBackupURL"
                     RobustBackupURL = doc.ReadInnerXml
@@ -309,12 +307,12 @@ Partial Public Class pForm
                     If Keepass = Nothing Then
                         CkSelectOptional.Items.Add("Keepass " & KeepassVers)
                     Else
-                        If Keepass < KeepassVers Then
+                        If IsOlder(Keepass, KeepassVers) Then
                             CkSelect.Items.Add("Keepass " & KeepassVers)
                         Else
                         End If
-                        OS.Close()
                     End If
+                    OS.Close()
 
                 Case "KeepassURL"
                     KeepassURL = doc.ReadInnerXml
@@ -330,12 +328,12 @@ Partial Public Class pForm
                     If GeekUninstall = Nothing Then
                         CkSelectOptional.Items.Add("Geek Uninstaller " & GeekUninstallVers)
                     Else
-                        If GeekUninstall < GeekUninstallVers Then
+                        If IsOlder(GeekUninstall, GeekUninstallVers) Then
                             CkSelect.Items.Add("Geek Uninstaller " & GeekUninstallVers)
                         Else
                         End If
-                        OS.Close()
                     End If
+                    OS.Close()
 
                 Case "GeekUninstallURL"
                     GeekUninstallURL = doc.ReadInnerXml
@@ -348,8 +346,8 @@ Partial Public Class pForm
                     ' used.
                     MSEdgeRedirectVersLocal = System.Diagnostics.FileVersionInfo.GetVersionInfo(systemDrivePath & "\Program Files\MSEdgeRedirect\MSEdgeRedirect.exe").FileVersion
                     If System.IO.File.Exists(systemDrivePath & "\Program Files\MSEdgeRedirect\MSEdgeRedirect.exe") Then
-                        ' Both sides are strings here, so this is also a text comparison.
-                        If MSEdgeRedirectVers > MSEdgeRedirectVersLocal Then
+                        ' The file version is compared number by number too.
+                        If IsOlder(MSEdgeRedirectVersLocal, MSEdgeRedirectVers) Then
                             CkSelect.Items.Add("MSEdgeRedirect " & MSEdgeRedirectVers)
                         Else
                         End If
@@ -389,6 +387,19 @@ Partial Public Class pForm
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' True when the installed version is older than the server's, compared number by number, so
+    ''' "1.9" is older than "1.10"; parts that are not numbers are compared as text. A missing
+    ''' installed value counts as older.
+    ''' </summary>
+    Function IsOlder(installed As String, server As String) As Boolean
+        Dim a() As String = Split(installed, "."), b() As String = Split(server, ".")
+        For i As Integer = 0 To Math.Min(a.Length, b.Length) - 1
+            If a(i) <> b(i) Then Return If(IsNumeric(a(i)) AndAlso IsNumeric(b(i)), Val(a(i)) < Val(b(i)), a(i) < b(i))
+        Next
+        Return a.Length < b.Length
+    End Function
 
     Sub ChocoWingetListAppsUI()
         ' A single space is the marker that the check at the end of ChocoWingetListApps looks for,

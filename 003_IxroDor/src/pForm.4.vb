@@ -107,7 +107,7 @@ Partial Public Class pForm
             BtnSelectAll.PerformClick()
         End If
         'TabItem2
-        If TabControl.SelectedIndex = 2 Then
+        If TabControl.SelectedTab Is Tab2 Then
             ChocoWingetListApps()
         End If
         LbStatut.Text = "OK"
@@ -174,7 +174,7 @@ Partial Public Class pForm
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         Dim osVers As String = loadSettings.osVersionOS
 
-        If osVers >= "12.0.22000.0" Then
+        If New Version(osVers) >= New Version("10.0.22000.0") Then
 
             MsgBox("11")
 

@@ -29,7 +29,7 @@ Partial Public Class pForm
             loadSettings.WITVersWeb = New WebClient().DownloadString("https://www.selrelia.example/updates/WITweaker/vers.txt").Trim()
             Dim WITVersLocal As String = ""
             If File.Exists(systemDrivePath & "\Softs'Ium\WITweaker\WIT.exe") Then WITVersLocal = FileVersionInfo.GetVersionInfo(systemDrivePath & "\Softs'Ium\WITweaker\WIT.exe").ProductVersion
-            loadSettings.WITVersIsUpdate = WITVersLocal >= loadSettings.WITVersWeb
+            loadSettings.WITVersIsUpdate = Not IsOlder(WITVersLocal, loadSettings.WITVersWeb)
         Catch ex As WebException
         End Try
 
@@ -49,7 +49,7 @@ Partial Public Class pForm
         PnMenusBar.Enabled = False
         BtnInstallSium.Visible = False
         GrpGestPack.Enabled = False
-        BCWPacksVerifURL.RunWorkerAsync()
+        BCWPacksVerifURL.RunWorkerAsync(CkSelect.CheckedItems.Cast(Of String).ToList())
     End Sub
 
     ''' <summary>
@@ -74,12 +74,12 @@ Partial Public Class pForm
             {"MSEdgeRedirect " & MSEdgeRedirectVers, MSEdgeRedirectURL},
             {"Agent Softs'Ium Update " & SiumAgentVers, "https://www.selrelia.net/updates/SoftIum/5.0/updSIUM.exe"}}
         For Each entry In files
-            If CkSelect.CheckedItems.Contains(entry.Key) Then Me.Invoke(Sub() VerifUrlDL(entry.Value, entry.Key))
+            If e.Argument.Contains(entry.Key) Then Me.Invoke(Sub() VerifUrlDL(entry.Value, entry.Key))
         Next
     End Sub
 
     Private Sub BCWPacksVerifURL_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BCWPacksVerifURL.RunWorkerCompleted
-        BCWPacksDL.RunWorkerAsync()
+        BCWPacksDL.RunWorkerAsync(CkSelect.CheckedItems.Cast(Of String).ToList())
     End Sub
 
     ''' <summary>

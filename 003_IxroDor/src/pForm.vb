@@ -282,10 +282,12 @@ Partial Public Class pForm
         End If
     End Sub
     Private Function CreateShortCut(TargetName As String, ShortCutPath As String, ShortCutName As String) As Boolean
-        ' An existing .lnk is left untouched and is never overwritten.
+        ' An existing .lnk is left untouched and is never overwritten; one that can't be saved
+        ' (its folder missing) is skipped.
         If File.Exists(ShortCutPath & "\" & ShortCutName & ".lnk") = True Then
             On Error Resume Next
         Else
+            On Error Resume Next
             Dim wsh As Object = CreateObject("WScript.Shell")
 
             Dim Shortcut As Object

@@ -16,6 +16,8 @@ Public Class PFormJobsTests
         Serve("/www")
         Serve("/answers")
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\SelreLia\SiumUpdate", False)
+        Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\SelreLia\LANNOREL", False)
+        Control.CheckForIllegalCrossThreadCalls = True ' a control used off its thread throws, as in .NET under a debugger
         If preset IsNot Nothing Then preset()
         Dim saved As CultureInfo = Thread.CurrentThread.CurrentUICulture
         Thread.CurrentThread.CurrentUICulture = New CultureInfo(culture)
@@ -74,6 +76,15 @@ Public Class PFormJobsTests
     End Sub
 
     <Fact>
+    Public Sub Load_ComparesVersionsNumberByNumber()
+        Start(preset:=Sub()
+                          Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\SelreLia\LANNOREL\uninstall", "TweaksIum", "1")
+                          Registry.SetValue(SiumKey, "TweaksLANNOREL", "1.9")
+                      End Sub)
+        Assert.Contains("Tweaks LANNOREL 1.10", f.CkSelect.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub CheckAgain_UnreachableServerShowsNoConnection()
         Start()
         File.Delete(RunDir & "/www/www.update-portal.example/index.html")
@@ -83,7 +94,21 @@ Public Class PFormJobsTests
     End Sub
 
     <Fact>
+    Public Sub Refresh_ListsTheAppsAgainWhenTheOptionalTabIsGone()
+        Directory.CreateDirectory(RunDir & "/C/Program Files/dotnet/shared/Microsoft.WindowsDesktop.App")
+        Start(preset:=Sub()
+                          Registry.SetValue(SiumKey, "Regedix", "1.0")
+                          Registry.SetValue(SiumKey, "Keepass", "2.57")
+                      End Sub)
+        f.TabControl.SelectedTab = f.Tab2
+        f.LbChocoWingetNbr.Text = ""
+        f.BtnRefresh.PerformClick()
+        Assert.NotEqual("", f.LbChocoWingetNbr.Text)
+    End Sub
+
+    <Fact>
     Public Sub InstallSelected_ExtractsRecordsAndStartsTheAgent()
+        File.Delete(RunDir & "/C/Program Files/7-Zip/7z.exe")
         Start()
         For Each item As String In {"7-Zip Console", "Autoruns 14.11", "Notepad++ (x86) 8.6.2", "Agent Softs'Ium Update 5.0.3"}
             If f.CkSelect.Items.Contains(item) Then f.CkSelect.SetItemChecked(f.CkSelect.Items.IndexOf(item), True)
@@ -111,6 +136,18 @@ Public Class PFormJobsTests
         Assert.Contains("AeroAdmin 4.9.0 : [ERROR] Not found", f.TBErrors.Text)
         Assert.DoesNotContain("AeroAdmin 4.9.0", f.CkSelect.Items.Cast(Of String))
         Assert.Equal("14.11", Registry.GetValue(SiumKey, "Autoruns", Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub InstallSelected_FailedDownloadIsNotRecorded()
+        Start(preset:=Sub() Registry.SetValue(SiumKey, "Keepass", "2.5"))
+        File.Delete(RunDir & "/www/www.updates-server.example/files/French.lngx")
+        For Each item As String In {"Notepad++ (x86) 8.6.2", "Keepass 2.57"}
+            If f.CkSelect.Items.Contains(item) Then f.CkSelect.SetItemChecked(f.CkSelect.Items.IndexOf(item), True)
+        Next
+        f.BtnInstallSium.PerformClick()
+        WaitFor(Function() Registry.GetValue(SiumKey, "Notepad", Nothing) = "8.6.2" AndAlso Not f.BCWPacksDL.IsBusy, 60)
+        Assert.Equal("2.5", Registry.GetValue(SiumKey, "Keepass", Nothing))
     End Sub
 
     <Fact>
@@ -183,6 +220,18 @@ Public Class PFormJobsTests
         f.BtnSettings.PerformClick()
         Assert.Equal(1, Registry.GetValue(SiumKey, "NppOFF", Nothing))
         Assert.Equal(CultureInfo.CurrentUICulture.Name, help.tCtrlSettings1About_lblLangageOS.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Settings_ResetWithoutTheVersionsKeyReloadsTheList()
+        Start()
+        Dim help As IxroDor.helpForm = Global.IxroDor.My.MyProject.Forms.helpForm
+        f.BeginInvoke(New MethodInvoker(Sub() help.CkResetVer.Checked = True))
+        f.BeginInvoke(New MethodInvoker(Sub() Application.OpenForms.Cast(Of Form).Last().DialogResult = DialogResult.Yes))
+        f.BeginInvoke(New MethodInvoker(AddressOf help.Close))
+        f.BtnSettings.PerformClick()
+        Assert.Contains("Reset All Settings", f.CkSelect.Items.Cast(Of String))
+        IxroDor.loadSettings.ResetSIUM = False
     End Sub
 
     <Fact>
