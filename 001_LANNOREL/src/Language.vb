@@ -264,11 +264,9 @@ Module Language
         doc = New Xml.XmlTextReader(xmlPath) With {.XmlResolver = Nothing}
         ' Each pass tests the current node against every tag below. ReadInnerXml moves the reader
         ' past the matched element's end tag, so tests further down in the same pass see the node
-        ' that follows it, and the next pass tests the node it ends on without a doc.Read (at holds
-        ' where the pass began).
+        ' that follows it, and the next pass tests the node it ends on (NextNode).
         Dim at As String = ""
-        While (at <> "" AndAlso at <> doc.LineNumber & ":" & doc.LinePosition) OrElse doc.Read
-            at = doc.LineNumber & ":" & doc.LinePosition
+        While xmlSettings.NextNode(doc, at)
 
             'Traces Dans le Main
             If doc.Name = "strInitialize" Then : strInitialize = doc.ReadInnerXml : End If

@@ -500,8 +500,7 @@ Module loadSettings
         'utilise le fichier de config xml pour choisir le langage pour la forcer au Lannorel
         doc = New XmlTextReader(portablePath & "\settings.xml")
         Dim at As String = ""
-        While (at <> "" AndAlso at <> doc.LineNumber & ":" & doc.LinePosition) OrElse doc.Read()
-            at = doc.LineNumber & ":" & doc.LinePosition
+        While xmlSettings.NextNode(doc, at)
             ' ReadInnerXml consumes the whole element and leaves the reader on the next node. The
             ' second If below therefore tests that following node, not the one matched here, and
             ' the next pass tests the node it ends on without a Read.

@@ -12,10 +12,9 @@ Module xmlSettings
 
         ' Malformed XML makes Read throw an XmlException, which leaves this method before Dispose
         ' is reached. A ReadInnerXml below leaves the reader on the next node, which the next pass
-        ' tests without a Read (at holds where the pass began).
+        ' tests (NextNode).
         Dim at As String = ""
-        While (at <> "" AndAlso at <> doc.LineNumber & ":" & doc.LinePosition) OrElse doc.Read()
-            at = doc.LineNumber & ":" & doc.LinePosition
+        While NextNode(doc, at)
             ' Matching is on the element name alone, so a tag with one of these names is acted on
             ' wherever it sits in the tree. Matching is case-sensitive.
             Select Case doc.Name
@@ -116,5 +115,16 @@ Module xmlSettings
         doc.Dispose()
 
     End Sub
+
+    ''' <summary>
+    ''' Moves doc to the next node a pass tests, and returns False at the end. When a ReadInnerXml
+    ''' in the pass before moved doc past its element, the node it stopped on comes next, without a
+    ''' Read. at holds where the pass before began ("" before the first pass).
+    ''' </summary>
+    Friend Function NextNode(doc As System.Xml.XmlTextReader, ByRef at As String) As Boolean
+        If (at = "" OrElse at = doc.LineNumber & ":" & doc.LinePosition) AndAlso Not doc.Read() Then Return False
+        at = doc.LineNumber & ":" & doc.LinePosition
+        Return True
+    End Function
 
 End Module
