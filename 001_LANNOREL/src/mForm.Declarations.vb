@@ -4,8 +4,7 @@ Imports System.Management
 Imports System.Windows
 Imports Microsoft.Win32
 Imports Microsoft.VisualBasic.FileIO
-Imports norroLio_Debloat_Windows.ryoUtilities
-Imports norroLio_Components
+Imports ryoSoft_Components
 
 Partial Public Class mForm
     Inherits System.Windows.Forms.Form
