@@ -18,27 +18,27 @@ Module ExitWindows
 
 
     ' Logs Windows out, shuts it down, turns it off, etc.
-    Public Sub d(ByVal Param As NativeMethods.ExitWindows, ByVal Reason As NativeMethods.ShutdownReason)
+    Public Sub Execute(ByVal Param As NativeMethods.ExitWindows, ByVal Reason As NativeMethods.ShutdownReason)
         Dim OSinfo As PlatformID = Nothing
 
         ' Only NT-family platforms have access tokens; other platforms skip the privilege steps.
         Select Case System.Environment.OSVersion.Platform
             Case PlatformID.Win32NT
                 ' Shuts down Windows NT-family operating systems.
-                Dim ph As IntPtr
-                Dim gg As IntPtr
-                ph = Process.GetCurrentProcess().Handle
-                gg = IntPtr.Zero
+                Dim processHandle As IntPtr
+                Dim tokenHandle As IntPtr
+                processHandle = Process.GetCurrentProcess().Handle
+                tokenHandle = IntPtr.Zero
                 ' Obtains a token for this process.
-                NativeMethods.OpenProcessToken(ph, _
-                TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, gg)
+                NativeMethods.OpenProcessToken(processHandle, _
+                TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, tokenHandle)
 
                 ' A LUID is a 64-bit value, hence a Long.
-                Dim oo As Long = 0
+                Dim luid As Long = 0
                 ' Uses a helper API to find the LUID for
                 ' the privilege we need: 
                 NativeMethods.LookupPrivilegeValue(Nothing, _
-                SE_SHUTDOWN_PRIVILEGE, oo)
+                SE_SHUTDOWN_PRIVILEGE, luid)
 
                 ' Declares a LUID_AND_ATTRIBUTES structure,
                 ' for use with AdjustTokenPrivileges. This code
@@ -46,12 +46,12 @@ Module ExitWindows
                 Dim tkp As NativeMethods.TOKEN_PRIVILEGES = New NativeMethods.TOKEN_PRIVILEGES
                 ' The structure holds a single privilege entry, so the count stays 1.
                 tkp.PrivilegeCount = 1 ' one privilege to set
-                tkp.Privilege1.Luid = oo
+                tkp.Privilege1.Luid = luid
                 tkp.Privilege1.Attributes = SE_PRIVILEGE_ENABLED
 
                 ' Enables the shutdown privilege in the access token
                 ' of this process: 
-                NativeMethods.AdjustTokenPrivileges(CType(gg, System.IntPtr), False, tkp, 0, IntPtr.Zero, IntPtr.Zero)
+                NativeMethods.AdjustTokenPrivileges(CType(tokenHandle, System.IntPtr), False, tkp, 0, IntPtr.Zero, IntPtr.Zero)
 
                 ' Finally, calls into user32.dll to shut down the OS:
                 NativeMethods.ExitWindowsEx(Param, Reason)

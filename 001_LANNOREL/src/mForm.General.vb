@@ -211,10 +211,10 @@ Partial Public Class mForm
         mFormTheme_pnlNext.Visible = True
     End Sub
     Private Sub mFormTheme_btnShutdown_Click(sender As Object, e As EventArgs) Handles mFormTheme_btnShutdown.Click
-        ExitWindows.d(NativeMethods.ExitWindows.ShutDown, NativeMethods.ShutdownReason.MajorHardware)
+        ExitWindows.Execute(NativeMethods.ExitWindows.ShutDown, NativeMethods.ShutdownReason.MajorHardware)
     End Sub
     Private Sub mFormTheme_btnReboot_Click(sender As Object, e As EventArgs) Handles mFormTheme_btnReboot.Click
-        ExitWindows.d(NativeMethods.ExitWindows.Reboot, NativeMethods.ShutdownReason.MajorHardware)
+        ExitWindows.Execute(NativeMethods.ExitWindows.Reboot, NativeMethods.ShutdownReason.MajorHardware)
     End Sub
     Private Sub checkAll(ByVal ctrl As System.Windows.Forms.Control, ByVal value As Boolean)
         For Each c As ryoSoftCheckbox In ctrl.Controls.OfType(Of ryoSoftCheckbox)()
@@ -284,7 +284,7 @@ Partial Public Class mForm
         Else
             Shell("net user administrator /active:yes", AppWinStyle.Hide, True)
         End If
-        ExitWindows.d(NativeMethods.ExitWindows.LogOff, NativeMethods.ShutdownReason.MajorHardware)
+        ExitWindows.Execute(NativeMethods.ExitWindows.LogOff, NativeMethods.ShutdownReason.MajorHardware)
     End Sub
     Private Sub mFormTheme_tbarRegeditDefaultProfil_Load_Click(sender As Object, e As EventArgs) Handles mFormTheme_tbarRegeditDefaultProfil_Load.Click
         Dim childProcess As Process = Nothing

@@ -23,7 +23,7 @@ Partial Public Class mForm
     ''' </summary>
     Private Sub TakeOwnership(ByVal FilePath As String) 'Get full Administrator right on File(s)
         Dim di As IO.DirectoryInfo = New IO.DirectoryInfo(FilePath)
-        Dim __filename As String
+        Dim entry As String
         Dim acl As DirectorySecurity = di.GetAccessControl()
         Try
             acl.SetOwner(Admin)
@@ -39,8 +39,8 @@ Partial Public Class mForm
 
         ' Only directories recurse; a file path goes through the same calls above and ends here.
         If IO.Directory.Exists(FilePath) Then
-            For Each __filename In IO.Directory.GetFileSystemEntries(FilePath)
-                TakeOwnership(__filename)
+            For Each entry In IO.Directory.GetFileSystemEntries(FilePath)
+                TakeOwnership(entry)
             Next
         End If
     End Sub
@@ -219,7 +219,7 @@ Partial Public Class mForm
             mFormTheme_lbxInstallLog.Items.Add("√√ End of installation [" & TimeOfDay & "]")
             ' Short pause after updating the log and status label, before the shutdown call.
             Threading.Thread.Sleep(250)
-            ExitWindows.d(NativeMethods.ExitWindows.ShutDown, NativeMethods.ShutdownReason.MajorHardware)
+            ExitWindows.Execute(NativeMethods.ExitWindows.ShutDown, NativeMethods.ShutdownReason.MajorHardware)
         End If
 
         If mFormTheme_rdbReboot.Checked = True Then
@@ -227,7 +227,7 @@ Partial Public Class mForm
             mFormTheme_lbxInstallLog.Items.Add("")
             mFormTheme_lbxInstallLog.Items.Add("√√ End of installation [" & TimeOfDay & "]")
             Threading.Thread.Sleep(250)
-            ExitWindows.d(NativeMethods.ExitWindows.Reboot, NativeMethods.ShutdownReason.MajorHardware)
+            ExitWindows.Execute(NativeMethods.ExitWindows.Reboot, NativeMethods.ShutdownReason.MajorHardware)
         End If
 
         If mFormTheme_rdbShowMessage.Checked = True Then

@@ -286,7 +286,7 @@ Partial Public Class mForm
         Else
             Call Shell("net user administrator /active:yes", AppWinStyle.Hide, True)
         End If
-        ExitWindows.d(NativeMethods.ExitWindows.LogOff, NativeMethods.ShutdownReason.MajorHardware)
+        ExitWindows.Execute(NativeMethods.ExitWindows.LogOff, NativeMethods.ShutdownReason.MajorHardware)
     End Sub
     'DISABLE ADMIN
     Private Sub tCtrlSettings4Settings_btnDisableAdmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tCtrlSettings4Settings_btnDisableAdmin.Click
