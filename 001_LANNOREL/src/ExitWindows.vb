@@ -51,7 +51,7 @@ Module ExitWindows
 
                 ' Enables the shutdown privilege in the access token
                 ' of this process: 
-                NativeMethods.AdjustTokenPrivileges(CType(tokenHandle, System.IntPtr), False, tkp, 0, IntPtr.Zero, IntPtr.Zero)
+                NativeMethods.AdjustTokenPrivileges(tokenHandle, False, tkp, 0, IntPtr.Zero, IntPtr.Zero)
 
                 ' Finally, calls into user32.dll to shut down the OS:
                 NativeMethods.ExitWindowsEx(Param, Reason)

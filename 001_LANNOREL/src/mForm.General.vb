@@ -27,7 +27,7 @@ Partial Public Class mForm
             Me.Close()
         End If
         Admin = CType(Id.Translate(GetType(NTAccount)), NTAccount)
-        fsRule = New System.Security.AccessControl.FileSystemAccessRule(CType(Admin, IdentityReference), FileSystemRights.FullControl, AccessControlType.Allow)
+        fsRule = New System.Security.AccessControl.FileSystemAccessRule(Admin, FileSystemRights.FullControl, AccessControlType.Allow)
         With mFormTheme_ToolTip
             .AutomaticDelay = 0
             .UseAnimation = False

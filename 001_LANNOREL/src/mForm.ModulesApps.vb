@@ -191,9 +191,9 @@ Partial Public Class mForm
     Private Function ConvertLen(ByRef fileLen As Long) As String
         Dim fileSize As String = Nothing
         If fileLen < 1024 Then fileSize = fileLen & " octets"
-        If fileLen >= 1024 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024))) & " Ko"
-        If fileLen > 1048576 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024 ^ 2), 1)) & " Mo"
-        If fileLen > 1073741824 Then fileSize = CStr(Math.Round(CDbl(fileLen / 1024 ^ 3), 1)) & " Go"
+        If fileLen >= 1024 Then fileSize = CStr(Math.Round(fileLen / 1024)) & " Ko"
+        If fileLen > 1048576 Then fileSize = CStr(Math.Round(fileLen / 1024 ^ 2, 1)) & " Mo"
+        If fileLen > 1073741824 Then fileSize = CStr(Math.Round(fileLen / 1024 ^ 3, 1)) & " Go"
         Return fileSize
     End Function
 
