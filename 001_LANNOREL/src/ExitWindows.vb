@@ -19,7 +19,6 @@ Module ExitWindows
 
     ' Logs Windows out, shuts it down, turns it off, etc.
     Public Sub Execute(ByVal Param As NativeMethods.ExitWindows, ByVal Reason As NativeMethods.ShutdownReason)
-        Dim OSinfo As PlatformID = Nothing
 
         ' Only NT-family platforms have access tokens; other platforms skip the privilege steps.
         Select Case System.Environment.OSVersion.Platform

@@ -226,8 +226,7 @@ Partial Public Class mForm
         xmlSettings.LoadXML(portablePath + "\selection_def.xml")
     End Sub
     Private Sub mFormTheme_tbarSelectionsCustom_Click(sender As Object, e As EventArgs) Handles mFormTheme_tbarSelectionsCustom.Click
-        Dim result = mFormTheme_ofdOpenXML.ShowDialog
-        If result = DialogResult.OK Then
+        If mFormTheme_ofdOpenXML.ShowDialog = DialogResult.OK Then
             mFormTheme_tbarSelectionsClearAll_Click(Nothing, Nothing)
             xmlSettings.LoadXML(mFormTheme_ofdOpenXML.FileName)
         End If

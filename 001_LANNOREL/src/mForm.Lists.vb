@@ -30,8 +30,7 @@ Partial Public Class mForm
     ''' mode. Show is modeless, so this form stays usable while it is open.
     ''' </summary>
     Private Sub tCtrlMain4Autre_HF_btn_New_Click(sender As Object, e As EventArgs) Handles tCtrlMain4Autre_HF_btn_New.Click
-        Dim ofAddHosts As mFormAddHosts = mFormAddHosts
-        With ofAddHosts
+        With mFormAddHosts
             .Main4Autre_HF_AddMyPC.Visible = True
             .Main4Autre_HF_TxtLblNew.Visible = True
             .Main4Autre_HF_Add.Visible = True
@@ -112,8 +111,7 @@ Partial Public Class mForm
     ''' Same shared form in hosts-rename mode. AddMyPC keeps its designer visibility here.
     ''' </summary>
     Private Sub HF_Context_menu_rename_Click(sender As Object, e As EventArgs) Handles HF_Context_menu_rename.Click
-        Dim ofAddHosts As mFormAddHosts = mFormAddHosts
-        With ofAddHosts
+        With mFormAddHosts
             .Main4Autre_HF_TxtLblRename.Text = tCtrlMain4Autre_chklbxHosts.SelectedItem.ToString
             .Main4Autre_HF_TxtLblNew.Visible = False
             .Main4Autre_HF_Add.Visible = False
@@ -167,11 +165,10 @@ Partial Public Class mForm
     ''' Main4Autre_FW_TxtLblRename.
     ''' </summary>
     Private Sub FW_Context_menu_rename_Click(sender As Object, e As EventArgs) Handles FW_Context_menu_rename.Click
-        Dim ofAddHosts As mFormAddHosts = mFormAddHosts
         ' SelectedItem is read without a check. The context menu is only shown while something is
         ' selected, which keeps it non-null here.
         Dim FWselect As String = tCtrlMain4Autre_chklbxFirewall.SelectedItem.ToString
-        With ofAddHosts
+        With mFormAddHosts
             .Main4Autre_FW_TxtLblRename.Text = FWselect
             .Main4Autre_HF_AddMyPC.Checked = False
             .Main4Autre_HF_AddMyPC.Visible = False
