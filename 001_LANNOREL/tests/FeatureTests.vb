@@ -5,11 +5,11 @@ Imports LANNOREL
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' One test per job of the kit, each from the program's start (StartTests.Start) on the stand-in
+''' One test per feature of the kit, each from the program's start (StartTests.Start) on the stand-in
 ''' host, raising the control events as a click would and reading the results: files in
 ''' composants, stand-in calls in the journal, texts.
 ''' </summary>
-Public Class JobTests
+Public Class FeatureTests
     Private ReadOnly f As mForm
     Private ReadOnly journalStart As Long
 
