@@ -7,7 +7,7 @@ Imports System.Security.AccessControl
 Partial Public Class mForm
     Inherits System.Windows.Forms.Form
 
-    Dim Id As New SecurityIdentifier(WellKnownSidType.BuiltinAdministratorsSid, Nothing)
+    Dim AdminSid As New SecurityIdentifier(WellKnownSidType.BuiltinAdministratorsSid, Nothing)
     Friend portablePath As String = Application.StartupPath & "\composants"
     Friend logsPath As String = Application.StartupPath & "\logs"
     Friend SScriptsPathtmp As String = Environment.GetEnvironmentVariable("SystemDrive") & "\Windows\Setup\Scripts\LANNOREL_tmp"
@@ -26,7 +26,7 @@ Partial Public Class mForm
             MsgBox("(Error code: IK-00A) Une erreur est survenue, les droits ne sont pas assez élevés.", 0 + 16, Me.Text)
             Me.Close()
         End If
-        Admin = CType(Id.Translate(GetType(NTAccount)), NTAccount)
+        Admin = CType(AdminSid.Translate(GetType(NTAccount)), NTAccount)
         fsRule = New System.Security.AccessControl.FileSystemAccessRule(Admin, FileSystemRights.FullControl, AccessControlType.Allow)
         With mFormTheme_ToolTip
             .AutomaticDelay = 0

@@ -212,11 +212,11 @@ Partial Public Class mForm
                 Exit Sub
             End If
 
-            Dim FuncType = DateInterval.Second
-            Dim FuncNbr = Math.Round((fileLen - filePart) / progSpeed)
-            Dim FuncDate As DateTime
+            Dim unit = DateInterval.Second
+            Dim secondsLeft = Math.Round((fileLen - filePart) / progSpeed)
+            Dim baseDate As DateTime
 
-            tCtrlSettings2Update_lblTime.Text = CStr(tCtrlSettings2Update_lblTime.Tag) & DateAdd(FuncType, FuncNbr, FuncDate)
+            tCtrlSettings2Update_lblTime.Text = CStr(tCtrlSettings2Update_lblTime.Tag) & DateAdd(unit, secondsLeft, baseDate)
             tCtrlSettings2Update_lblProgression.Text = ConvertLen(filePart) & CStr(tCtrlSettings2Update_lblProgression.Tag) & ConvertLen(fileLen) & " (" & ConvertLen(progSpeed) & "/s)"
 
         Catch e1 As OverflowException

@@ -19,7 +19,7 @@ Namespace My
                 e.Cancel = True
                 Return
             End If
-            Dim q As Integer
+            Dim warnings As Integer
             ' When IsUpdate returns False, the settings open on the warnings tab and the splash
             ' warning count rises by one.
             If Not loadSettings.IsUpdate() Then
@@ -31,9 +31,9 @@ Namespace My
                 My.Forms.splashForm.splsh_pb_warning.Visible = True
                 My.Forms.splashForm.lblnbrWarng.Visible = True
                 ' Convert.ToInt32 throws unless the label text is an integer.
-                q = Convert.ToInt32(My.Forms.splashForm.lblnbrWarng.Text)
-                q = q + 1
-                My.Forms.splashForm.lblnbrWarng.Text = q.ToString()
+                warnings = Convert.ToInt32(My.Forms.splashForm.lblnbrWarng.Text)
+                warnings = warnings + 1
+                My.Forms.splashForm.lblnbrWarng.Text = warnings.ToString()
             End If
             loadSettings.SetSettings()
             Dim r As Integer
