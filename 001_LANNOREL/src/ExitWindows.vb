@@ -4,8 +4,8 @@
 ''' </summary>
 Module ExitWindows
     ' Necessary consts for getting a process token. 
-    Private Const TOKEN_QUERY = 8
-    Private Const TOKEN_ADJUST_PRIVILEGES = 32
+    Friend Const TOKEN_QUERY = 8
+    Friend Const TOKEN_ADJUST_PRIVILEGES = 32
 
     ' The name of the constant that we need to enable: 
     ' used when calling LookupPrivilegeValue. 
@@ -14,7 +14,7 @@ Module ExitWindows
 
     ' Enables or disables an access token's privileges. 
     ' Used in EnablePrivilege.
-    Private Const SE_PRIVILEGE_ENABLED = 2
+    Friend Const SE_PRIVILEGE_ENABLED = 2
 
 
     ' Logs Windows out, shuts it down, turns it off, etc.

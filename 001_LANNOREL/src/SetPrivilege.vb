@@ -7,12 +7,11 @@ Module SetPrivilege
 
     Public Function SetPrivileges() As Boolean
         Dim token As IntPtr = IntPtr.Zero
-        ' TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY
-        If Not NativeMethods.OpenProcessToken(Process.GetCurrentProcess().Handle, 32 Or 8, token) Then Return False
+        If Not NativeMethods.OpenProcessToken(Process.GetCurrentProcess().Handle, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, token) Then Return False
         For Each name As String In privileges
             Dim tkp As New NativeMethods.TOKEN_PRIVILEGES
             tkp.PrivilegeCount = 1
-            tkp.Privilege1.Attributes = 2 ' SE_PRIVILEGE_ENABLED
+            tkp.Privilege1.Attributes = SE_PRIVILEGE_ENABLED
             If Not NativeMethods.LookupPrivilegeValue(Nothing, name, tkp.Privilege1.Luid) Then Return False
             If Not NativeMethods.AdjustTokenPrivileges(token, False, tkp, 0, IntPtr.Zero, IntPtr.Zero) Then Return False
         Next

@@ -23,7 +23,7 @@ Partial Public Class mForm
 
     Private Sub mForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         If Not SetPrivilege.SetPrivileges Then
-            MsgBox("(Error code: IK-00A) Une erreur est survenue, les droits ne sont pas assez élevés.", 0 + 16, Me.Text)
+            MsgBox("(Error code: IK-00A) Une erreur est survenue, les droits ne sont pas assez élevés.", MsgBoxStyle.Critical, Me.Text)
             Me.Close()
         End If
         Admin = CType(AdminSid.Translate(GetType(NTAccount)), NTAccount)
