@@ -23,7 +23,7 @@ Partial Public Class mForm
         End If
     End Sub
 
-#Region "Main4bChoco"
+#Region "Main4Autre_HostsButtons"
 
     ''' <summary>
     ''' The add form is shared by several actions, and these visibility settings pick its new-hosts
