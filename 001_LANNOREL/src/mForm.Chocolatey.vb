@@ -1,4 +1,0 @@
-Partial Public Class mForm
-  Inherits Form
-
-End Class
