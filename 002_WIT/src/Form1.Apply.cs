@@ -7,7 +7,6 @@ namespace WIT
         /// </summary>
         public object GetIPAddress()
         {
-            object result = default;
             LbDNS.Text = "";
             foreach (var networkInterface in NetworkInterface.GetAllNetworkInterfaces())
             {
@@ -20,7 +19,7 @@ namespace WIT
                     LbDNS.AppendText("DNS : " + dns + "\n");
             }
 
-            return result;
+            return null;
         }
 
         /// <summary>

@@ -59,8 +59,7 @@ namespace WIT
 		}
 		public string ByteToString(byte Byte)
 		{
-			string result = Byte.ToString();
-			return result;
+			return Byte.ToString();
 		}
 		public void KillHungProcess(string processName)
 		{
@@ -101,7 +100,6 @@ namespace WIT
 		}
 		public object FolderSizeWupdate()
 		{
-			object result = default;
 			long size = 0L;
 			DirectoryInfo dir = new DirectoryInfo(SystemDrive_path + "\\Windows\\SoftwareDistribution");
 			// Collects the whole tree up front; a folder that cannot be read throws and aborts the
@@ -119,7 +117,7 @@ namespace WIT
 			}
 			// The size is shown in raw bytes, e.g. 1048576 for 1 MiB.
 			LbSizeWU.Text = Conversions.ToString(size);
-			return result;
+			return null;
 		}
 		private void GetBCD(object sendingProcess, DataReceivedEventArgs outLine)
 		{
@@ -146,7 +144,6 @@ namespace WIT
 		}
 		public object DefineBcdEditStatus()
 		{
-			object result = default;
 			Process process = new Process();
 			process.StartInfo = new ProcessStartInfo("bcdedit.exe");
 			process.StartInfo.RedirectStandardOutput = true;
@@ -160,11 +157,10 @@ namespace WIT
 			// Released once bcdedit has ended and its last line has been read.
 			process.EnableRaisingEvents = true;
 			process.Exited += (s, e) => { process.WaitForExit(); process.Dispose(); };
-			return result;
+			return null;
 		}
 		public object DefaultDNS()
 		{
-			object result = default;
 			Process p = new Process();
 			p.StartInfo = new ProcessStartInfo("cmd.exe");
 			p.StartInfo.RedirectStandardInput = true;
@@ -177,11 +173,10 @@ namespace WIT
 			p.Start();
 			// Blocks the UI thread until the DNS helper exits.
 			p.WaitForExit();
-			return result;
+			return null;
 		}
 		public object ModelGraphicCard()
 		{
-			object result = default;
 			using (ManagementObjectSearcher searcher = new ManagementObjectSearcher(graphics_query))
 			{
 				using (ManagementObjectCollection.ManagementObjectEnumerator enumerator = searcher.Get().GetEnumerator())
@@ -222,7 +217,7 @@ namespace WIT
 			{
 				CkINTEL.Enabled = true;
 			}
-			return result;
+			return null;
 		}
 		public object StartWait()
 		{
@@ -231,16 +226,14 @@ namespace WIT
 			// Disabling the whole form blocks input until EndWaitSuccess re-enables it;
 			// StartWaitSave disables only FlatGroupBox1.
 			Enabled = false;
-			object result = default;
-			return result;
+			return null;
 		}
 		public object StartWaitSave()
 		{
 			FlatGroupBox1.Enabled = false;
 			ToolStripStatusLabel.Text = " ";
 			GrpStatusBarWait.Visible = true;
-			object result = default;
-			return result;
+			return null;
 		}
 		public object EndWaitSuccess()
 		{
@@ -249,8 +242,7 @@ namespace WIT
 			ToolStripStatusLabel.Text = " ";
 			GrpStatusBarWait.Visible = false;
 			GrpStatusBar.Visible = true;
-			object result = default;
-			return result;
+			return null;
 		}
 		private void Smartscreen_Load(object sender, EventArgs e)
 		{
@@ -262,28 +254,23 @@ namespace WIT
 		}
 		private void Autologon_Load(object sender, EventArgs e)
 		{
-			string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion\\Winlogon", "DefaultUserName", null));
-			TxtBName.Text = key;
+			TxtBName.Text = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion\\Winlogon", "DefaultUserName", null));
 		}
 		private void AutologonPass_Load(object sender, EventArgs e)
 		{
-			string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion\\Winlogon", "DefaultPassword", null));
-			TxtBPWRD.Text = key;
+			TxtBPWRD.Text = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion\\Winlogon", "DefaultPassword", null));
 		}
 		private void EmplAppsW8_Load(object sender, EventArgs e)
 		{
-			string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Appx", "PackageRoot", null));
-			TxtFolderAppW8.Text = key;
+			TxtFolderAppW8.Text = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Appx", "PackageRoot", null));
 		}
 		private void NameRegistered_Load(object sender, EventArgs e)
 		{
-			string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion", "RegisteredOwner", null));
-			TxtNameEnr.Text = key;
+			TxtNameEnr.Text = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion", "RegisteredOwner", null));
 		}
 		private void NameRegistered2_Load(object sender, EventArgs e)
 		{
-			string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion", "RegisteredOrganization", null));
-			TxtOrg.Text = key;
+			TxtOrg.Text = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows NT\\CurrentVersion", "RegisteredOrganization", null));
 		}
 		private void Prefetch_Load(object sender, EventArgs e)
 		{

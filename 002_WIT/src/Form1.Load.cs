@@ -26,8 +26,7 @@ namespace WIT
 
         private void Superfetch_Load(object sender, EventArgs e)
         {
-            string result = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\System\\CurrentControlSet\\Control\\Session Manager\\Memory Management\\PrefetchParameters", "EnableSuperfetch", null));
-            NumSuperfetch.Text = result;
+            NumSuperfetch.Text = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\System\\CurrentControlSet\\Control\\Session Manager\\Memory Management\\PrefetchParameters", "EnableSuperfetch", null));
         }
 
         private void MShowDelay_Load(object sender, EventArgs e)

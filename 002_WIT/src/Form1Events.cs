@@ -55,8 +55,7 @@ namespace WIT
         private void BtnRShell_Click(object sender, EventArgs e)
         {
             // Ends every explorer process the user can reach; this handler starts none again.
-            Process[] array = Process.GetProcessesByName("explorer");
-            foreach (Process process in array)
+            foreach (Process process in Process.GetProcessesByName("explorer"))
             {
                 process.Kill();
             }
@@ -124,7 +123,6 @@ namespace WIT
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 ProjectData.ClearProjectError();
             }
             finally
@@ -407,7 +405,6 @@ namespace WIT
             var objectValue = RuntimeHelpers.GetObjectValue(Interaction.GetObject(
                         @"winmgmts:\\.\root\default:Systemrestore"));
             if (objectValue == null) return;
-            var objectValue2 = RuntimeHelpers.GetObjectValue(objectValue);
             const string memberName = "CreateRestorePoint";
             var array = new object[]
             {
@@ -415,7 +412,6 @@ namespace WIT
                     0,
                     100
             };
-            var array2 = array;
             // Marks the first argument as ByRef so the description may be copied back into TxtRP
             // after the call.
             bool[] array3 =
@@ -424,9 +420,8 @@ namespace WIT
                     false,
                     false
             };
-            var array4 = array3;
-            var lateGet = NewLateBinding.LateGet(objectValue2, null, memberName, array, null, null, array3);
-            if (array4[0]) TxtRP.Text = (string)Conversions.ChangeType(RuntimeHelpers.GetObjectValue(array2[0]), typeof(string));
+            var lateGet = NewLateBinding.LateGet(objectValue, null, memberName, array, null, null, array3);
+            if (array3[0]) TxtRP.Text = (string)Conversions.ChangeType(RuntimeHelpers.GetObjectValue(array[0]), typeof(string));
             // The WMI method returns 0 on success; any other value reports failure.
             if (Operators.ConditionalCompareObjectEqual(lateGet, 0, false))
                 Interaction.MsgBox("Point de restauration créé !", MsgBoxStyle.Information);
@@ -563,9 +558,7 @@ namespace WIT
             // Files in use make del fail silently; output goes to nul and the call waits for cmd
             // to finish.
             Interaction.Shell("cmd.exe /c del /S /Q /F %TEMP%\\*.*>nul", AppWinStyle.Hide, true, -1);
-            var directoryInfo = new DirectoryInfo(Temp_path);
-            var directories = directoryInfo.GetDirectories();
-            foreach (var directoryInfo2 in directories)
+            foreach (var directoryInfo2 in new DirectoryInfo(Temp_path).GetDirectories())
                 if (directoryInfo2.GetFiles().Length == 0)
                     try
                     {
@@ -574,14 +567,11 @@ namespace WIT
                     catch (Exception ex)
                     {
                         ProjectData.SetProjectError(ex);
-                        var ex2 = ex;
                         ProjectData.ClearProjectError();
                     }
 
             Interaction.Shell("cmd.exe /c del /S /Q /F %WINDIR%\\Temp\\*.*>nul", AppWinStyle.Hide, true, -1);
-            var directoryInfo3 = new DirectoryInfo(Temp_pathWinDir);
-            var directories3 = directoryInfo3.GetDirectories();
-            foreach (var directoryInfo4 in directories3)
+            foreach (var directoryInfo4 in new DirectoryInfo(Temp_pathWinDir).GetDirectories())
                 if (directoryInfo4.GetFiles().Length == 0)
                     try
                     {
@@ -590,7 +580,6 @@ namespace WIT
                     catch (Exception ex3)
                     {
                         ProjectData.SetProjectError(ex3);
-                        var ex4 = ex3;
                         ProjectData.ClearProjectError();
                     }
 
@@ -615,7 +604,6 @@ namespace WIT
         /// </summary>
         public object CleanWUp()
         {
-            object result = default;
             if (Directory.Exists(Application.StartupPath + "\\bin\\"))
             {
                 // Opened in append mode, so a tmpwit.cmd left behind by an earlier run would have
@@ -647,7 +635,7 @@ namespace WIT
                 Interaction.MsgBox("Error bin");
             }
 
-            return result;
+            return null;
         }
 
         private void BKW_CleanWUp_DoWork(object sender, DoWorkEventArgs e)
