@@ -262,24 +262,24 @@ namespace WIT
             {
                 // Reaches the settings form through the My.MyProject.Forms default instance. The
                 // combo box and labels changed below belong to that form, not to this one.
-                var withBlock = My.MyProject.Forms.FormSettings;
+                var settings = My.MyProject.Forms.FormSettings;
                 // The detected UI culture name, such as "fr-FR" or "en-US", is written into the
                 // settings form's About label. The comparisons below read it back from there.
-                withBlock.tCtrlSettings1About_lblLangageOS.Text = CultureInfo.CurrentUICulture.Name ;
+                settings.tCtrlSettings1About_lblLangageOS.Text = CultureInfo.CurrentUICulture.Name ;
                 // CompareString with false as the last argument is an exact, case-sensitive
                 // comparison. Only "fr-FR", "fr-BE" and "fr-CA" keep French. "fr-CH", "fr-LU" or
                 // the neutral "fr" all fall into the English branch.
-                if (Operators.CompareString(withBlock.tCtrlSettings1About_lblLangageOS.Text, "fr-FR", false) == 0)
+                if (Operators.CompareString(settings.tCtrlSettings1About_lblLangageOS.Text, "fr-FR", false) == 0)
                 {
                     // The French branch only sets the indicator. Controls keep their designer
                     // texts and the French Tags assigned above.
                     LbLngs.Text = "FR";
                 }
-                else if (Operators.CompareString(withBlock.tCtrlSettings1About_lblLangageOS.Text, "fr-BE", false) == 0)
+                else if (Operators.CompareString(settings.tCtrlSettings1About_lblLangageOS.Text, "fr-BE", false) == 0)
                 {
                     LbLngs.Text = "FR";
                 }
-                else if (Operators.CompareString(withBlock.tCtrlSettings1About_lblLangageOS.Text, "fr-CA", false) == 0)
+                else if (Operators.CompareString(settings.tCtrlSettings1About_lblLangageOS.Text, "fr-CA", false) == 0)
                 {
                     LbLngs.Text = "FR";
                 }
@@ -292,10 +292,10 @@ namespace WIT
                     // The language choice is fixed to English, and its combo box and label are
                     // disabled and hidden. On such a system the user cannot select French from the
                     // settings form.
-                    withBlock.CmbLng.Text = "English";
-                    withBlock.CmbLng.Enabled = false;
-                    withBlock.CmbLng.Visible = false;
-                    withBlock.LbLangsSett.Visible = false;
+                    settings.CmbLng.Text = "English";
+                    settings.CmbLng.Enabled = false;
+                    settings.CmbLng.Visible = false;
+                    settings.LbLangsSett.Visible = false;
                     // The English status hint is written to Text directly, because the French
                     // branch leaves the designer text in place.
                     ToolStripStatusLabel.Text = "Hover over the various elements To Get a quick description.";

@@ -184,12 +184,12 @@ namespace WIT
 					// Only the first video controller is examined; further adapters are ignored.
 					if (enumerator.MoveNext())
 					{
-						ManagementObject result1 = (ManagementObject)enumerator.Current;
+						ManagementObject videoController = (ManagementObject)enumerator.Current;
 						try
 						{
 							// A missing Name property makes Value null and ToString throws, which
 							// lands in the message box and keeps the model at "Other".
-							modelNameGraphics = result1.Properties["Name"].Value.ToString();
+							modelNameGraphics = videoController.Properties["Name"].Value.ToString();
 						}
 						catch (Exception ex)
 						{
@@ -246,11 +246,11 @@ namespace WIT
 		}
 		private void Smartscreen_Load(object sender, EventArgs e)
 		{
-			string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Policies\\Microsoft\\Windows\\System", "EnableSmartScreen", null));
+			string value = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Policies\\Microsoft\\Windows\\System", "EnableSmartScreen", null));
 			// When the policy value is absent, Conversions.ToString gives an empty string and
 			// ToInteger throws; a value outside the track bar's Minimum..Maximum also throws.
-			TBarSmart.Value = Conversions.ToInteger(key);
-			LbSmart.Text = key;
+			TBarSmart.Value = Conversions.ToInteger(value);
+			LbSmart.Text = value;
 		}
 		private void Autologon_Load(object sender, EventArgs e)
 		{

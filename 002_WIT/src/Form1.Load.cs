@@ -31,17 +31,17 @@ namespace WIT
 
         private void MShowDelay_Load(object sender, EventArgs e)
         {
-            string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Control Panel\\Desktop", "MenuShowDelay", null));
-            TbMSDelay.Value = Conversions.ToInteger(key);
-            LbTbMSDelay.Text = key;
+            string value = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Control Panel\\Desktop", "MenuShowDelay", null));
+            TbMSDelay.Value = Conversions.ToInteger(value);
+            LbTbMSDelay.Text = value;
         }
 
         private void Sugg_Load(object sender, EventArgs e)
         {
-            string key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Microsoft\\Windows\\CurrentVersion\\Search", "BingSearchEnabled", null));
-            CkWebSearchSugg.Checked = Operators.CompareString(key, "1", false) == 0;
-            key = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Microsoft\\Windows\\CurrentVersion\\SearchSettings", "IsDynamicSearchBoxEnabled", null));
-            CkHighlight.Checked = Operators.CompareString(key, "1", false) == 0;
+            string value = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Microsoft\\Windows\\CurrentVersion\\Search", "BingSearchEnabled", null));
+            CkWebSearchSugg.Checked = Operators.CompareString(value, "1", false) == 0;
+            value = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Microsoft\\Windows\\CurrentVersion\\SearchSettings", "IsDynamicSearchBoxEnabled", null));
+            CkHighlight.Checked = Operators.CompareString(value, "1", false) == 0;
         }
     }
 }

@@ -134,14 +134,14 @@ namespace WIT
 
         private void BackgroundWorkerBlinkingTimer_DoWork(object sender, DoWorkEventArgs e)
         {
-            var num = 0;
+            var stop = 0;
             // Starts Timer1 on the UI thread, whose messages make it tick, about once a second
             // until cancellation is requested.
-            while (num == 0)
+            while (stop == 0)
             {
                 Invoke(new MethodInvoker(Timer1.Start));
                 if (BackgroundWorkerBlinkingTimer.CancellationPending)
-                    num = 1;
+                    stop = 1;
                 else
                 {
                     Thread.Sleep(1000);
@@ -272,10 +272,10 @@ namespace WIT
                 // OpenSubKey returns null when the key is missing, and GetValue would then throw;
                 // this branch assumes the key already exists.
                 var registryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\DorrovexTweaker");
-                var @string = Conversions.ToString(registryKey.GetValue("Protection"));
+                var protection = Conversions.ToString(registryKey.GetValue("Protection"));
                 // VB string comparison treats null as empty, so a missing or empty Protection
                 // value both count as no password set.
-                if (Operators.CompareString(@string, null, false) == 0)
+                if (Operators.CompareString(protection, null, false) == 0)
                 {
                     if (Interaction.MsgBox(
                             "Vous avez sélectionneé la protection Sécurité et Famille, il est conseillé de définir un mot de passe pour l'ouverture de WITweaker. Définir maintenant ?",
@@ -402,11 +402,11 @@ namespace WIT
         {
             // Late-bound WMI SystemRestore.CreateRestorePoint call; the arguments are description,
             // restore point type 0 and event type 100.
-            var objectValue = RuntimeHelpers.GetObjectValue(Interaction.GetObject(
+            var systemRestore = RuntimeHelpers.GetObjectValue(Interaction.GetObject(
                         @"winmgmts:\\.\root\default:Systemrestore"));
-            if (objectValue == null) return;
+            if (systemRestore == null) return;
             const string memberName = "CreateRestorePoint";
-            var array = new object[]
+            var arguments = new object[]
             {
                     TxtRP.Text,
                     0,
@@ -414,16 +414,16 @@ namespace WIT
             };
             // Marks the first argument as ByRef so the description may be copied back into TxtRP
             // after the call.
-            bool[] array3 =
+            bool[] copyBack =
             {
                     true,
                     false,
                     false
             };
-            var lateGet = NewLateBinding.LateGet(objectValue, null, memberName, array, null, null, array3);
-            if (array3[0]) TxtRP.Text = (string)Conversions.ChangeType(RuntimeHelpers.GetObjectValue(array[0]), typeof(string));
+            var returnValue = NewLateBinding.LateGet(systemRestore, null, memberName, arguments, null, null, copyBack);
+            if (copyBack[0]) TxtRP.Text = (string)Conversions.ChangeType(RuntimeHelpers.GetObjectValue(arguments[0]), typeof(string));
             // The WMI method returns 0 on success; any other value reports failure.
-            if (Operators.ConditionalCompareObjectEqual(lateGet, 0, false))
+            if (Operators.ConditionalCompareObjectEqual(returnValue, 0, false))
                 Interaction.MsgBox("Point de restauration créé !", MsgBoxStyle.Information);
             else
             {
@@ -558,11 +558,11 @@ namespace WIT
             // Files in use make del fail silently; output goes to nul and the call waits for cmd
             // to finish.
             Interaction.Shell("cmd.exe /c del /S /Q /F %TEMP%\\*.*>nul", AppWinStyle.Hide, true, -1);
-            foreach (var directoryInfo2 in new DirectoryInfo(Temp_path).GetDirectories())
-                if (directoryInfo2.GetFiles().Length == 0)
+            foreach (var folder in new DirectoryInfo(Temp_path).GetDirectories())
+                if (folder.GetFiles().Length == 0)
                     try
                     {
-                        directoryInfo2.Delete();
+                        folder.Delete();
                     }
                     catch (Exception ex)
                     {
@@ -571,15 +571,15 @@ namespace WIT
                     }
 
             Interaction.Shell("cmd.exe /c del /S /Q /F %WINDIR%\\Temp\\*.*>nul", AppWinStyle.Hide, true, -1);
-            foreach (var directoryInfo4 in new DirectoryInfo(Temp_pathWinDir).GetDirectories())
-                if (directoryInfo4.GetFiles().Length == 0)
+            foreach (var folder in new DirectoryInfo(Temp_pathWinDir).GetDirectories())
+                if (folder.GetFiles().Length == 0)
                     try
                     {
-                        directoryInfo4.Delete();
+                        folder.Delete();
                     }
-                    catch (Exception ex3)
+                    catch (Exception ex)
                     {
-                        ProjectData.SetProjectError(ex3);
+                        ProjectData.SetProjectError(ex);
                         ProjectData.ClearProjectError();
                     }
 
@@ -786,30 +786,30 @@ namespace WIT
 
         private void FlatButton1_Click(object sender, EventArgs e)
         {
-            var text = "";
+            var folder = "";
             if (FolderBrowserDialogDrvExp.ShowDialog() == DialogResult.OK)
             {
                 // The trailing backslash is kept in the path, and the folder is created before
                 // export because both tools write into it.
-                text = FolderBrowserDialogDrvExp.SelectedPath + "\\Backup_Drivers_WIT\\";
-                MyProject.Computer.FileSystem.CreateDirectory(text);
+                folder = FolderBrowserDialogDrvExp.SelectedPath + "\\Backup_Drivers_WIT\\";
+                MyProject.Computer.FileSystem.CreateDirectory(folder);
                 StartWait();
                 // OSWin is compared as an object; Win11 uses pnputil, any other value uses DISM.
                 // The /k switch keeps cmd open, so execution waits until the user closes that
                 // window.
                 if (Operators.ConditionalCompareObjectEqual(OSWin, "Win11", false))
-                    Interaction.Shell("cmd.exe /k pnputil /export-driver * \"" + text.TrimEnd('\\') + "\"", AppWinStyle.NormalFocus, true, -1);
+                    Interaction.Shell("cmd.exe /k pnputil /export-driver * \"" + folder.TrimEnd('\\') + "\"", AppWinStyle.NormalFocus, true, -1);
                 else
                 {
-                    Interaction.Shell("cmd.exe /k dism /online /export-driver /destination:\"" + text.TrimEnd('\\') + "\"",
+                    Interaction.Shell("cmd.exe /k dism /online /export-driver /destination:\"" + folder.TrimEnd('\\') + "\"",
                         AppWinStyle.NormalFocus, true, -1);
                 }
 
                 // "\r" alone puts the question on a new line in the message box.
                 if (Interaction.MsgBox(
-                        "Sauvegarde terminée : " + text + "\rOuvrir le dossier contenant les pilotes sauvegardés ?",
+                        "Sauvegarde terminée : " + folder + "\rOuvrir le dossier contenant les pilotes sauvegardés ?",
                         MsgBoxStyle.YesNo) == MsgBoxResult.Yes)
-                    Process.Start("explorer.exe", "\"" + text.TrimEnd('\\') + "\"");
+                    Process.Start("explorer.exe", "\"" + folder.TrimEnd('\\') + "\"");
 
                 EndWaitSuccess();
             }
