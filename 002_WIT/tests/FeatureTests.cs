@@ -1,17 +1,17 @@
 namespace WIT.Tests
 {
     /// <summary>
-    /// The tweaker's jobs, each started from its control as the user does, on the stand-in host
+    /// The tweaker's features, each started from its control as the user does, on the stand-in host
     /// (journal, registry and files of the run folder).
     /// </summary>
     [Collection("WIT")]
-    public class JobsTests : IDisposable
+    public class FeatureTests : IDisposable
     {
         private readonly Form1 form = new Form1();
         private readonly string run = Environment.GetEnvironmentVariable("WINHOST_RUN");
         private readonly int mark;
 
-        static JobsTests()
+        static FeatureTests()
         {
             // BtnTemp empties %TEMP%: a folder of its own keeps the test run's own temporary files.
             var temp = Path.Combine(Path.GetTempPath(), "WIT");
@@ -19,7 +19,7 @@ namespace WIT.Tests
             foreach (var name in new[] { "TEMP", "TMP", "TMPDIR" }) Environment.SetEnvironmentVariable(name, temp);
         }
 
-        public JobsTests()
+        public FeatureTests()
         {
             // As the start command does: C: in the program's folder leads to the system drive.
             System.Diagnostics.Process.Start("ln", "-sfn " + run + "/C C:").WaitForExit();
