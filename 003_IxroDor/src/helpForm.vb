@@ -89,7 +89,7 @@ Public Class helpForm
     End Sub
 
     'Close
-    Private Sub PelvetorSoftArrowButton1_Click(sender As Object, e As EventArgs) Handles BtnClose.Click
+    Private Sub BtnClose_Click(sender As Object, e As EventArgs) Handles BtnClose.Click
         ' The recount and select-all on pForm run only after this window is closed. Sleep blocks
         ' the UI thread for 1.1 s.
         Close()

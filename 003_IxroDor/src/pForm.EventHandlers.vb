@@ -10,13 +10,13 @@ Partial Public Class pForm
     ''' Wait is untyped and starts as Nothing, which compares equal to False, so the window can
     ''' close until an update sets Wait to True.
     ''' </summary>
-    Sub frmProgramma_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Sub pForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Wait = False Then
         Else
             e.Cancel = True
         End If
     End Sub
-    Private Sub TabControl2_Enter(sender As Object, e As EventArgs) Handles Tab2.Enter
+    Private Sub Tab2_Enter(sender As Object, e As EventArgs) Handles Tab2.Enter
         Call ChocoWingetListApps()
     End Sub
 
@@ -41,8 +41,8 @@ Partial Public Class pForm
             LbStatut.Text = "Chocolatey: " & LabelSiumInstallApps
 
             BtnInstallApps.Visible = False
-            ' Besides locking the tabs, this stops RBWinget_TextChanged from parsing outdated
-            ' counts out of the upgrade output while it runs.
+            ' Besides locking the tabs, this stops ConsoleChocoWinget_TextChanged from parsing
+            ' outdated counts out of the upgrade output while it runs.
             TabControl.Enabled = False
             Wait = True
             ' This pause runs on the UI thread, so the window does not repaint until it ends.
@@ -189,7 +189,7 @@ Partial Public Class pForm
     ''' Any selection change ticks these two entries again when they are listed, so they cannot stay
     ''' unticked.
     ''' </summary>
-    Private Sub CkSelect_SelectedIndexChanged_2(sender As Object, e As EventArgs) Handles CkSelect.SelectedIndexChanged
+    Private Sub CkSelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CkSelect.SelectedIndexChanged
         If CkSelect.Items.Contains("7-Zip Console") Then
             Dim IndexToCheck As Integer = CkSelect.Items.IndexOf("7-Zip Console")
             CkSelect.SetItemChecked(IndexToCheck, True)
@@ -206,7 +206,7 @@ Partial Public Class pForm
     ''' Drops everything before the first "(1/" marker. Mid is 1-based, so pos + 0 keeps the marker:
     ''' "ab(1/3) x" gives pos 3 and "(1/3) x".
     ''' </summary>
-    Private Sub RBWinget_TextChanged(sender As Object, e As EventArgs) Handles ConsoleChocoWinget.TextChanged
+    Private Sub ConsoleChocoWinget_TextChanged(sender As Object, e As EventArgs) Handles ConsoleChocoWinget.TextChanged
         Dim pos As Integer = InStr(ConsoleChocoWinget.Text, "(1/")
         If pos > 0 Then
             ConsoleChocoWinget.Text = Mid(ConsoleChocoWinget.Text, pos + 0)
