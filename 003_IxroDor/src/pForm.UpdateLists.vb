@@ -254,9 +254,9 @@ Partial Public Class pForm
 
                 Case "Regedix"
                     RegedixVers = doc.ReadInnerXml
-                    Dim OS As Microsoft.Win32.RegistryKey
-                    OS = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
-                    Dim Regedix As String = OS.GetValue("Regedix")
+                    Dim OpenKeySU As Microsoft.Win32.RegistryKey
+                    OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
+                    Dim Regedix As String = OpenKeySU.GetValue("Regedix")
                     ' For a String, = Nothing is also True for "". An empty value counts as not
                     ' installed, and the app goes to the optional tab instead of the update list.
                     If Regedix = Nothing Then
@@ -267,7 +267,7 @@ Partial Public Class pForm
                         Else
                         End If
                     End If
-                    OS.Close()
+                    OpenKeySU.Close()
 
                 Case "RegedixURL"
                     RegedixURL = doc.ReadInnerXml
@@ -283,9 +283,9 @@ Partial Public Class pForm
 
                 Case "RobustBackup"
                     RobustBackupVers = doc.ReadInnerXml
-                    Dim OS As Microsoft.Win32.RegistryKey
-                    OS = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
-                    Dim RobustBackup As String = OS.GetValue("RobustBackup")
+                    Dim OpenKeySU As Microsoft.Win32.RegistryKey
+                    OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
+                    Dim RobustBackup As String = OpenKeySU.GetValue("RobustBackup")
                     If RobustBackup = Nothing Then
                         CkSelectOptional.Items.Add("Robust Backup " & RobustBackupVers)
                     Else
@@ -294,16 +294,16 @@ Partial Public Class pForm
                         Else
                         End If
                     End If
-                    OS.Close()
+                    OpenKeySU.Close()
 
                 Case "RobustBackupURL"
                     RobustBackupURL = doc.ReadInnerXml
 
                 Case "Keepass"
                     KeepassVers = doc.ReadInnerXml
-                    Dim OS As Microsoft.Win32.RegistryKey
-                    OS = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
-                    Dim Keepass As String = OS.GetValue("Keepass")
+                    Dim OpenKeySU As Microsoft.Win32.RegistryKey
+                    OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
+                    Dim Keepass As String = OpenKeySU.GetValue("Keepass")
                     If Keepass = Nothing Then
                         CkSelectOptional.Items.Add("Keepass " & KeepassVers)
                     Else
@@ -312,7 +312,7 @@ Partial Public Class pForm
                         Else
                         End If
                     End If
-                    OS.Close()
+                    OpenKeySU.Close()
 
                 Case "KeepassURL"
                     KeepassURL = doc.ReadInnerXml
@@ -322,9 +322,9 @@ Partial Public Class pForm
 
                 Case "GeekUninstall"
                     GeekUninstallVers = doc.ReadInnerXml
-                    Dim OS As Microsoft.Win32.RegistryKey
-                    OS = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
-                    Dim GeekUninstall As String = OS.GetValue("GeekUninstall")
+                    Dim OpenKeySU As Microsoft.Win32.RegistryKey
+                    OpenKeySU = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\SelreLia\SiumUpdate")
+                    Dim GeekUninstall As String = OpenKeySU.GetValue("GeekUninstall")
                     If GeekUninstall = Nothing Then
                         CkSelectOptional.Items.Add("Geek Uninstaller " & GeekUninstallVers)
                     Else
@@ -333,7 +333,7 @@ Partial Public Class pForm
                         Else
                         End If
                     End If
-                    OS.Close()
+                    OpenKeySU.Close()
 
                 Case "GeekUninstallURL"
                     GeekUninstallURL = doc.ReadInnerXml
