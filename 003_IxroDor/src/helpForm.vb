@@ -194,7 +194,6 @@ Public Class helpForm
                 ' Closing through the button runs the same path: wait, recount, select all.
                 BtnClose.PerformClick()
             Else
-                Dim dont As Boolean = True
                 ' Unchecking raises CheckedChanged again with Checked False, which does nothing,
                 ' so no loop.
                 CkResetVer.Checked = False

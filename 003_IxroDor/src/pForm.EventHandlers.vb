@@ -119,9 +119,7 @@ Partial Public Class pForm
         ' partial selection is left unchanged.
         If CkSelect.CheckedItems.Count = CkSelect.Items.Count Then
 
-            Dim lng As String = LbLngs.Text
-
-            Select Case lng
+            Select Case LbLngs.Text
                 Case "FR"
                     CkSelect.Text = "Sélectionner tout"
                 Case Else
@@ -135,9 +133,7 @@ Partial Public Class pForm
 
         ElseIf CkSelect.CheckedItems.Count = 0 Then
 
-            Dim lng As String = LbLngs.Text
-
-            Select Case lng
+            Select Case LbLngs.Text
                 Case "FR"
                     CkSelect.Text = "Déselectionner tout"
                 Case Else
@@ -172,9 +168,7 @@ Partial Public Class pForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        Dim osVers As String = loadSettings.osVersionOS
-
-        If New Version(osVers) >= New Version("10.0.22000.0") Then
+        If New Version(loadSettings.osVersionOS) >= New Version("10.0.22000.0") Then
 
             MsgBox("11")
 
@@ -191,13 +185,11 @@ Partial Public Class pForm
     ''' </summary>
     Private Sub CkSelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CkSelect.SelectedIndexChanged
         If CkSelect.Items.Contains("7-Zip Console") Then
-            Dim IndexToCheck As Integer = CkSelect.Items.IndexOf("7-Zip Console")
-            CkSelect.SetItemChecked(IndexToCheck, True)
+            CkSelect.SetItemChecked(CkSelect.Items.IndexOf("7-Zip Console"), True)
         End If
 
         If CkSelect.Items.Contains("Agent Softs'Ium Update " & SiumAgentVers) Then
-            Dim IndexToCheck As Integer = CkSelect.Items.IndexOf("Agent Softs'Ium Update " & SiumAgentVers)
-            CkSelect.SetItemChecked(IndexToCheck, True)
+            CkSelect.SetItemChecked(CkSelect.Items.IndexOf("Agent Softs'Ium Update " & SiumAgentVers), True)
         End If
 
     End Sub

@@ -59,8 +59,7 @@ Partial Public Class pForm
 
                 Case Else
             End Select
-            Dim InstallerProcess As Process = Process.Start("regedit.exe", "/s """ & _updateTweaksLANNOREL & """")
-            InstallerProcess.WaitForExit()
+            Process.Start("regedit.exe", "/s """ & _updateTweaksLANNOREL & """").WaitForExit()
             Me.Invoke(Sub() ProgressBar.Value = "3")
             Me.Invoke(Sub() CkSelect.Items.Remove("Tweaks LANNOREL " & TweaksLANNORELVers))
         End If
