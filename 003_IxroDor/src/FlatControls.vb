@@ -168,7 +168,7 @@ Public Class FlatAlertBox
         Info
     End Enum
 
-    Private _K As _Kind
+    Private _KindValue As _Kind
 
     Public Sub New()
         ForeColor = Color.FromArgb(40, 40, 40)
@@ -177,10 +177,10 @@ Public Class FlatAlertBox
 
     Public Property kind As _Kind
         Get
-            Return _K
+            Return _KindValue
         End Get
         Set(value As _Kind)
-            _K = value
+            _KindValue = value
         End Set
     End Property
 End Class
