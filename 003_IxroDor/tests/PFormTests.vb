@@ -3,8 +3,9 @@ Imports System.Reflection
 Imports System.Threading
 
 ' Each test starts pForm as the program does (its default instance, Load, the update check on
-' sium_apps.xml served by the server stand-in) and runs one job. Run under stubs/windows/host.
-Public Class PFormJobsTests
+' sium_apps.xml served by the server stand-in) and runs one of its tasks. Run under
+' stubs/windows/host.
+Public Class PFormTests
     Implements IDisposable
 
     Shared ReadOnly RunDir As String = Environment.GetEnvironmentVariable("WINHOST_RUN")
