@@ -216,11 +216,11 @@ Partial Public Class pForm
     ''' </summary>
     Sub VerifUrlDL(ByVal UrlDL As String, ByVal NameApp As String)
         Try
-            Dim mswr As HttpWebRequest = WebRequest.Create(UrlDL)
-            Dim mswr2 As HttpWebResponse = mswr.GetResponse()
-            Dim s As StreamReader = New StreamReader(mswr2.GetResponseStream())
+            Dim httpRequest As HttpWebRequest = WebRequest.Create(UrlDL)
+            Dim httpResponse As HttpWebResponse = httpRequest.GetResponse()
+            Dim s As StreamReader = New StreamReader(httpResponse.GetResponseStream())
             Dim response As String = s.ReadToEnd()
-            mswr2.Close()
+            httpResponse.Close()
             LbStatut.Text = LabelSiumVerif & NameApp
             ' A server can answer 200 with an error page, so the body is read in full and searched
             ' for this text. A real 404 status arrives as a WebException instead.
